@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel8 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel10 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel11 As System.Windows.Forms.LinkLabel
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Meldungen As System.Windows.Forms.ListBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents LinkLabel12 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel13 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents LinkLabel14 As System.Windows.Forms.LinkLabel
+    Friend WithEvents mirror As System.Windows.Forms.LinkLabel
+    Friend WithEvents mirror2 As System.Windows.Forms.Label
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents LinkLabel15 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents WeltzeitSYD As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitANC As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitMOS As System.Windows.Forms.Label
+    Friend WithEvents Timer6 As System.Windows.Forms.Timer
+    Friend WithEvents WeltzeitNYC As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitRIO As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitLND As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitKAP As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitPEK As System.Windows.Forms.Label
+    Friend WithEvents WeltzeitLAN As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Uhr As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer7 As System.Windows.Forms.Timer
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A001 As Label
+    Friend WithEvents A002 As Label
+    Friend WithEvents A003 As Label
+    Friend WithEvents A004 As Label
+    Friend WithEvents A005 As Label
+    Friend WithEvents A006 As Label
+    Friend WithEvents A007 As Label
+    Friend WithEvents A008 As Label
+    Friend WithEvents A009 As Label
+    Friend WithEvents A010 As Label
+    Friend WithEvents A011 As Label
+    Friend WithEvents A012 As Label
+    Friend WithEvents A013 As Label
+    Friend WithEvents A014 As Label
+    Friend WithEvents A015 As Label
+    Friend WithEvents A016 As Label
+    Friend WithEvents A017 As Label
+    Friend WithEvents A018 As Label
+    Friend WithEvents A019 As Label
+    Friend WithEvents A020 As Label
+    Friend WithEvents A021 As Label
+    Friend WithEvents A022 As Label
+    Friend WithEvents A023 As Label
+    Friend WithEvents A024 As Label
+    Friend WithEvents A025 As Label
+    Friend WithEvents A026 As Label
+    Friend WithEvents A027 As Label
+    Friend WithEvents A028 As Label
+    Friend WithEvents A029 As Label
+    Friend WithEvents A030 As Label
+    Friend WithEvents A033 As Label
+    Friend WithEvents A034 As Label
+    Friend WithEvents A035 As Label
+    Friend WithEvents A036 As Label
+    Friend WithEvents A037 As Label
+    Friend WithEvents A038 As Label
+    Friend WithEvents A039 As Label
+    Friend WithEvents A040 As Label
+    Friend WithEvents A041 As Label
+    Friend WithEvents A042 As Label
+    Friend WithEvents A043 As Label
+    Friend WithEvents A044 As Label
+    Friend WithEvents A045 As Label
+    Friend WithEvents A046 As Label
+    Friend WithEvents A047 As Label
+    Friend WithEvents A048 As Label
+    Friend WithEvents A049 As Label
+    Friend WithEvents A050 As Label
+    Friend WithEvents A051 As Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A052 As System.Windows.Forms.Label
+    Friend WithEvents A053 As System.Windows.Forms.Label
+    Friend WithEvents A054 As System.Windows.Forms.Label
+    Friend WithEvents A055 As System.Windows.Forms.Label
+    Friend WithEvents A056 As System.Windows.Forms.Label
+    Friend WithEvents A057 As System.Windows.Forms.Label
+    Friend WithEvents A058 As System.Windows.Forms.Label
+    Friend WithEvents A059 As System.Windows.Forms.Label
+    Friend WithEvents A060 As System.Windows.Forms.Label
+    Friend WithEvents A061 As System.Windows.Forms.Label
+    Friend WithEvents A062 As System.Windows.Forms.Label
+    Friend WithEvents A063 As System.Windows.Forms.Label
+    Friend WithEvents A064 As System.Windows.Forms.Label
+    Friend WithEvents A065 As System.Windows.Forms.Label
+    Friend WithEvents A066 As System.Windows.Forms.Label
+    Friend WithEvents A067 As System.Windows.Forms.Label
+    Friend WithEvents A068 As System.Windows.Forms.Label
+    Friend WithEvents A069 As System.Windows.Forms.Label
+    Friend WithEvents A070 As System.Windows.Forms.Label
+    Friend WithEvents A071 As System.Windows.Forms.Label
+    Friend WithEvents A072 As System.Windows.Forms.Label
+    Friend WithEvents A073 As System.Windows.Forms.Label
+    Friend WithEvents A074 As System.Windows.Forms.Label
+    Friend WithEvents A075 As System.Windows.Forms.Label
+    Friend WithEvents A076 As System.Windows.Forms.Label
+    Friend WithEvents A077 As System.Windows.Forms.Label
+    Friend WithEvents A078 As System.Windows.Forms.Label
+    Friend WithEvents A079 As System.Windows.Forms.Label
+    Friend WithEvents A080 As System.Windows.Forms.Label
+    Friend WithEvents A081 As System.Windows.Forms.Label
+    Friend WithEvents A082 As System.Windows.Forms.Label
+    Friend WithEvents A083 As System.Windows.Forms.Label
+    Friend WithEvents A084 As System.Windows.Forms.Label
+    Friend WithEvents A085 As System.Windows.Forms.Label
+    Friend WithEvents A086 As System.Windows.Forms.Label
+    Friend WithEvents A087 As System.Windows.Forms.Label
+    Friend WithEvents A088 As System.Windows.Forms.Label
+    Friend WithEvents A089 As System.Windows.Forms.Label
+    Friend WithEvents A090 As System.Windows.Forms.Label
+    Friend WithEvents A091 As System.Windows.Forms.Label
+    Friend WithEvents A092 As System.Windows.Forms.Label
+    Friend WithEvents A093 As System.Windows.Forms.Label
+    Friend WithEvents A094 As System.Windows.Forms.Label
+    Friend WithEvents A095 As System.Windows.Forms.Label
+    Friend WithEvents A096 As System.Windows.Forms.Label
+    Friend WithEvents A097 As System.Windows.Forms.Label
+    Friend WithEvents A098 As System.Windows.Forms.Label
+    Friend WithEvents A099 As System.Windows.Forms.Label
+    Friend WithEvents A100 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A101 As System.Windows.Forms.Label
+    Friend WithEvents A102 As System.Windows.Forms.Label
+    Friend WithEvents A103 As System.Windows.Forms.Label
+    Friend WithEvents A104 As System.Windows.Forms.Label
+    Friend WithEvents A105 As System.Windows.Forms.Label
+    Friend WithEvents A106 As System.Windows.Forms.Label
+    Friend WithEvents A107 As System.Windows.Forms.Label
+    Friend WithEvents A108 As System.Windows.Forms.Label
+    Friend WithEvents A109 As System.Windows.Forms.Label
+    Friend WithEvents A110 As System.Windows.Forms.Label
+    Friend WithEvents A111 As System.Windows.Forms.Label
+    Friend WithEvents A112 As System.Windows.Forms.Label
+    Friend WithEvents A113 As System.Windows.Forms.Label
+    Friend WithEvents A114 As System.Windows.Forms.Label
+    Friend WithEvents A115 As System.Windows.Forms.Label
+    Friend WithEvents A116 As System.Windows.Forms.Label
+    Friend WithEvents A117 As System.Windows.Forms.Label
+    Friend WithEvents A118 As System.Windows.Forms.Label
+    Friend WithEvents A119 As System.Windows.Forms.Label
+    Friend WithEvents A120 As System.Windows.Forms.Label
+    Friend WithEvents A121 As System.Windows.Forms.Label
+    Friend WithEvents A122 As System.Windows.Forms.Label
+    Friend WithEvents A123 As System.Windows.Forms.Label
+    Friend WithEvents A124 As System.Windows.Forms.Label
+    Friend WithEvents A125 As System.Windows.Forms.Label
+    Friend WithEvents A126 As System.Windows.Forms.Label
+    Friend WithEvents A127 As System.Windows.Forms.Label
+    Friend WithEvents A128 As System.Windows.Forms.Label
+    Friend WithEvents A129 As System.Windows.Forms.Label
+    Friend WithEvents A130 As System.Windows.Forms.Label
+    Friend WithEvents A131 As System.Windows.Forms.Label
+    Friend WithEvents A132 As System.Windows.Forms.Label
+    Friend WithEvents A133 As System.Windows.Forms.Label
+    Friend WithEvents A134 As System.Windows.Forms.Label
+    Friend WithEvents A135 As System.Windows.Forms.Label
+    Friend WithEvents A136 As System.Windows.Forms.Label
+    Friend WithEvents A137 As System.Windows.Forms.Label
+    Friend WithEvents A138 As System.Windows.Forms.Label
+    Friend WithEvents A139 As System.Windows.Forms.Label
+    Friend WithEvents A140 As System.Windows.Forms.Label
+    Friend WithEvents A141 As System.Windows.Forms.Label
+    Friend WithEvents A142 As System.Windows.Forms.Label
+    Friend WithEvents A143 As System.Windows.Forms.Label
+    Friend WithEvents A144 As System.Windows.Forms.Label
+    Friend WithEvents A145 As System.Windows.Forms.Label
+    Friend WithEvents A146 As System.Windows.Forms.Label
+    Friend WithEvents A147 As System.Windows.Forms.Label
+    Friend WithEvents A148 As System.Windows.Forms.Label
+    Friend WithEvents A149 As System.Windows.Forms.Label
+End Class

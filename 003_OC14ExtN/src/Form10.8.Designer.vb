@@ -1,0 +1,53 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A150 As System.Windows.Forms.Label
+    Friend WithEvents A151 As System.Windows.Forms.Label
+    Friend WithEvents A152 As System.Windows.Forms.Label
+    Friend WithEvents A153 As System.Windows.Forms.Label
+    Friend WithEvents A154 As System.Windows.Forms.Label
+    Friend WithEvents A155 As System.Windows.Forms.Label
+    Friend WithEvents A156 As System.Windows.Forms.Label
+    Friend WithEvents A157 As System.Windows.Forms.Label
+    Friend WithEvents A158 As System.Windows.Forms.Label
+    Friend WithEvents A159 As System.Windows.Forms.Label
+    Friend WithEvents A160 As System.Windows.Forms.Label
+    Friend WithEvents A161 As System.Windows.Forms.Label
+    Friend WithEvents A162 As System.Windows.Forms.Label
+    Friend WithEvents A163 As System.Windows.Forms.Label
+    Friend WithEvents A164 As System.Windows.Forms.Label
+    Friend WithEvents A165 As System.Windows.Forms.Label
+    Friend WithEvents A166 As System.Windows.Forms.Label
+    Friend WithEvents A167 As System.Windows.Forms.Label
+    Friend WithEvents A168 As System.Windows.Forms.Label
+    Friend WithEvents A169 As System.Windows.Forms.Label
+    Friend WithEvents A170 As System.Windows.Forms.Label
+    Friend WithEvents A171 As System.Windows.Forms.Label
+    Friend WithEvents A172 As System.Windows.Forms.Label
+    Friend WithEvents A173 As System.Windows.Forms.Label
+    Friend WithEvents A174 As System.Windows.Forms.Label
+    Friend WithEvents A175 As System.Windows.Forms.Label
+    Friend WithEvents A176 As System.Windows.Forms.Label
+    Friend WithEvents A177 As System.Windows.Forms.Label
+    Friend WithEvents A178 As System.Windows.Forms.Label
+    Friend WithEvents A179 As System.Windows.Forms.Label
+    Friend WithEvents A180 As System.Windows.Forms.Label
+    Friend WithEvents A181 As System.Windows.Forms.Label
+    Friend WithEvents A182 As System.Windows.Forms.Label
+    Friend WithEvents A183 As System.Windows.Forms.Label
+    Friend WithEvents A184 As System.Windows.Forms.Label
+    Friend WithEvents A185 As System.Windows.Forms.Label
+    Friend WithEvents A186 As System.Windows.Forms.Label
+    Friend WithEvents A187 As System.Windows.Forms.Label
+    Friend WithEvents A188 As System.Windows.Forms.Label
+    Friend WithEvents A189 As System.Windows.Forms.Label
+    Friend WithEvents A190 As System.Windows.Forms.Label
+    Friend WithEvents A191 As System.Windows.Forms.Label
+    Friend WithEvents A192 As System.Windows.Forms.Label
+    Friend WithEvents A193 As System.Windows.Forms.Label
+    Friend WithEvents A194 As System.Windows.Forms.Label
+    Friend WithEvents A195 As System.Windows.Forms.Label
+    Friend WithEvents A196 As System.Windows.Forms.Label
+    Friend WithEvents A197 As System.Windows.Forms.Label
+    Friend WithEvents A198 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class Form10
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents A199 As System.Windows.Forms.Label
+    Friend WithEvents A200 As System.Windows.Forms.Label
+    Friend WithEvents A201 As System.Windows.Forms.Label
+    Friend WithEvents A202 As System.Windows.Forms.Label
+    Friend WithEvents A203 As System.Windows.Forms.Label
+    Friend WithEvents A204 As System.Windows.Forms.Label
+    Friend WithEvents A205 As System.Windows.Forms.Label
+    Friend WithEvents A206 As System.Windows.Forms.Label
+    Friend WithEvents A207 As System.Windows.Forms.Label
+    Friend WithEvents A208 As System.Windows.Forms.Label
+    Friend WithEvents A209 As System.Windows.Forms.Label
+    Friend WithEvents A210 As System.Windows.Forms.Label
+    Friend WithEvents A211 As System.Windows.Forms.Label
+    Friend WithEvents A212 As System.Windows.Forms.Label
+    Friend WithEvents A213 As System.Windows.Forms.Label
+    Friend WithEvents A214 As System.Windows.Forms.Label
+    Friend WithEvents A215 As System.Windows.Forms.Label
+    Friend WithEvents A216 As System.Windows.Forms.Label
+    Friend WithEvents A217 As System.Windows.Forms.Label
+    Friend WithEvents A218 As System.Windows.Forms.Label
+    Friend WithEvents A219 As System.Windows.Forms.Label
+    Friend WithEvents A220 As System.Windows.Forms.Label
+    Friend WithEvents A221 As System.Windows.Forms.Label
+    Friend WithEvents A222 As System.Windows.Forms.Label
+    Friend WithEvents A223 As System.Windows.Forms.Label
+    Friend WithEvents A224 As System.Windows.Forms.Label
+    Friend WithEvents A225 As System.Windows.Forms.Label
+    Friend WithEvents A226 As System.Windows.Forms.Label
+    Friend WithEvents A227 As System.Windows.Forms.Label
+    Friend WithEvents A228 As System.Windows.Forms.Label
+    Friend WithEvents A229 As System.Windows.Forms.Label
+    Friend WithEvents A230 As System.Windows.Forms.Label
+    Friend WithEvents A231 As System.Windows.Forms.Label
+    Friend WithEvents A232 As System.Windows.Forms.Label
+    Friend WithEvents A233 As System.Windows.Forms.Label
+    Friend WithEvents A234 As System.Windows.Forms.Label
+    Friend WithEvents A235 As System.Windows.Forms.Label
+    Friend WithEvents A236 As System.Windows.Forms.Label
+    Friend WithEvents A237 As System.Windows.Forms.Label
+    Friend WithEvents A238 As System.Windows.Forms.Label
+    Friend WithEvents A239 As System.Windows.Forms.Label
+    Friend WithEvents A240 As System.Windows.Forms.Label
+    Friend WithEvents A241 As System.Windows.Forms.Label
+    Friend WithEvents A242 As System.Windows.Forms.Label
+    Friend WithEvents A243 As System.Windows.Forms.Label
+    Friend WithEvents A244 As System.Windows.Forms.Label
+    Friend WithEvents A245 As System.Windows.Forms.Label
+    Friend WithEvents A246 As System.Windows.Forms.Label
+    Friend WithEvents A247 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,100 @@
+Imports System.Drawing.Printing
+Imports System.Runtime.InteropServices
+Imports System.Windows.Forms
+
+Public Class PrintHandler
+    Inherits RichTextBox
+
+    Private LastPos As Integer
+
+    Private Declare Function SendMessage Lib "USER32" Alias "SendMessageA" _
+    (ByVal hWnd As IntPtr, _
+    ByVal msg As Integer, _
+    ByVal wp As IntPtr, _
+    ByVal lp As IntPtr) As IntPtr
+
+    ''' <summary>
+    ''' Field order must match the Win32 FORMATRANGE layout (two device contexts, render rectangle,
+    ''' page rectangle, character range) because it is marshalled byte for byte.
+    ''' </summary>
+    Private Structure Collection
+        Dim hDCa As IntPtr
+        Dim hDCb As IntPtr
+        Dim PrintingDimensions_Left As Integer
+        Dim PrintingDimensions_Top As Integer
+        Dim PrintingDimensions_Right As Integer
+        Dim PrintingDimensions_Bottom As Integer
+        Dim PageDimensions_Left As Integer
+        Dim PageDimensions_Top As Integer
+        Dim PageDimensions_Right As Integer
+        Dim PageDimensions_Bottom As Integer
+        Dim StartPos As Integer
+        Dim EndPos As Integer
+    End Structure
+
+    Sub StartPrinting()
+        On Error Resume Next
+        ' Reset so each print job begins at the first character.
+        LastPos = 0
+        DocumentToPrint.DefaultPageSettings = Form8.PageSetupDialog1.PageSettings
+        DocumentToPrint.Print()
+    End Sub
+
+    ReadOnly Property PrintDocument() As PrintDocument
+        Get
+            If DocumentToPrint Is Nothing Then
+                DocumentToPrint = New PrintDocument
+            End If
+            Return DocumentToPrint
+        End Get
+    End Property
+
+    Private WithEvents DocumentToPrint As PrintDocument
+
+    Private Sub DocumentToPrint_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
+    Handles DocumentToPrint.PrintPage
+        On Error Resume Next
+
+        Dim C As Collection
+        C.StartPos = LastPos
+        C.EndPos = Me.TextLength
+        C.hDCa = e.Graphics.GetHdc
+        C.hDCb = e.Graphics.GetHdc
+
+        ' Bounds are in hundredths of an inch but the message expects twips, so multiply by 14.4.
+        ' For example, 100 (one inch) becomes 1440.
+        C.PageDimensions_Top = e.PageBounds.Top * 14.4
+        C.PageDimensions_Bottom = e.PageBounds.Bottom * 14.4
+        C.PageDimensions_Left = e.PageBounds.Left * 14.4
+        C.PageDimensions_Right = e.PageBounds.Right * 14.4
+
+        C.PrintingDimensions_Top = e.MarginBounds.Top * 14.4
+        C.PrintingDimensions_Bottom = e.MarginBounds.Bottom * 14.4
+        C.PrintingDimensions_Left = e.MarginBounds.Left * 14.4
+        C.PrintingDimensions_Right = e.MarginBounds.Right * 14.4
+
+        Dim wAparam As IntPtr = IntPtr.Zero
+        Dim wAptr As IntPtr = wAparam
+
+        wAptr = Marshal.AllocCoTaskMem(Marshal.SizeOf(C))
+        Marshal.StructureToPtr(C, wAptr, False)
+        wAparam = wAparam.Zero
+        wAparam = New IntPtr(1)
+
+        ' &H439 is EM_FORMATRANGE. A wParam of 1 renders to the device rather than only measuring,
+        ' and the result is the index of the first character that did not fit.
+        Dim Result As IntPtr = SendMessage(Me.Handle, &H439, wAparam, wAptr)
+        Marshal.FreeCoTaskMem(wAptr)
+        e.Graphics.ReleaseHdc(e.Graphics.GetHdc)
+        ' The next page resumes at this index. Pages continue while it is before the end of the
+        ' text.
+        LastPos = Result.ToInt32
+        If LastPos < Me.TextLength Then
+            e.HasMorePages = True
+        Else
+            e.HasMorePages = False
+        End If
+
+    End Sub
+
+End Class
