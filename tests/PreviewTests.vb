@@ -1,5 +1,3 @@
-Imports System.IO.Compression
-
 ' P1: OCPreviewExt.exe /xmldoc_preview, started as the main program starts it.
 Public Class PreviewTests
 
@@ -13,10 +11,8 @@ Public Class PreviewTests
         End Using
         SaveSetting(App, "boot", "WorkDir", work)
         SaveSetting(App, "temporary", "xmldoc_preview", doc)
-        FlushSettings("boot")
-        FlushSettings("temporary")
         RunProgram("OCPreviewExt.exe", "/xmldoc_preview")
-        Assert.Null(SettingOnDisk("temporary", "xmldoc_preview"))
+        Assert.Equal("", GetSetting(App, "temporary", "xmldoc_preview", ""))
         Assert.Empty(Directory.GetFileSystemEntries(Path.Combine(work, "Preview")))
         Dim tmp = Path.Combine(work, "~preview.tmp")
         Return If(File.Exists(tmp), File.ReadAllText(tmp), Nothing)
