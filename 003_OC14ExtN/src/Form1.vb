@@ -1,0 +1,61 @@
+''' <summary>
+''' The hidden start form: it opens the tool that the command-line switch names and keeps the
+''' program alive until that tool ends it.
+''' </summary>
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        OpenTool(LCase(Command()))
+    End Sub
+
+    Sub OpenTool(ByVal switch As String)
+        Select Case switch
+            Case "/ascii"
+                Form10.Show()
+            Case "/textbausteine"
+                Form13.Show()
+            Case "/notizzettel"
+                Form15.Show()
+            Case "/download"
+                Form16.Show()
+            Case "/sysclean"
+                Form4.Show()
+            Case "/sysclean0"
+                Form4.initFormSysClean0()
+                Form4.Analysieren()
+            Case "/datenrettung"
+                Form9.Show()
+            Case "/feedback"
+                Form27.Show()
+            Case "/md5"
+                Form6.MD5SubArea()
+            Case Else
+                Application.Exit()
+        End Select
+    End Sub
+
+    Sub PlaySoundOk()
+        PlaySound("Sound_Ok")
+    End Sub
+
+    Sub PlaySoundFehler()
+        PlaySound("Sound_Fehler")
+    End Sub
+
+    Private Sub PlaySound(ByVal name As String)
+        On Error Resume Next
+        If GetSetting("Operation Center Platform", "settings", "reg4", 1) = 1 Then
+            Dim HomeDir As String = GetSetting("Operation Center Platform", "boot", "dir", "")
+            If Strings.Right(HomeDir, 1) <> "\" Then HomeDir = HomeDir + "\"
+            Dim snd As New System.Media.SoundPlayer(HomeDir & "Platform\Ressourcen\" & name)
+            snd.Load()
+            snd.Play()
+        End If
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        ' A one-shot marker: the tools play their end sound only after it has run out.
+        Timer3.Enabled = False
+    End Sub
+
+End Class
