@@ -22,4 +22,43 @@ Module Helpers
         End Using
     End Function
 
+    ' A click as the user makes it: the control's own protected On… method raises the event that
+    ' the form's private handler listens to.
+    Sub Raise(c As Object, method As String, arg As EventArgs)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {arg})
+    End Sub
+
+    Sub ClickLink(l As Windows.Forms.LinkLabel)
+        Raise(l, "OnLinkClicked", New Windows.Forms.LinkLabelLinkClickedEventArgs(Nothing, Windows.Forms.MouseButtons.Left))
+    End Sub
+
+    ' Answers the next modal window (a MsgBox or a dialog) from inside its own message loop and
+    ' returns its title.
+    Function OnNextDialog(answer As Action(Of Windows.Forms.Form)) As Func(Of String)
+        Dim title As String = Nothing
+        Dim t As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                   If f.Modal Then
+                                       t.Stop()
+                                       title = f.Text
+                                       answer(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return Function() title
+    End Function
+
+    ' Lets the forms' timers and events run until the condition holds.
+    Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim ende = Now.AddSeconds(seconds)
+        Do Until condition()
+            Assert.True(Now < ende, "timed out")
+            Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
 End Module

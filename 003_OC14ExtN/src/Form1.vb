@@ -4,12 +4,10 @@
 ''' </summary>
 Public Class Form1
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        OpenTool(LCase(Command()))
-    End Sub
+    Friend Switch As String = LCase(Command())
 
-    Sub OpenTool(ByVal switch As String)
-        Select Case switch
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Select Case Switch
             Case "/ascii"
                 Form10.Show()
             Case "/textbausteine"
@@ -32,6 +30,16 @@ Public Class Form1
             Case Else
                 Application.Exit()
         End Select
+    End Sub
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' The tools call Application.Exit from their own FormClosing, and Mono's Application.Exit
+        ' asks that form again, without end. Closing this start form instead ends the program
+        ' just as well and asks no tool twice.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then
+            e.Cancel = True
+            Me.Close()
+        End If
     End Sub
 
     Sub PlaySoundOk()
