@@ -22,6 +22,35 @@ Module Helpers
         End Using
     End Function
 
+    ' Serves the given paths with their contents on 127.0.0.1 (any other path: 404) until disposed.
+    Function Serve(files As Dictionary(Of String, String), ByRef baseUrl As String) As Net.HttpListener
+        Dim port = New Random().Next(20000, 60000)
+        Dim l As New Net.HttpListener()
+        baseUrl = "http://127.0.0.1:" & port & "/"
+        l.Prefixes.Add(baseUrl)
+        l.Start()
+        Dim loopServe As Action = Sub()
+                                     Do While l.IsListening
+                                         Dim c As Net.HttpListenerContext
+                                         Try
+                                             c = l.GetContext()
+                                         Catch
+                                             Exit Do
+                                         End Try
+                                         Dim body As String = Nothing
+                                         If files.TryGetValue(c.Request.Url.AbsolutePath, body) Then
+                                             Dim b = Text.Encoding.UTF8.GetBytes(body)
+                                             c.Response.OutputStream.Write(b, 0, b.Length)
+                                         Else
+                                             c.Response.StatusCode = 404
+                                         End If
+                                         c.Response.Close()
+                                     Loop
+                                 End Sub
+        Threading.Tasks.Task.Run(loopServe)
+        Return l
+    End Function
+
     ' A click as the user makes it: the control's own protected On… method raises the event that
     ' the form's private handler listens to.
     Sub Raise(c As Object, method As String, arg As EventArgs)

@@ -31,4 +31,102 @@ Public Class ToolsTests
         f.Close()
     End Sub
 
+    <Fact>
+    Sub SnippetsAreAddedEditedAndSaved()
+        Directory.CreateDirectory(Work & "User")
+        File.WriteAllText(Work & "User/Textbausteine.ls", "#Operation Center Platform -- Editor" & vbCrLf & "Alt" & vbCrLf)
+        Start("/textbausteine")
+        Dim f = Tools.Form13
+        Assert.Equal("Alt", f.ListView1.Items(0).Text)
+        OnNextDialog(Sub(d)
+                         Tools.Form14.TextBox1.Text = "Mit freundlichen" & vbCrLf & "Grüßen"
+                         Tools.Form14.Button1.PerformClick()
+                     End Sub)
+        f.Button4.PerformClick()
+        Assert.Equal("Mit freundlichen  Grüßen", f.ListView1.Items(1).Text)
+        f.ListView1.Items(0).Selected = True
+        Dim title = OnNextDialog(Sub(d)
+                                     Assert.Equal("Alt", Tools.Form14.TextBox1.Text)
+                                     Tools.Form14.TextBox1.Text = "Neu"
+                                     Tools.Form14.Button1.PerformClick()
+                                 End Sub)
+        f.Button2.PerformClick()
+        Assert.Equal("Textbaustein bearbeiten", title())
+        f.Close()
+        Assert.Equal({"#Operation Center Platform -- Editor", "Neu", "Mit freundlichen\nGrüßen"}, File.ReadAllLines(Work & "User/Textbausteine.ls"))
+    End Sub
+
+    <Fact>
+    Sub NotesAreSavedOnClose()
+        Start("/notizzettel")
+        Dim f = Tools.Form15
+        f.TextBox1.Text = "eins"
+        f.TextBox2.Text = "zwei"
+        f.TextBox3.Text = "drei"
+        f.Close()
+        Assert.Equal({"eins", "zwei", "drei"}, {GetSetting(App, "settings", "notizzettel"), GetSetting(App, "settings", "notizzettel2"), GetSetting(App, "settings", "notizzettel3")})
+    End Sub
+
+    <Fact>
+    Sub DownloadsFetchTheUrlsAndRefuseFtp()
+        Dim url As String = Nothing
+        Dim target = NewDir() & "/"
+        Using server = Serve(New Dictionary(Of String, String) From {{"/a.txt", "erste"}, {"/b.txt", "zweite"}}, url)
+            Start("/download")
+            Dim f = Tools.Form16
+            f.TextBox2.Text = target
+            f.TextBox1.Text = "ftp://127.0.0.1/c.txt"
+            Dim title = OnNextDialog(Sub(d) d.Close())
+            ClickLink(f.LinkLabel3)
+            Assert.Equal(f.Text, title())
+            Assert.Empty(Directory.GetFiles(target))
+            f.TextBox1.Text = url & "a.txt" & vbCrLf & url & "b.txt"
+            ClickLink(f.LinkLabel3)
+            Assert.Equal("erste", File.ReadAllText(target & "a.txt"))
+            Assert.Equal("zweite", File.ReadAllText(target & "b.txt"))
+            Assert.Equal({"abgeschlossen", "abgeschlossen"}, {f.ListView1.Items(0).SubItems(1).Text, f.ListView1.Items(1).SubItems(1).Text})
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Md5OfAFileIsWritten()
+        Dim file1 = Path.Combine(NewDir(), "a.txt")
+        File.WriteAllText(file1, "abc")
+        SaveSetting(App, "OC_Acc", "md5_param", "1")
+        SaveSetting(App, "OC_Acc", "md5_file", file1)
+        RunProgram("oc14ext.exe", "/md5")
+        Assert.Equal("900150983CD24FB0D6963F7D28E17F72", GetSetting(App, "OC_Acc", "md5"))
+    End Sub
+
+    <Fact>
+    Sub Md5VerifiesCopiedPairs()
+        Dim d = NewDir() & "/"
+        File.WriteAllText(d & "q1", "gleich") : File.WriteAllText(d & "z1", "gleich")
+        File.WriteAllText(d & "q2", "alt") : File.WriteAllText(d & "z2", "neu")
+        File.WriteAllLines(Work & "md5_verify_job.tmp", {d & "q1", d & "z1", d & "q2", d & "z2"})
+        SaveSetting(App, "OC_Acc", "md5_param", "2")
+        SaveSetting(App, "OC_Acc", "md5_param2", "job")
+        Start("/md5")
+        Dim f = Tools.Form7
+        WaitFor(Function() f.Button1.Text = "Schließen")
+        Assert.Contains(d & "z1 [OK]", f.TextBox1.Text)
+        Assert.Contains(d & "z2 [FEHLER]", f.TextBox1.Text)
+        ' Closing Form7 ends the process (End), so the test leaves it by disposing it.
+        f.Dispose()
+        Tools.Form1.Dispose()
+    End Sub
+
+    <Fact>
+    Sub UnknownSwitchEnds()
+        Assert.Equal(0, RunProgram("oc14ext.exe", "/capture"))
+    End Sub
+
+    <Fact>
+    Sub SecondStartInTheSameMinuteQuits()
+        SaveSetting(App, "timestamp", "notizen", Left(TimeString, 5))
+        RunProgram("oc14ext.exe", "/notizzettel")
+        Assert.Equal(Left(TimeString, 5), GetSetting(App, "timestamp", "notizen"))
+    End Sub
+
 End Class

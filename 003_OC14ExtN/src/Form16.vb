@@ -232,7 +232,9 @@ Public Class Form16
                 ' second 5 adds 80 and millisecond 10 adds 320.
                 CachingAddition = "?nocaching_parameter=" + (Now.Second * 16 + Now.Millisecond * 32 + Now.Minute * 64 + Now.Hour * 128 + Now.Day * 256 + Now.Year * 512 + Now.Month * 1024).ToString()
             End If
-            My.Computer.Network.DownloadFile(URL(I) + CachingAddition, TextBox2.Text + Dateiname, "", "", True, 10, True, Abbuch = 1)
+            ' Mono's progress dialog for DownloadFile fails to build, so it is shown only on .NET. The
+            ' connection timeout is in milliseconds: 10 s.
+            My.Computer.Network.DownloadFile(URL(I) + CachingAddition, TextBox2.Text + Dateiname, "", "", Type.GetType("Mono.Runtime") Is Nothing, 10000, True, Abbuch = 1)
             If Abbuch = 1 Then
                 ListView1.Items(I - 1).SubItems(1).Text = "abgebrochen"
                 GoTo 20
