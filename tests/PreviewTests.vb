@@ -9,7 +9,7 @@ Public Class PreviewTests
                 w.Write(xml)
             End Using
         End Using
-        SaveSetting(App, "boot", "WorkDir", work)
+        SaveSetting(App, "boot", "workdir", work)
         SaveSetting(App, "temporary", "xmldoc_preview", doc)
         RunProgram("OCPreviewExt.exe", "/xmldoc_preview")
         Assert.Equal("", GetSetting(App, "temporary", "xmldoc_preview", ""))

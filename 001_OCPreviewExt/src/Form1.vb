@@ -24,7 +24,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        Folder = GetSetting("Operation Center Platform", "boot", "WorkDir", "")
+        Folder = GetSetting("Operation Center Platform", "boot", "workdir", "")
         If Strings.Right(Folder, 1) = "\" Then
         Else
             Folder = Folder & "\"
