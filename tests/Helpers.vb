@@ -80,6 +80,24 @@ Module Helpers
         Return Function() title
     End Function
 
+    ' Runs a test's windows on a thread of their own. Mono's Application.Exit posts its quit
+    ' message to the queue of the thread that first opened a window; that thread ends here, so
+    ' the quit cannot end a later test's dialogs.
+    Sub OnOwnThread(body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              body()
+                                          Catch ex As Exception
+                                              failure = ex
+                                          End Try
+                                      End Sub)
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
     ' Lets the forms' timers and events run until the condition holds.
     Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim ende = Now.AddSeconds(seconds)

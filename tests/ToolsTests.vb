@@ -22,48 +22,54 @@ Public Class ToolsTests
 
     <Fact>
     Sub AsciiShowsTheCodeOfAClickedTile()
-        Start("/ascii")
-        Dim f = Tools.Form10
-        Assert.True(f.Visible)
-        Assert.Equal("A", f.A065.Text)
-        Raise(f.A065, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
-        Assert.Equal("ASCII-Code: 65", f.Label1.Text)
-        f.Close()
+        OnOwnThread(Sub()
+                        Start("/ascii")
+                        Dim f = Tools.Form10
+                        Assert.True(f.Visible)
+                        Assert.Equal("A", f.A065.Text)
+                        Raise(f.A065, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
+                        Assert.Equal("ASCII-Code: 65", f.Label1.Text)
+                        f.Close()
+                    End Sub)
     End Sub
 
     <Fact>
     Sub SnippetsAreAddedEditedAndSaved()
         Directory.CreateDirectory(Work & "User")
         File.WriteAllText(Work & "User/Textbausteine.ls", "#Operation Center Platform -- Editor" & vbCrLf & "Alt" & vbCrLf)
-        Start("/textbausteine")
-        Dim f = Tools.Form13
-        Assert.Equal("Alt", f.ListView1.Items(0).Text)
-        OnNextDialog(Sub(d)
-                         Tools.Form14.TextBox1.Text = "Mit freundlichen" & vbCrLf & "Grüßen"
-                         Tools.Form14.Button1.PerformClick()
-                     End Sub)
-        f.Button4.PerformClick()
-        Assert.Equal("Mit freundlichen  Grüßen", f.ListView1.Items(1).Text)
-        f.ListView1.Items(0).Selected = True
-        Dim title = OnNextDialog(Sub(d)
-                                     Assert.Equal("Alt", Tools.Form14.TextBox1.Text)
-                                     Tools.Form14.TextBox1.Text = "Neu"
-                                     Tools.Form14.Button1.PerformClick()
-                                 End Sub)
-        f.Button2.PerformClick()
-        Assert.Equal("Textbaustein bearbeiten", title())
-        f.Close()
+        OnOwnThread(Sub()
+                        Start("/textbausteine")
+                        Dim f = Tools.Form13
+                        Assert.Equal("Alt", f.ListView1.Items(0).Text)
+                        OnNextDialog(Sub(d)
+                                         Tools.Form14.TextBox1.Text = "Mit freundlichen" & vbCrLf & "Grüßen"
+                                         Tools.Form14.Button1.PerformClick()
+                                     End Sub)
+                        f.Button4.PerformClick()
+                        Assert.Equal("Mit freundlichen  Grüßen", f.ListView1.Items(1).Text)
+                        f.ListView1.Items(0).Selected = True
+                        Dim title = OnNextDialog(Sub(d)
+                                                     Assert.Equal("Alt", Tools.Form14.TextBox1.Text)
+                                                     Tools.Form14.TextBox1.Text = "Neu"
+                                                     Tools.Form14.Button1.PerformClick()
+                                                 End Sub)
+                        f.Button2.PerformClick()
+                        Assert.Equal("Textbaustein bearbeiten", title())
+                        f.Close()
+                    End Sub)
         Assert.Equal({"#Operation Center Platform -- Editor", "Neu", "Mit freundlichen\nGrüßen"}, File.ReadAllLines(Work & "User/Textbausteine.ls"))
     End Sub
 
     <Fact>
     Sub NotesAreSavedOnClose()
-        Start("/notizzettel")
-        Dim f = Tools.Form15
-        f.TextBox1.Text = "eins"
-        f.TextBox2.Text = "zwei"
-        f.TextBox3.Text = "drei"
-        f.Close()
+        OnOwnThread(Sub()
+                        Start("/notizzettel")
+                        Dim f = Tools.Form15
+                        f.TextBox1.Text = "eins"
+                        f.TextBox2.Text = "zwei"
+                        f.TextBox3.Text = "drei"
+                        f.Close()
+                    End Sub)
         Assert.Equal({"eins", "zwei", "drei"}, {GetSetting(App, "settings", "notizzettel"), GetSetting(App, "settings", "notizzettel2"), GetSetting(App, "settings", "notizzettel3")})
     End Sub
 
@@ -72,21 +78,23 @@ Public Class ToolsTests
         Dim url As String = Nothing
         Dim target = NewDir() & "/"
         Using server = Serve(New Dictionary(Of String, String) From {{"/a.txt", "erste"}, {"/b.txt", "zweite"}}, url)
-            Start("/download")
-            Dim f = Tools.Form16
-            f.TextBox2.Text = target
-            f.TextBox1.Text = "ftp://127.0.0.1/c.txt"
-            Dim title = OnNextDialog(Sub(d) d.Close())
-            ClickLink(f.LinkLabel3)
-            Assert.Equal(f.Text, title())
-            Assert.Empty(Directory.GetFiles(target))
-            f.TextBox1.Text = url & "a.txt" & vbCrLf & url & "b.txt"
-            ClickLink(f.LinkLabel3)
-            Assert.Equal("erste", File.ReadAllText(target & "a.txt"))
-            Assert.Equal("zweite", File.ReadAllText(target & "b.txt"))
-            Assert.Equal({"abgeschlossen", "abgeschlossen"}, {f.ListView1.Items(0).SubItems(1).Text, f.ListView1.Items(1).SubItems(1).Text})
-            f.Close()
+            OnOwnThread(Sub()
+                            Start("/download")
+                            Dim f = Tools.Form16
+                            f.TextBox2.Text = target
+                            f.TextBox1.Text = "ftp://127.0.0.1/c.txt"
+                            Dim title = OnNextDialog(Sub(d) d.Close())
+                            ClickLink(f.LinkLabel3)
+                            Assert.Equal(f.Text, title())
+                            Assert.Empty(Directory.GetFiles(target))
+                            f.TextBox1.Text = url & "a.txt" & vbCrLf & url & "b.txt"
+                            ClickLink(f.LinkLabel3)
+                            Assert.Equal({"abgeschlossen", "abgeschlossen"}, {f.ListView1.Items(0).SubItems(1).Text, f.ListView1.Items(1).SubItems(1).Text})
+                            f.Close()
+                        End Sub)
         End Using
+        Assert.Equal("erste", File.ReadAllText(target & "a.txt"))
+        Assert.Equal("zweite", File.ReadAllText(target & "b.txt"))
     End Sub
 
     <Fact>
@@ -107,14 +115,16 @@ Public Class ToolsTests
         File.WriteAllLines(Work & "md5_verify_job.tmp", {d & "q1", d & "z1", d & "q2", d & "z2"})
         SaveSetting(App, "OC_Acc", "md5_param", "2")
         SaveSetting(App, "OC_Acc", "md5_param2", "job")
-        Start("/md5")
-        Dim f = Tools.Form7
-        WaitFor(Function() f.Button1.Text = "Schließen")
-        Assert.Contains(d & "z1 [OK]", f.TextBox1.Text)
-        Assert.Contains(d & "z2 [FEHLER]", f.TextBox1.Text)
-        ' Closing Form7 ends the process (End), so the test leaves it by disposing it.
-        f.Dispose()
-        Tools.Form1.Dispose()
+        OnOwnThread(Sub()
+                        Start("/md5")
+                        Dim f = Tools.Form7
+                        WaitFor(Function() f.Button1.Text = "Schließen")
+                        Assert.Contains(d & "z1 [OK]", f.TextBox1.Text)
+                        Assert.Contains(d & "z2 [FEHLER]", f.TextBox1.Text)
+                        ' Closing Form7 ends the process (End), so the test leaves it by disposing it.
+                        f.Dispose()
+                        Tools.Form1.Dispose()
+                    End Sub)
     End Sub
 
     <Fact>

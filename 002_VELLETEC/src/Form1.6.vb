@@ -62,25 +62,26 @@ doit:
         Dim tzi16 As TimeZoneInfo
         Dim tzi17 As TimeZoneInfo
 
-        ' Windows time zone IDs, not city names. ConvertTimeFromUtc applies each zone's own
-        ' daylight saving rules, so the offsets need no manual seasonal changes.
-        tzi1 = TimeZoneInfo.FindSystemTimeZoneById("Tokyo Standard Time")
-        tzi2 = TimeZoneInfo.FindSystemTimeZoneById("E. South America Standard Time")
-        tzi3 = TimeZoneInfo.FindSystemTimeZoneById("SA Pacific Standard Time")
-        tzi4 = TimeZoneInfo.FindSystemTimeZoneById("Eastern Standard Time")
-        tzi5 = TimeZoneInfo.FindSystemTimeZoneById("Central Standard Time")
-        tzi6 = TimeZoneInfo.FindSystemTimeZoneById("Mountain Standard Time")
-        tzi7 = TimeZoneInfo.FindSystemTimeZoneById("Pacific Standard Time")
-        tzi8 = TimeZoneInfo.FindSystemTimeZoneById("Alaskan Standard Time")
-        tzi9 = TimeZoneInfo.FindSystemTimeZoneById("W. Europe Standard Time")
-        tzi10 = TimeZoneInfo.FindSystemTimeZoneById("GMT Standard Time")
-        tzi12 = TimeZoneInfo.FindSystemTimeZoneById("W. Europe Standard Time")
-        tzi13 = TimeZoneInfo.FindSystemTimeZoneById("Russian Standard Time")
-        tzi11 = TimeZoneInfo.FindSystemTimeZoneById("South Africa Standard Time")
-        tzi14 = TimeZoneInfo.FindSystemTimeZoneById("AUS Eastern Standard Time")
-        tzi15 = TimeZoneInfo.FindSystemTimeZoneById("W. Australia Standard Time")
-        tzi16 = TimeZoneInfo.FindSystemTimeZoneById("China Standard Time")
-        tzi17 = TimeZoneInfo.FindSystemTimeZoneById("New Zealand Standard Time")
+        ' Windows time zone IDs, not city names; TZConvert finds them under Mono too.
+        ' ConvertTimeFromUtc applies each zone's own daylight saving rules, so the offsets need no
+        ' manual seasonal changes.
+        tzi1 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Tokyo Standard Time")
+        tzi2 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("E. South America Standard Time")
+        tzi3 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("SA Pacific Standard Time")
+        tzi4 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Eastern Standard Time")
+        tzi5 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Central Standard Time")
+        tzi6 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Mountain Standard Time")
+        tzi7 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Pacific Standard Time")
+        tzi8 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Alaskan Standard Time")
+        tzi9 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("W. Europe Standard Time")
+        tzi10 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("GMT Standard Time")
+        tzi12 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("W. Europe Standard Time")
+        tzi13 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Russian Standard Time")
+        tzi11 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("South Africa Standard Time")
+        tzi14 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("AUS Eastern Standard Time")
+        tzi15 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("W. Australia Standard Time")
+        tzi16 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("China Standard Time")
+        tzi17 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("New Zealand Standard Time")
 
         WeltzeitANC.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi8).ToShortTimeString
         WeltzeitKAP.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi11).ToShortTimeString
@@ -237,10 +238,10 @@ doit:
         Dim freeW32 As Long = 0
         Dim totW32 As Long = 0
 
-        ' Only a drive whose name starts with "c:" (case-insensitive) counts. If none exists, both
-        ' values stay 0 and the label shows 0.0 GB.
+        ' Only the system drive counts: "c:" (case-insensitive), or "/" under Mono. If none exists,
+        ' both values stay 0 and the label shows 0.0 GB.
         For i As Integer = 0 To My.Computer.FileSystem.Drives.Count - 1
-            If LCase(Strings.Left(My.Computer.FileSystem.Drives.Item(i).Name, 2)) = "c:" Then
+            If LCase(Strings.Left(My.Computer.FileSystem.Drives.Item(i).Name, 2)) = "c:" Or My.Computer.FileSystem.Drives.Item(i).Name = "/" Then
                 freeW32 = My.Computer.FileSystem.Drives.Item(i).TotalFreeSpace
                 totW32 = My.Computer.FileSystem.Drives.Item(i).TotalSize
             End If

@@ -10,9 +10,11 @@ Public Class Form3
     Public Sub initForm()
         On Error Resume Next
         Icon = Form1.Icon
-        Dim DokumentePfad As String = FileIO.SpecialDirectories.MyDocuments
+        ' The user folder (the parent of Documents on Windows, the home folder under Mono), with
+        ' the system's separator, which the watcher under Mono needs.
+        Dim DokumentePfad As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & IO.Path.DirectorySeparatorChar
         For t As Integer = Len(DokumentePfad) To 1 Step -1
-            If (Strings.Right(Strings.Left(DokumentePfad, t), 1) = "\") Then
+            If (Strings.Right(Strings.Left(DokumentePfad, t), 1) = IO.Path.DirectorySeparatorChar) Then
                 DokumentePfad = Strings.Left(DokumentePfad, t)
                 GoTo 10
             End If
@@ -20,6 +22,9 @@ Public Class Form3
         ' Without any backslash the watcher and the pruning timer are never started.
         Exit Sub
 10:
+        ' The watcher hands its events to this form (SynchronizingObject); under Mono that needs
+        ' the form's window, which a form never shown does not have yet.
+        CreateHandle()
         FileSystemWatcher1.Path = DokumentePfad
         FileSystemWatcher1.EnableRaisingEvents = True
         Timer1.Enabled = True

@@ -1,0 +1,128 @@
+' VELLETEC (V2, V4–V6, V10): the quick-access window, loaded behind its licence check.
+Public Class VelletecTests
+
+    Protected ReadOnly Home As String = NewDir() & "/"
+    Protected ReadOnly Work As String = NewDir() & "/"
+
+    Public Sub New()
+        ' A licensed installation has this file; the test makes its own empty one.
+        Directory.CreateDirectory(Home & "Platform/App")
+        File.WriteAllText(Home & "Platform/App/license.inf", "")
+        SaveSetting(App, "boot", "dir", Home)
+        SaveSetting(App, "boot", "workdir", Work)
+        For Each key In {"RSS_URL", "Weltzeit", "Can_Clean_Msg", "VELLETEC_zero", "VELLETEC_Restart"}
+            SaveSetting(App, "settings", key, "") : DeleteSetting(App, "settings", key)
+        Next
+        SaveSetting(App, "temporary", "RSS_failed", "0")
+        SaveSetting(App, "settings", "inet_blocked", "1")
+        SaveSetting(App, "settings", "VELLETEC1st_run", "0")
+        SaveSetting(App, "settings", "Bereinigung", "0")
+        ' Trial state (boot\$$$ unset), on a day without order notice.
+        SaveSetting(App, "boot", "$$$", "") : DeleteSetting(App, "boot", "$$$")
+        SaveSetting(App, "settings", "day", "3")
+        SaveSetting(App, "settings", "lastuse", DateString)
+        SaveSetting(App, "settings", "reg4", "0")
+    End Sub
+
+    ' Starts the window as the program does (Form1_Load), runs the test and closes the window.
+    Protected Sub Loaded(test As Action(Of VELLETEC.Form1))
+        OnOwnThread(Sub()
+                        Dim f = VELLETEC.My.MyProject.Forms.Form1
+                        f.Show()
+                        test(f)
+                        f.Close()
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Sub RssTickerListsTheItemsAndShowsItsStates()
+        Dim url As String = Nothing
+        Dim feed = "<rss><channel><title>Kanal</title><copyright>Test</copyright><item><title>Erste Meldung</title><link>http://127.0.0.1/eins</link></item>" &
+                   "<item><title>Zweite &amp;auml; Meldung</title><link>http://127.0.0.1/zwei</link></item></channel></rss>"
+        Using server = Serve(New Dictionary(Of String, String) From {{"/feed.xml", feed}, {"/robots.txt", "User-agent: *"}}, url)
+            Loaded(Sub(f)
+                       SaveSetting(App, "settings", "inet_blocked", "0")
+                       f.readRSSFeed(url & "feed.xml")
+                       Assert.Equal({"Erste Meldung#####http://127.0.0.1/eins", "Zweite ä Meldung#####http://127.0.0.1/zwei"}, f.Meldungen.Items.Cast(Of String)())
+                       Assert.Equal("Erste Meldung (1/2)", f.Label1.Text)
+                       f.readRSSFeed("http://127.0.0.1:1/feed.xml")
+                       Assert.Equal("Fehler beim Abruf des RSS-Feeds", f.Label1.Text)
+                       f.readRSSFeed("")
+                       Assert.Equal("Noch kein RSS-Feed abonniert", f.Label1.Text)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub RobotsTxtOptOutListsNothing()
+        Dim url As String = Nothing
+        Using server = Serve(New Dictionary(Of String, String) From {{"/robots.txt", "#disallow_oc_rss_agent"}, {"/feed.xml", "<rss><item><title>A</title></item></rss>"}}, url)
+            Loaded(Sub(f)
+                       SaveSetting(App, "settings", "inet_blocked", "0")
+                       Dim title = OnNextDialog(Sub(d) d.Close())
+                       f.readRSSFeed(url & "feed.xml")
+                       Assert.Equal(f.Text, title())
+                       Assert.Empty(f.Meldungen.Items)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub ClocksAndSystemValuesAreFilled()
+        Loaded(Sub(f)
+                   Assert.Matches("^\d\d:\d\d$", f.WeltzeitNYC.Text)
+                   Assert.NotEqual(f.WeltzeitNYC.Text, f.WeltzeitPEK.Text)
+                   Assert.StartsWith("HDD: ", f.Label3.Text)
+                   Assert.DoesNotContain("(0.0 GB)", f.Label3.Text)
+                   Assert.StartsWith("RAM: ", f.Label4.Text)
+                   Assert.NotNull(f.Uhr.Image)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub MapOpensTheEnlargedViewSizedFromTheTemplate()
+        Using bmp As New Drawing.Bitmap(40, 20)
+            bmp.Save(Work & "VELLETEC.data", Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Loaded(Sub(f)
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   Dim height As Integer
+                   OnNextDialog(Sub(d)
+                                    height = d.Height
+                                    d.Close()
+                                End Sub)
+                   f.maximizeWindow()
+                   Dim template = VELLETEC.My.MyProject.Forms.Form8
+                   Assert.Equal(f.Height - (template.Height - template.mapCalc.Height), height)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub RecentDocumentsListAChangedDocument()
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "octest_docs_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim doc = Path.Combine(folder, "brief.docx")
+        Try
+            Loaded(Sub(f)
+                       Dim docs = VELLETEC.My.MyProject.Forms.Form3
+                       WaitFor(Function()
+                                   File.AppendAllText(doc, "x")
+                                   docs.showDocs()
+                                   Return docs.ListView1.Items.Cast(Of Windows.Forms.ListViewItem)().Any(Function(i) i.Text = doc)
+                               End Function)
+                   End Sub)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ClosingWithoutAutostartRemovesTheRunValue()
+        ' The value an earlier start wrote (under the test runner the program cannot name its exe).
+        Dim run = "Software\Microsoft\Windows\CurrentVersion\Run"
+        My.Computer.Registry.CurrentUser.CreateSubKey(run).SetValue("Operation Center Schnellzugriff", """VELLETEC.exe""")
+        Loaded(Sub(f) f.CheckBox1.Checked = False)
+        Assert.Null(My.Computer.Registry.CurrentUser.OpenSubKey(run).GetValue("Operation Center Schnellzugriff"))
+    End Sub
+
+End Class
