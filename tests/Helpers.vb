@@ -61,20 +61,17 @@ Module Helpers
         Raise(l, "OnLinkClicked", New Windows.Forms.LinkLabelLinkClickedEventArgs(Nothing, Windows.Forms.MouseButtons.Left))
     End Sub
 
-    ' Answers the next modal window (a MsgBox or a dialog) from inside its own message loop and
-    ' returns its title.
+    ' Answers the next modal window (a MsgBox or a dialog; the innermost when dialogs are
+    ' nested) from inside its own message loop and returns its title.
     Function OnNextDialog(answer As Action(Of Windows.Forms.Form)) As Func(Of String)
         Dim title As String = Nothing
         Dim t As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
-                                   If f.Modal Then
-                                       t.Stop()
-                                       title = f.Text
-                                       answer(f)
-                                       Exit For
-                                   End If
-                               Next
+                               Dim d = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().LastOrDefault(Function(f) f.Modal)
+                               If d Is Nothing Then Exit Sub
+                               t.Stop()
+                               title = d.Text
+                               answer(d)
                            End Sub
         t.Start()
         Return Function() title

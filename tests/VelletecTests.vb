@@ -10,7 +10,7 @@ Public Class VelletecTests
         File.WriteAllText(Home & "Platform/App/license.inf", "")
         SaveSetting(App, "boot", "dir", Home)
         SaveSetting(App, "boot", "workdir", Work)
-        For Each key In {"RSS_URL", "Weltzeit", "Can_Clean_Msg", "VELLETEC_zero", "VELLETEC_Restart"}
+        For Each key In {"RSS_URL", "Weltzeit", "VELLETEC_zero", "VELLETEC_Restart", "lwprf", "OC64_Data_Month", "VELLETEC_WorldMapCopyright"}
             SaveSetting(App, "settings", key, "") : DeleteSetting(App, "settings", key)
         Next
         SaveSetting(App, "temporary", "RSS_failed", "0")
@@ -123,6 +123,76 @@ Public Class VelletecTests
         My.Computer.Registry.CurrentUser.CreateSubKey(run).SetValue("Operation Center Schnellzugriff", """VELLETEC.exe""")
         Loaded(Sub(f) f.CheckBox1.Checked = False)
         Assert.Null(My.Computer.Registry.CurrentUser.OpenSubKey(run).GetValue("Operation Center Schnellzugriff"))
+    End Sub
+
+    <Fact>
+    Sub StartFetchesTheMonthlyDataAndTheMap()
+        SaveSetting(App, "settings", "inet_blocked", "0")
+        Loaded(Sub(f)
+                   Assert.True(File.Exists(Work & "VELLETEC.data"))
+                   Assert.Equal("Weltkarte: Platzhalter", GetSetting(App, "settings", "VELLETEC_WorldMapCopyright"))
+                   Assert.Equal("Weltkarte: Platzhalter", f.Label2.Text)
+                   Assert.NotNull(f.Panel4.BackgroundImage)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SettingsPickAFeedFromTheListForTheTicker()
+        SaveSetting(App, "settings", "inet_blocked", "0")
+        Loaded(Sub(f)
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   Dim titles As String() = Nothing
+                   Dim settings = VELLETEC.My.MyProject.Forms.Form2
+                   OnNextDialog(Sub(d)
+                                    OnNextDialog(Sub(p)
+                                                     Dim picker = VELLETEC.My.MyProject.Forms.Form5
+                                                     titles = picker.ListBox1.Items.Cast(Of String)().ToArray()
+                                                     picker.ListBox1.SelectedIndex = 1
+                                                     picker.Button1.PerformClick()
+                                                 End Sub)
+                                    settings.ComboBox2.SelectedItem = "Interessante RSS-Feeds..."
+                                    settings.Button1.PerformClick()
+                                End Sub)
+                   ClickLink(f.LinkLabel13)
+                   Assert.Equal({"Beispiel-Nachrichten", "Beispiel-Technik"}, titles)
+                   Assert.Equal("http://127.0.0.1/feeds/technik.xml", GetSetting(App, "settings", "RSS_URL"))
+                   WaitFor(Function() f.Label1.Text = "Technik: erste Meldung (1/2)")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub DiskSpaceNoticeFromFiftyMegabytes()
+        Loaded(Sub(f)
+                   Dim notice = VELLETEC.My.MyProject.Forms.Form4
+                   SaveSetting(App, "OC_Acc", "Check_Clean", "1")
+                   SaveSetting(App, "OC_Acc", "Can_Clean_Msg", "")
+                   SaveSetting(App, "OC_Acc", "Can_Clean", "52428799")
+                   Raise(f.Timer9, "OnTick", EventArgs.Empty)
+                   Assert.False(notice.Visible)
+                   SaveSetting(App, "OC_Acc", "Can_Clean", "104857600")
+                   Raise(f.Timer9, "OnTick", EventArgs.Empty)
+                   Assert.True(notice.Visible)
+                   Assert.Equal("Sie können 100.0 MB Speicherplatz auf dem Systemlaufwerk freigeben.", notice.Label13.Text)
+                   Assert.Equal(DateString, GetSetting(App, "OC_Acc", "Can_Clean_Msg"))
+                   notice.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub OrderNoticeOnceADayOnItsDays()
+        Loaded(Sub(f)
+                   SaveSetting(App, "OC_Acc", "Order_Msg", "")
+                   SaveSetting(App, "settings", "day", "5")
+                   f.orderNotice()
+                   Assert.True(VELLETEC.My.MyProject.Forms.Form7.Visible)
+                   VELLETEC.My.MyProject.Forms.Form7.Close()
+                   f.orderNotice()
+                   Assert.False(VELLETEC.My.MyProject.Forms.Form7.Visible)
+                   SaveSetting(App, "OC_Acc", "Order_Msg", "")
+                   SaveSetting(App, "settings", "day", "6")
+                   f.orderNotice()
+                   Assert.False(VELLETEC.My.MyProject.Forms.Form7.Visible)
+               End Sub)
     End Sub
 
 End Class
