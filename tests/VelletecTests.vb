@@ -195,4 +195,51 @@ Public Class VelletecTests
                End Sub)
     End Sub
 
+    ' The suite's programs as stand-ins that record their start in WorkDir\launched.log, and the
+    ' shell's explorer.exe on PATH.
+    Private Function Launched() As String
+        Dim log = Work & "launched.log"
+        Return If(File.Exists(log), File.ReadAllText(log), "")
+    End Function
+
+    Private Sub InstallStandIns()
+        For Each name In {"oc", "editor", "oc14ext"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "suiteapp.exe"), Home & "Platform/App/" & name & ".exe")
+        Next
+        Dim bin = NewDir()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "suiteapp.exe"), Path.Combine(bin, "explorer.bin"))
+        File.WriteAllText(Path.Combine(bin, "explorer.exe"), "#!/bin/sh" & vbLf & "exec mono ""$(dirname ""$0"")/explorer.bin"" ""$@""" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(bin, "explorer.exe")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
+    <Fact>
+    Sub LinksStartTheSuitesProgramsWithTheirSwitches()
+        InstallStandIns()
+        SaveSetting(App, "timestamp", "oc.exe", DateString & Left(TimeString, 5))
+        Loaded(Sub(f)
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   ClickLink(f.LinkLabel2)
+                   WaitFor(Function() Launched().Contains("editor.exe /l"))
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   ClickLink(f.LinkLabel4)
+                   WaitFor(Function() Launched().Contains("oc14ext.exe /ascii"))
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   Dim title = OnNextDialog(Sub(d) d.Close())
+                   ClickLink(f.LinkLabel11)
+                   Assert.Equal(f.Text, title())
+                   f.Meldungen.Items.Add("Meldung#####http://127.0.0.1/eins")
+                   f.Meldungen.SelectedIndex = 0
+                   Raise(f.Label1, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
+                   WaitFor(Function() Launched().Contains("explorer.exe http://127.0.0.1/eins"))
+               End Sub)
+        Assert.DoesNotContain("oc.exe", Launched().Replace("oc14ext.exe", ""))
+    End Sub
+
+    <Fact>
+    Sub TrialPastDay22DisablesTheLinks()
+        SaveSetting(App, "settings", "day", "23")
+        Loaded(Sub(f) Assert.False(f.LinkLabel2.Enabled))
+    End Sub
+
 End Class
