@@ -16,8 +16,17 @@ Public Class Form3
         ' Lets the callers' cancel buttons set CancelSearch while the search runs.
         Application.DoEvents()
         If CancelSearch.Text = "1" Then Exit Sub
-        For Each datei As String In IO.Directory.GetFiles(folder)
-            If Matches(datei) Then
+        ' A folder that cannot be read (or does not exist) leaves both lists empty.
+        Dim dateien As String() = {}
+        Dim ordner As String() = {}
+        dateien = IO.Directory.GetFiles(folder)
+        ordner = IO.Directory.GetDirectories(folder)
+        ' Paths are built with "\" as on Windows (the callers split them there); under Mono,
+        ' MONO_IOMAP lets such paths work.
+        For Each datei As String In dateien
+            Dim name As String = IO.Path.GetFileName(datei)
+            datei = folder & name
+            If Matches(datei, name) Then
                 Select Case Action.Text
                     Case "2", "5", "6", "7"
                         Form4.CheckedListBox2.Items.Add(datei, True)
@@ -26,19 +35,21 @@ Public Class Form3
                 End Select
             End If
         Next
-        For Each ordner As String In IO.Directory.GetDirectories(folder)
+        For Each unterordner As String In ordner
             If CancelSearch.Text = "1" Then Exit Sub
-            SearchFolder(ordner)
+            SearchFolder(folder & IO.Path.GetFileName(unterordner) & "\")
         Next
     End Sub
 
-    Private Function Matches(ByVal datei As String) As Boolean
+    Private Function Matches(ByVal datei As String, ByVal name As String) As Boolean
         ' SecurityField, when set, keeps the search inside that folder.
         If SecurityField.Text <> "" And LCase(Strings.Left(datei, Len(SecurityField.Text))) <> LCase(SecurityField.Text) Then Return False
         ' Form4's CheckBox2: only files older than three days.
         If Action.Text <> "3" And Form4.CheckBox2.Checked And IO.File.GetLastWriteTime(datei) > Now.AddDays(-3) Then Return False
         For Each muster As String In Split(txtSearchSpec.Text, ";")
-            If muster <> "" And LCase(IO.Path.GetFileName(datei)) Like LCase(muster) Then Return True
+            ' As in Windows' own search, "*.*" takes files without an extension too.
+            If muster = "*.*" Then muster = "*"
+            If muster <> "" And LCase(name) Like LCase(muster) Then Return True
         Next
         Return False
     End Function

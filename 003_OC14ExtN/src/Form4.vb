@@ -93,10 +93,10 @@ Public Class Form4
             If CheckedListBox1.CheckedItems.Item(jo).ToString = "Dateien mit der Endung .tmp" Then keepInMem += "9" ' pseudo bits watchdog
         Next
         Dim hd As String
-        hd = LCase(Strings.Left(My.Computer.FileSystem.SpecialDirectories.Temp, 2))
+        hd = LCase(Strings.Left(IO.Path.GetPathRoot(My.Computer.FileSystem.SpecialDirectories.Temp), 2))
         ' The home drive comes from the HOMEDRIVE environment entry, for example "C:". If no such
-        ' entry exists among Environ(1) to Environ(255), the first two characters of the temp path
-        ' are used instead.
+        ' entry exists among Environ(1) to Environ(255), the first two characters of the temp path's
+        ' root are used instead ("/" under Mono).
         For i = 1 To 255
             If LCase(Strings.Left(Environ(i), 10)) = "homedrive=" Then
                 hd = Strings.Right(Environ(i), 2)
@@ -150,7 +150,7 @@ Public Class Form4
         ' In /sysclean mode the home drive is preselected if it appears in the list.
         If LCase(Command) = "/sysclean" Then
             Dim hd As String
-            hd = LCase(Strings.Left(My.Computer.FileSystem.SpecialDirectories.Temp, 2))
+            hd = LCase(Strings.Left(IO.Path.GetPathRoot(My.Computer.FileSystem.SpecialDirectories.Temp), 2))
             For i = 1 To 255
                 If LCase(Strings.Left(Environ(i), 10)) = "homedrive=" Then
                     hd = Strings.Right(Environ(i), 2)
@@ -190,7 +190,7 @@ Public Class Form4
         ' Laufwerke
         ComboBox1.Items.Clear()
         Dim hd As String
-        hd = LCase(Strings.Left(My.Computer.FileSystem.SpecialDirectories.Temp, 2))
+        hd = LCase(Strings.Left(IO.Path.GetPathRoot(My.Computer.FileSystem.SpecialDirectories.Temp), 2))
         For i = 1 To 255
             If LCase(Strings.Left(Environ(i), 10)) = "homedrive=" Then
                 hd = Strings.Right(Environ(i), 2)
@@ -345,7 +345,8 @@ Public Class Form4
         Dim browserCache, browserCache2, downloads, downloads2, tempFolder, tempFolder2 As Integer
         ' Datenverzeichnis ermitteln
         userDir = ""
-        temp2 = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        ' Documents in the user folder: under Mono the user folder is the home folder itself.
+        temp2 = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Documents"
         If Strings.Right(temp2, 1) = "\" Then Else temp2 += "\"
         ' The scan starts at Len - 1 to skip the trailing backslash just added. For example,
         ' "C:\Users\name\Documents\" gives userDir "C:\Users\name\".
@@ -514,7 +515,7 @@ Public Class Form4
         ' Auswahl des zu durchsuchenden Laufwerks 
         On Error Resume Next
         Dim hd, ck As String
-        hd = LCase(Strings.Left(My.Computer.FileSystem.SpecialDirectories.Temp, 2))
+        hd = LCase(Strings.Left(IO.Path.GetPathRoot(My.Computer.FileSystem.SpecialDirectories.Temp), 2))
         For i = 1 To 255
             If LCase(Strings.Left(Environ(i), 10)) = "homedrive=" Then
                 hd = Strings.Right(Environ(i), 2)
