@@ -12,10 +12,15 @@ Module Helpers
         Return d
     End Function
 
-    Function RunProgram(exe As String, args As String) As Integer
+    Function RunProgram(exe As String, args As String, Optional env As Dictionary(Of String, String) = Nothing) As Integer
         Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args)
         psi.UseShellExecute = False
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        If env IsNot Nothing Then
+            For Each v In env
+                psi.EnvironmentVariables(v.Key) = v.Value
+            Next
+        End If
         Using p = Process.Start(psi)
             Assert.True(p.WaitForExit(60000), exe & " did not end")
             Return p.ExitCode
@@ -50,6 +55,15 @@ Module Helpers
         Threading.Tasks.Task.Run(loopServe)
         Return l
     End Function
+
+    ' The shell's explorer.exe on PATH: the suite stand-in behind a script of that name.
+    Sub ShellOnPath()
+        Dim bin = NewDir()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "suiteapp.exe"), Path.Combine(bin, "explorer.bin"))
+        File.WriteAllText(Path.Combine(bin, "explorer.exe"), "#!/bin/sh" & vbLf & "exec mono ""$(dirname ""$0"")/explorer.bin"" ""$@""" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(bin, "explorer.exe")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
 
     ' A click as the user makes it: the control's own protected On… method raises the event that
     ' the form's private handler listens to.

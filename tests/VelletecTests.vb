@@ -149,6 +149,7 @@ Public Class VelletecTests
                                                      titles = picker.ListBox1.Items.Cast(Of String)().ToArray()
                                                      picker.ListBox1.SelectedIndex = 1
                                                      picker.Button1.PerformClick()
+                                                     p.Close()
                                                  End Sub)
                                     settings.ComboBox2.SelectedItem = "Interessante RSS-Feeds..."
                                     settings.Button1.PerformClick()
@@ -195,8 +196,7 @@ Public Class VelletecTests
                End Sub)
     End Sub
 
-    ' The suite's programs as stand-ins that record their start in WorkDir\launched.log, and the
-    ' shell's explorer.exe on PATH.
+    ' The suite's programs as stand-ins that record their start in WorkDir\launched.log.
     Private Function Launched() As String
         Dim log = Work & "launched.log"
         Return If(File.Exists(log), File.ReadAllText(log), "")
@@ -206,11 +206,7 @@ Public Class VelletecTests
         For Each name In {"oc", "editor", "oc14ext"}
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "suiteapp.exe"), Home & "Platform/App/" & name & ".exe")
         Next
-        Dim bin = NewDir()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "suiteapp.exe"), Path.Combine(bin, "explorer.bin"))
-        File.WriteAllText(Path.Combine(bin, "explorer.exe"), "#!/bin/sh" & vbLf & "exec mono ""$(dirname ""$0"")/explorer.bin"" ""$@""" & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(bin, "explorer.exe")).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        ShellOnPath()
     End Sub
 
     <Fact>

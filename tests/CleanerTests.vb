@@ -1,0 +1,98 @@
+' oc14ext (O2, O3, O8): the drive cleaner, its silent measurement and the data rescue, all
+' searching through Form3.
+Public Class CleanerTests
+
+    Private ReadOnly Work As String = NewDir() & "/"
+
+    Public Sub New()
+        SaveSetting(App, "boot", "workdir", Work)
+        For Each key In {"bereinigen", "dguard"}
+            SaveSetting(App, "timestamp", key, "")
+        Next
+        SaveSetting(App, "settings", "reg4", "0")
+        SaveSetting(App, "settings", "Bereinigen_Op2", "1")
+    End Sub
+
+    Private Function Tools() As OC14Ext_N.My.MyProject.MyForms
+        Return OC14Ext_N.My.MyProject.Forms
+    End Function
+
+    Private Shared Sub Put(file1 As String, bytes As Integer, Optional daysOld As Integer = 5)
+        Directory.CreateDirectory(Path.GetDirectoryName(file1))
+        File.WriteAllBytes(file1, New Byte(bytes - 1) {})
+        File.SetLastWriteTime(file1, Now.AddDays(-daysOld))
+    End Sub
+
+    <Fact>
+    Sub SilentMeasurementWritesTheBytesThatCouldBeFreed()
+        Dim home = NewDir(), temp = NewDir()
+        ' The settings stay where this test reads them.
+        Process.Start("ln", "-s """ & Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono") & """ """ & Path.Combine(home, ".mono") & """").WaitForExit()
+        Put(Path.Combine(home, "Downloads/setup.zip"), 1000)
+        Put(Path.Combine(home, "AppData/Local/Google/Chrome/User Data/Default/Cache/f_0001"), 2000)
+        Put(Path.Combine(temp, "sub/x.tmp"), 300)
+        Put(Path.Combine(temp, "neu.tmp"), 50, 0)
+        Put(Path.Combine(home, "Documents/brief.doc"), 4000)
+        SaveSetting(App, "OC_Acc", "Can_Clean", "") : SaveSetting(App, "OC_Acc", "Check_Clean", "")
+        RunProgram("oc14ext.exe", "/sysclean0", New Dictionary(Of String, String) From {{"HOME", home}, {"TMPDIR", temp}})
+        Assert.Equal("3300", GetSetting(App, "OC_Acc", "Can_Clean"))
+        Assert.Equal("1", GetSetting(App, "OC_Acc", "Check_Clean"))
+    End Sub
+
+    <Fact>
+    Sub CleanerListsTheOldMatchingFilesAndCleansThem()
+        Dim d = NewDir() & "/"
+        Put(d & "a.bak", 1000) : Put(d & "sub/b.BAK", 2000) : Put(d & "neu.bak", 10, 0) : Put(d & "c.log", 10)
+        ShellOnPath()
+        OnOwnThread(Sub()
+                        Tools.Form1.Switch = "/sysclean"
+                        Tools.Form1.Show()
+                        Dim cleaner = Tools.Form4
+                        Dim search = Tools.Form3
+                        search.CancelSearch.Text = "1"
+                        search.dirPath.Text = d
+                        search.txtSearchSpec.Text = "*.bak;"
+                        search.Action.Text = "2"
+                        search.cmdSearch_Click(Nothing, Nothing)
+                        Assert.Equal("1", search.GoOn.Text)
+                        Assert.Empty(cleaner.CheckedListBox2.Items)
+                        search.CancelSearch.Text = "0"
+                        search.cmdSearch_Click(Nothing, Nothing)
+                        Assert.Equal({d & "a.bak", d & "sub\b.BAK"}, cleaner.CheckedListBox2.CheckedItems.Cast(Of String)())
+                        Dim title = OnNextDialog(Sub(m) m.Close())
+                        ClickLink(cleaner.LinkLabel2)
+                        Assert.Equal(cleaner.Text, title())
+                    End Sub)
+        Assert.Equal({d & "c.log", d & "neu.bak"}, Directory.GetFiles(d, "*", SearchOption.AllDirectories).OrderBy(Function(f) f))
+    End Sub
+
+    <Fact>
+    Sub RescueCopiesTheFilteredFilesOfADriveWithTheirFolders()
+        Dim source = NewDir(), target = NewDir() & "/"
+        Put(Path.Combine(source, "a.jpg"), 1200) : Put(Path.Combine(source, "sub/b.jpg"), 10) : Put(Path.Combine(source, "c.txt"), 10)
+        ' Under Mono a drive is a two-character root: the test's folder becomes the drive "/_".
+        Process.Start("ln", "-sfn """ & source & """ /_").WaitForExit()
+        Try
+            OnOwnThread(Sub()
+                            Tools.Form1.Switch = "/datenrettung"
+                            Tools.Form1.Show()
+                            Dim rescue = Tools.Form9
+                            rescue.ComboBox1.SelectedIndex = rescue.ComboBox1.Items.Add("/_")
+                            rescue.CheckBox1.Checked = True
+                            rescue.TextBox1.Text = "*.jpg"
+                            OnNextDialog(Sub(dialog)
+                                             rescue.FolderBrowserDialog1.SelectedPath = target
+                                             dialog.DialogResult = Windows.Forms.DialogResult.OK
+                                         End Sub)
+                            ClickLink(rescue.LinkLabel3)
+                            Assert.Equal("Sicherung abgeschlossen.", rescue.Label4.Text)
+                            rescue.Close()
+                        End Sub)
+        Finally
+            File.Delete("/_")
+        End Try
+        Assert.Equal({"a.jpg", "sub/b.jpg"}, Directory.GetFiles(target, "*", SearchOption.AllDirectories).Select(Function(f) f.Substring(target.Length)).OrderBy(Function(f) f))
+        Assert.Equal(1200, New FileInfo(target & "a.jpg").Length)
+    End Sub
+
+End Class
