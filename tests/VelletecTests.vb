@@ -31,6 +31,8 @@ Public Class VelletecTests
                         f.Show()
                         test(f)
                         f.Close()
+                        ' The recent-documents watcher on the home folder stops with the test.
+                        VELLETEC.My.MyProject.Forms.Form3.Dispose()
                     End Sub)
     End Sub
 
@@ -212,23 +214,24 @@ Public Class VelletecTests
     <Fact>
     Sub LinksStartTheSuitesProgramsWithTheirSwitches()
         InstallStandIns()
-        SaveSetting(App, "timestamp", "oc.exe", DateString & Left(TimeString, 5))
         Loaded(Sub(f)
                    f.WindowState = Windows.Forms.FormWindowState.Normal
-                   ClickLink(f.LinkLabel2)
-                   WaitFor(Function() Launched().Contains("editor.exe /l"))
-                   f.WindowState = Windows.Forms.FormWindowState.Normal
-                   ClickLink(f.LinkLabel4)
-                   WaitFor(Function() Launched().Contains("oc14ext.exe /ascii"))
-                   f.WindowState = Windows.Forms.FormWindowState.Normal
                    Dim title = OnNextDialog(Sub(d) d.Close())
+                   SaveSetting(App, "timestamp", "oc.exe", DateString & Left(TimeString, 5))
                    ClickLink(f.LinkLabel11)
                    Assert.Equal(f.Text, title())
                    f.Meldungen.Items.Add("Meldung#####http://127.0.0.1/eins")
                    f.Meldungen.SelectedIndex = 0
                    Raise(f.Label1, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
                    WaitFor(Function() Launched().Contains("explorer.exe http://127.0.0.1/eins"))
+                   ClickLink(f.LinkLabel2)
+                   WaitFor(Function() Launched().Contains("editor.exe /l"))
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   ClickLink(f.LinkLabel4)
+                   WaitFor(Function() Launched().Contains("oc14ext.exe /ascii"))
                End Sub)
+        Assert.DoesNotContain("oc.exe", Launched().Replace("oc14ext.exe", ""))
+    End Sub)
         Assert.DoesNotContain("oc.exe", Launched().Replace("oc14ext.exe", ""))
     End Sub
 

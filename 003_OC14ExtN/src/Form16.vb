@@ -29,7 +29,8 @@ Public Class Form16
         Else
             Me.Icon = Form1.Icon
             Dim Path, Pfad As String
-            Path = Microsoft.VisualBasic.FileIO.SpecialDirectories.MyDocuments
+            ' Documents in the user folder: under Mono the user folder is the home folder itself.
+            Path = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Documents"
             If Microsoft.VisualBasic.Right(Path, 1) = "\" Then
             Else
                 Path = Path + "\"
