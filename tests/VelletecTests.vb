@@ -231,8 +231,6 @@ Public Class VelletecTests
                    WaitFor(Function() Launched().Contains("oc14ext.exe /ascii"))
                End Sub)
         Assert.DoesNotContain("oc.exe", Launched().Replace("oc14ext.exe", ""))
-    End Sub)
-        Assert.DoesNotContain("oc.exe", Launched().Replace("oc14ext.exe", ""))
     End Sub
 
     <Fact>
