@@ -62,6 +62,8 @@ Public Class CleanerTests
                         Dim title = OnNextDialog(Sub(m) m.Close())
                         ClickLink(cleaner.LinkLabel2)
                         Assert.Equal(cleaner.Text, title())
+                        ' Its Application.Exit closed the start form; the program would end here.
+                        cleaner.Dispose()
                     End Sub)
         Assert.Equal({d & "c.log", d & "neu.bak"}, Directory.GetFiles(d, "*", SearchOption.AllDirectories).OrderBy(Function(f) f))
     End Sub
