@@ -1,27 +1,13 @@
 ''' <summary>
-''' The order notice that Form1.orderNotice shows in the trial version. Form1 fades it in through Timer1, one step per tick.
+''' The order notice that Form1.orderNotice shows in the trial version: the disk-space notice's
+''' window with its own text.
 ''' </summary>
 Public Class Form7
+    Inherits Form4
 
-    Private Sub Form7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        On Error Resume Next
-        Me.Icon = Form1.Icon
-        Me.Left = My.Computer.Screen.WorkingArea.Right - Me.Width
-        Me.Top = My.Computer.Screen.WorkingArea.Bottom - Me.Height
-    End Sub
-
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' One step of the fade-in: the loop in Form1 waits until this timer is off again.
-        Timer1.Enabled = False
-    End Sub
-
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Timer2.Enabled = False
-        Me.Close()
-    End Sub
-
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Me.Close()
+    Public Sub New()
+        MyBase.New()
+        Label13.Text = "Sie verwenden eine Testversion von Operation Center. Die Vollversion können Sie jederzeit bestellen."
     End Sub
 
 End Class
