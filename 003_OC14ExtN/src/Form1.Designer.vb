@@ -33,7 +33,10 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(217, 92)
-        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        ' The icon is kept as its bytes: a resource of that kind needs no resource-reader redirect
+        ' from oc14ext.exe.config, which Mono does not find when VELLETEC starts this program by
+        ' a path with "\".
+        Me.Icon = New System.Drawing.Icon(New System.IO.MemoryStream(CType(resources.GetObject("$this.Icon"), Byte())))
         Me.Name = "Form1"
         Me.Opacity = 0.0R
         Me.ShowInTaskbar = False
