@@ -19,7 +19,7 @@ Public Class Form3
                 GoTo 10
             End If
         Next
-        ' Without any backslash the watcher and the pruning timer are never started.
+        ' Without any separator the watcher and the pruning timer are never started.
         Exit Sub
 10:
         ' The watcher hands its events to this form (SynchronizingObject); under Mono that needs
