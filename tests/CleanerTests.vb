@@ -13,10 +13,6 @@ Public Class CleanerTests
         SaveSetting(App, "settings", "Bereinigen_Op2", "1")
     End Sub
 
-    Private Function Tools() As OC14Ext_N.My.MyProject.MyForms
-        Return OC14Ext_N.My.MyProject.Forms
-    End Function
-
     Private Shared Sub Put(file1 As String, bytes As Integer, Optional daysOld As Integer = 5)
         Directory.CreateDirectory(Path.GetDirectoryName(file1))
         File.WriteAllBytes(file1, New Byte(bytes - 1) {})
@@ -45,8 +41,7 @@ Public Class CleanerTests
         Put(d & "a.bak", 1000) : Put(d & "sub/b.BAK", 2000) : Put(d & "neu.bak", 10, 0) : Put(d & "c.log", 10)
         ShellOnPath()
         OnOwnThread(Sub()
-                        Tools.Form1.Switch = "/sysclean"
-                        Tools.Form1.Show()
+                        StartTool("/sysclean")
                         Dim cleaner = Tools.Form4
                         Dim search = Tools.Form3
                         search.CancelSearch.Text = "1"
@@ -76,8 +71,7 @@ Public Class CleanerTests
         Process.Start("ln", "-sfn """ & source & """ /_").WaitForExit()
         Try
             OnOwnThread(Sub()
-                            Tools.Form1.Switch = "/datenrettung"
-                            Tools.Form1.Show()
+                            StartTool("/datenrettung")
                             Dim rescue = Tools.Form9
                             rescue.ComboBox1.SelectedIndex = rescue.ComboBox1.Items.Add("/_")
                             rescue.CheckBox1.Checked = True

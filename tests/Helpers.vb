@@ -56,6 +56,17 @@ Module Helpers
         Return l
     End Function
 
+    ' oc14ext's forms (default instances), and its start as the program starts: the hidden start
+    ' form reads the switch and opens the tool.
+    Function Tools() As OC14Ext_N.My.MyProject.MyForms
+        Return OC14Ext_N.My.MyProject.Forms
+    End Function
+
+    Sub StartTool(switch As String)
+        Tools.Form1.Switch = switch
+        Tools.Form1.Show()
+    End Sub
+
     ' The shell's explorer.exe on PATH: the suite stand-in behind a script of that name.
     Sub ShellOnPath()
         Dim bin = NewDir()

@@ -10,20 +10,10 @@ Public Class ToolsTests
         Next
     End Sub
 
-    Private Function Tools() As OC14Ext_N.My.MyProject.MyForms
-        Return OC14Ext_N.My.MyProject.Forms
-    End Function
-
-    ' As at start: the hidden start form reads the switch and opens the tool.
-    Private Sub Start(switch As String)
-        Tools.Form1.Switch = switch
-        Tools.Form1.Show()
-    End Sub
-
     <Fact>
     Sub AsciiShowsTheCodeOfAClickedTile()
         OnOwnThread(Sub()
-                        Start("/ascii")
+                        StartTool("/ascii")
                         Dim f = Tools.Form10
                         Assert.True(f.Visible)
                         Assert.Equal("A", f.A065.Text)
@@ -38,7 +28,7 @@ Public Class ToolsTests
         Directory.CreateDirectory(Work & "User")
         File.WriteAllText(Work & "User/Textbausteine.ls", "#Operation Center Platform -- Editor" & vbCrLf & "Alt" & vbCrLf)
         OnOwnThread(Sub()
-                        Start("/textbausteine")
+                        StartTool("/textbausteine")
                         Dim f = Tools.Form13
                         Assert.Equal("Alt", f.ListView1.Items(0).Text)
                         OnNextDialog(Sub(d)
@@ -63,7 +53,7 @@ Public Class ToolsTests
     <Fact>
     Sub NotesAreSavedOnClose()
         OnOwnThread(Sub()
-                        Start("/notizzettel")
+                        StartTool("/notizzettel")
                         Dim f = Tools.Form15
                         f.TextBox1.Text = "eins"
                         f.TextBox2.Text = "zwei"
@@ -79,7 +69,7 @@ Public Class ToolsTests
         Dim target = NewDir() & "/"
         Using server = Serve(New Dictionary(Of String, String) From {{"/a.txt", "erste"}, {"/b.txt", "zweite"}}, url)
             OnOwnThread(Sub()
-                            Start("/download")
+                            StartTool("/download")
                             Dim f = Tools.Form16
                             f.TextBox2.Text = target
                             f.TextBox1.Text = "ftp://127.0.0.1/c.txt"
@@ -116,7 +106,7 @@ Public Class ToolsTests
         SaveSetting(App, "OC_Acc", "md5_param", "2")
         SaveSetting(App, "OC_Acc", "md5_param2", "job")
         OnOwnThread(Sub()
-                        Start("/md5")
+                        StartTool("/md5")
                         Dim f = Tools.Form7
                         WaitFor(Function() f.Button1.Text = "Schließen")
                         Assert.Contains(d & "z1 [OK]", f.TextBox1.Text)
