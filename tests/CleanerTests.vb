@@ -36,6 +36,29 @@ Public Class CleanerTests
     End Sub
 
     <Fact>
+    Sub CleanerCleansTheOldFilesOfTheHomeDrivesAreas()
+        Dim home = NewDir(), temp = NewDir()
+        Process.Start("ln", "-s """ & Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono") & """ """ & Path.Combine(home, ".mono") & """").WaitForExit()
+        Put(Path.Combine(home, "Downloads/setup.zip"), 1000000)
+        Put(Path.Combine(temp, "alt.tmp"), 500000)
+        Put(Path.Combine(temp, "neu.tmp"), 50, 0)
+        ' The program's own defaults: the home drive's three areas, no extensions.
+        SaveSetting(App, "settings", "Bereinigen_List0", "012")
+        SaveSetting(App, "settings", "Bereinigen_List", "")
+        ShellOnPath()
+        RunProgram("oc14ext.exe", "/sysclean", New Dictionary(Of String, String) From {{"HOME", home}, {"TMPDIR", temp}},
+                   Sub()
+                       OnScreen("^Weiter$", True)
+                       OnScreen("^1.4 MB in 2 Dateien$")
+                       OnScreen("^Bereinigung jetzt durchf", True)
+                       OnScreen("^OK$", True)
+                   End Sub)
+        Assert.Empty(Directory.GetFiles(Path.Combine(home, "Downloads")))
+        Assert.Equal({Path.Combine(temp, "neu.tmp")}, Directory.GetFiles(temp))
+        Assert.Equal("", GetSetting(App, "timestamp", "bereinigen"))
+    End Sub
+
+    <Fact>
     Sub CleanerListsTheOldMatchingFilesAndCleansThem()
         Dim d = NewDir() & "/"
         Put(d & "a.bak", 1000) : Put(d & "sub/b.BAK", 2000) : Put(d & "neu.bak", 10, 0) : Put(d & "c.log", 10)

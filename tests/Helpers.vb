@@ -12,7 +12,9 @@ Module Helpers
         Return d
     End Function
 
-    Function RunProgram(exe As String, args As String, Optional env As Dictionary(Of String, String) = Nothing) As Integer
+    ' Starts a built program the way the main program does; the user's part, if given, runs
+    ' while it is open.
+    Function RunProgram(exe As String, args As String, Optional env As Dictionary(Of String, String) = Nothing, Optional user As Action = Nothing) As Integer
         Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args)
         psi.UseShellExecute = False
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
@@ -22,6 +24,14 @@ Module Helpers
             Next
         End If
         Using p = Process.Start(psi)
+            If user IsNot Nothing Then
+                Try
+                    user()
+                Catch
+                    p.Kill()
+                    Throw
+                End Try
+            End If
             Assert.True(p.WaitForExit(60000), exe & " did not end")
             Return p.ExitCode
         End Using
@@ -65,6 +75,20 @@ Module Helpers
     Sub StartTool(switch As String)
         Tools.Form1.Switch = switch
         Tools.Form1.Show()
+    End Sub
+
+    ' Waits until another program shows a control whose text fits the pattern (Mono names each
+    ' control's X window after its text) and, if asked, clicks it as the user does (xdotool).
+    Sub OnScreen(pattern As String, Optional click As Boolean = False)
+        Dim ende = Now.AddSeconds(30)
+        Do
+            Using p = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name """ & pattern & """" & If(click, " mousemove --window %1 5 5 click 1", "")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                p.WaitForExit()
+                If p.ExitCode = 0 Then Exit Sub
+            End Using
+            Assert.True(Now < ende, pattern & " not shown")
+            Threading.Thread.Sleep(200)
+        Loop
     End Sub
 
     ' The shell's explorer.exe on PATH: the suite stand-in behind a script of that name.

@@ -88,6 +88,19 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Sub FinishingTheDownloadsDeletesTheTimestampAndEnds()
+        OnOwnThread(Sub()
+                        StartTool("/download")
+                        Dim start = Tools.Form1
+                        Assert.NotEqual("", GetSetting(App, "timestamp", "download"))
+                        ' "Fertig" lies on the page shown after the downloads.
+                        Raise(Tools.Form16.Button2, "OnClick", EventArgs.Empty)
+                        Assert.True(start.IsDisposed)
+                    End Sub)
+        Assert.Equal("", GetSetting(App, "timestamp", "download"))
+    End Sub
+
+    <Fact>
     Sub Md5OfAFileIsWritten()
         Dim file1 = Path.Combine(NewDir(), "a.txt")
         File.WriteAllText(file1, "abc")

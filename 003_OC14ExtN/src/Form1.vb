@@ -32,12 +32,20 @@ Public Class Form1
         End Select
     End Sub
 
+    Dim exiting As Boolean
+
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The tools call Application.Exit from their own FormClosing, and Mono's Application.Exit
-        ' asks that form again, without end. Closing this start form instead ends the program
-        ' just as well and asks no tool twice.
+        ' asks that form again, without end. The first call closes each tool (its FormClosing
+        ' deletes its timestamp), then this start form, which ends the program; the nested calls
+        ' are only cancelled.
         If e.CloseReason = CloseReason.ApplicationExitCall Then
             e.Cancel = True
+            If exiting Then Exit Sub
+            exiting = True
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                If f IsNot Me Then f.Close()
+            Next
             Me.Close()
         End If
     End Sub

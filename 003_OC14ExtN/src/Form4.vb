@@ -105,7 +105,7 @@ Public Class Form4
         ' Digits 0 to 2 are the options shown only for the home drive. They are saved only when
         ' that drive is selected, so choosing another drive does not wipe them with an empty
         ' string.
-        If LCase(Strings.Left(ComboBox1.Text, 2)) = LCase(hd) Then
+        If LCase(Trim(Strings.Left(ComboBox1.Text, 2))) = LCase(hd) Then
             SaveSetting("Operation Center Platform", "settings", "Bereinigen_List0", keepInMem0)
         End If
         SaveSetting("Operation Center Platform", "settings", "Bereinigen_List", keepInMem)
@@ -157,7 +157,7 @@ Public Class Form4
                 End If
             Next i
             For laufwerk = 0 To ComboBox1.Items.Count - 1
-                If LCase(Strings.Left(ComboBox1.Items.Item(laufwerk).ToString, 2)) = LCase(Strings.Left(hd, 2)) Then ComboBox1.SelectedIndex = laufwerk
+                If LCase(Trim(Strings.Left(ComboBox1.Items.Item(laufwerk).ToString, 2))) = LCase(Strings.Left(hd, 2)) Then ComboBox1.SelectedIndex = laufwerk
             Next
         End If
         Me.Opacity = 1 ' Fenster einblenden
@@ -286,7 +286,7 @@ Public Class Form4
             ' a previous run would stop it immediately.
             Form3.Action.Text = "2"
             Form3.txtSearchSpec.Text = fileSpec
-            Form3.dirPath.Text = Strings.Left(ComboBox1.Text, 2) & "\"
+            Form3.dirPath.Text = Trim(Strings.Left(ComboBox1.Text, 2)) & "\"
             Form3.cmdSearch_Click(Me, e)
             ' DoEvents keeps the form responsive, so Button4 or closing the window can set
             ' abbruch. The loop ends only when Form3 sets GoOn to "1".
@@ -526,7 +526,7 @@ Public Class Form4
         ck = GetSetting("Operation Center Platform", "settings", "Bereinigen_List0", "012") & GetSetting("Operation Center Platform", "settings", "Bereinigen_List", "")
         ' The home drive gets all ten options and enables CheckBox3. Any other drive gets only the
         ' seven extension options, and CheckBox3 is disabled.
-        If LCase(Strings.Left(ComboBox1.Text, 2)) = LCase(hd) Then
+        If LCase(Trim(Strings.Left(ComboBox1.Text, 2))) = LCase(hd) Then
             CheckedListBox1.Items.Clear()
             If InStr(ck, "0") > 0 Then CheckedListBox1.Items.Add("Browsercaches", True) Else CheckedListBox1.Items.Add("Browsercaches", False)
             If InStr(ck, "1") > 0 Then CheckedListBox1.Items.Add("Downloads", True) Else CheckedListBox1.Items.Add("Downloads", False)
