@@ -100,18 +100,32 @@ Public Class VelletecTests
     End Sub
 
     <Fact>
-    Sub RecentDocumentsListAChangedDocument()
+    Sub RecentDocumentsOpenOneAfterTheOther()
         Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "octest_docs_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        Dim doc = Path.Combine(folder, "brief.docx")
+        ShellOnPath()
         Try
             Loaded(Sub(f)
+                       f.WindowState = Windows.Forms.FormWindowState.Normal
                        Dim docs = VELLETEC.My.MyProject.Forms.Form3
-                       WaitFor(Function()
-                                   File.AppendAllText(doc, "x")
-                                   docs.showDocs()
-                                   Return docs.ListView1.Items.Cast(Of Windows.Forms.ListViewItem)().Any(Function(i) i.Text = doc)
-                               End Function)
+                       ' Each document is changed after the list was last open, then opened from it.
+                       For Each name In {"eins.docx", "zwei.docx"}
+                           Dim doc = Path.Combine(folder, name)
+                           WaitFor(Function()
+                                       File.AppendAllText(doc, "x")
+                                       Return docs.ListView2.Items.Cast(Of Windows.Forms.ListViewItem)().Any(Function(i) i.SubItems(1).Text = doc)
+                                   End Function)
+                           Dim listed As String() = Nothing
+                           OnNextDialog(Sub(d)
+                                            listed = docs.ListView1.Items.Cast(Of Windows.Forms.ListViewItem)().Select(Function(i) i.Text).ToArray()
+                                            If listed.Contains(doc) Then docs.ListView1.Items(Array.IndexOf(listed, doc)).Selected = True
+                                            Raise(docs.ListView1, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
+                                        End Sub)
+                           Raise(f.Label5, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
+                           Assert.Contains(doc, listed)
+                           Assert.True(f.Enabled)
+                           WaitFor(Function() Launched().Contains("explorer.exe " & doc))
+                       Next
                    End Sub)
         Finally
             Directory.Delete(folder, True)
@@ -134,7 +148,9 @@ Public Class VelletecTests
                    Assert.True(File.Exists(Work & "VELLETEC.data"))
                    Assert.Equal("Weltkarte: Platzhalter", GetSetting(App, "settings", "VELLETEC_WorldMapCopyright"))
                    Assert.Equal("Weltkarte: Platzhalter", f.Label2.Text)
-                   Assert.NotNull(f.Panel4.BackgroundImage)
+                   ' The download server's map (426 x 200), and the package image made from its download.
+                   Assert.Equal(New Drawing.Size(426, 200), f.Panel4.BackgroundImage.Size)
+                   Assert.True(File.Exists(Work & "OC2017_Package0.data"))
                End Sub)
     End Sub
 

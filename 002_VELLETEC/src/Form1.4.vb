@@ -123,7 +123,9 @@ Partial Public Class Form1
 
             End If
 
-            Panel4.BackgroundImage = Image.FromFile(WorkDir + "VELLETEC.data")
+            ' System.Drawing hands its paths to the native image library, which under Mono takes no
+            ' "\" (MONO_IOMAP does not reach it): the image paths use the system's separator.
+            Panel4.BackgroundImage = Image.FromFile(Replace(WorkDir + "VELLETEC.data", "\", IO.Path.DirectorySeparatorChar))
 
             Label2.Text = GetSetting("Operation Center Platform", "settings", "VELLETEC_WorldMapCopyright", "")
             LinkLabel15.Text = GetSetting("Operation Center Platform", "settings", "VELLETEC_WorldMapLicense", "")
@@ -137,8 +139,8 @@ Partial Public Class Form1
                 My.Computer.Network.DownloadFile("http://downloads.example/data/OC2017_Package", WorkDir + "OC2017_Package.data", "", "", False, 30000, True)
             End If
 
-            Dim packageBitmap As New Bitmap(Image.FromFile(WorkDir + "OC2017_Package.data"), Size_Measure.Width, Size_Measure.Height)
-            packageBitmap.Save(WorkDir + "OC2017_Package0.data", System.Drawing.Imaging.ImageFormat.Bmp)
+            Dim packageBitmap As New Bitmap(Image.FromFile(Replace(WorkDir + "OC2017_Package.data", "\", IO.Path.DirectorySeparatorChar)), Size_Measure.Width, Size_Measure.Height)
+            packageBitmap.Save(Replace(WorkDir + "OC2017_Package0.data", "\", IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Bmp)
 
         End If
 

@@ -329,6 +329,11 @@ doit:
         Form3.Timer3.Enabled = True
 
         Form3.ShowDialog()
+        ' Form3 ends the dialog by hiding itself. Mono then leaves this window disabled (it enables
+        ' it only when a dialog is closed) and destroys Form3's window, which the watcher hands its
+        ' events to: both are restored.
+        Me.Enabled = True
+        Form3.initForm()
 
     End Sub
 

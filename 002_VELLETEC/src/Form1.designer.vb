@@ -329,9 +329,9 @@ Partial Class Form1
         '
         Me.Panel7.Controls.Add(Me.Label5)
         Me.Panel7.Controls.Add(Me.Label6)
+        Me.Panel7.Controls.Add(Me.CheckBox1)
         Me.Panel7.Controls.Add(Me.Panel2)
         Me.Panel7.Controls.Add(Me.Panel3)
-        Me.Panel7.Controls.Add(Me.CheckBox1)
         Me.Panel7.Controls.Add(Me.LinkLabel13)
         Me.Panel7.Controls.Add(Me.LinkLabel1)
         Me.Panel7.Dock = System.Windows.Forms.DockStyle.Fill
