@@ -19,18 +19,23 @@ Public Class CleanerTests
         File.SetLastWriteTime(file1, Now.AddDays(-daysOld))
     End Sub
 
+    ' oc14ext started with a user folder and temp folder of the test's own (Mono reads both once
+    ' per process); the settings stay where the test reads them.
+    Private Shared Sub RunTool(switch As String, home As String, temp As String, Optional user As Action = Nothing)
+        Process.Start("ln", "-s """ & Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono") & """ """ & Path.Combine(home, ".mono") & """").WaitForExit()
+        RunProgram("oc14ext.exe", switch, New Dictionary(Of String, String) From {{"HOME", home}, {"TMPDIR", temp}}, user)
+    End Sub
+
     <Fact>
     Sub SilentMeasurementWritesTheBytesThatCouldBeFreed()
         Dim home = NewDir(), temp = NewDir()
-        ' The settings stay where this test reads them.
-        Process.Start("ln", "-s """ & Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono") & """ """ & Path.Combine(home, ".mono") & """").WaitForExit()
         Put(Path.Combine(home, "Downloads/setup.zip"), 1000)
         Put(Path.Combine(home, "AppData/Local/Google/Chrome/User Data/Default/Cache/f_0001"), 2000)
         Put(Path.Combine(temp, "sub/x.tmp"), 300)
         Put(Path.Combine(temp, "neu.tmp"), 50, 0)
         Put(Path.Combine(home, "Documents/brief.doc"), 4000)
         SaveSetting(App, "OC_Acc", "Can_Clean", "") : SaveSetting(App, "OC_Acc", "Check_Clean", "")
-        RunProgram("oc14ext.exe", "/sysclean0", New Dictionary(Of String, String) From {{"HOME", home}, {"TMPDIR", temp}})
+        RunTool("/sysclean0", home, temp)
         Assert.Equal("3300", GetSetting(App, "OC_Acc", "Can_Clean"))
         Assert.Equal("1", GetSetting(App, "OC_Acc", "Check_Clean"))
     End Sub
@@ -38,7 +43,6 @@ Public Class CleanerTests
     <Fact>
     Sub CleanerCleansTheOldFilesOfTheHomeDrivesAreas()
         Dim home = NewDir(), temp = NewDir()
-        Process.Start("ln", "-s """ & Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono") & """ """ & Path.Combine(home, ".mono") & """").WaitForExit()
         Put(Path.Combine(home, "Downloads/setup.zip"), 1000000)
         Put(Path.Combine(temp, "alt.tmp"), 500000)
         Put(Path.Combine(temp, "neu.tmp"), 50, 0)
@@ -46,13 +50,12 @@ Public Class CleanerTests
         SaveSetting(App, "settings", "Bereinigen_List0", "012")
         SaveSetting(App, "settings", "Bereinigen_List", "")
         ShellOnPath()
-        RunProgram("oc14ext.exe", "/sysclean", New Dictionary(Of String, String) From {{"HOME", home}, {"TMPDIR", temp}},
-                   Sub()
-                       OnScreen("^Weiter$", True)
-                       OnScreen("^1.4 MB in 2 Dateien$")
-                       OnScreen("^Bereinigung jetzt durchf", True)
-                       OnScreen("^OK$", True)
-                   End Sub)
+        RunTool("/sysclean", home, temp, Sub()
+                                             OnScreen("^Weiter$", True)
+                                             OnScreen("^1.4 MB in 2 Dateien$")
+                                             OnScreen("^Bereinigung jetzt durchf", True)
+                                             OnScreen("^OK$", True)
+                                         End Sub)
         Assert.Empty(Directory.GetFiles(Path.Combine(home, "Downloads")))
         Assert.Equal({Path.Combine(temp, "neu.tmp")}, Directory.GetFiles(temp))
         Assert.Equal("", GetSetting(App, "timestamp", "bereinigen"))

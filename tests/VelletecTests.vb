@@ -108,6 +108,7 @@ Public Class VelletecTests
             Loaded(Sub(f)
                        f.WindowState = Windows.Forms.FormWindowState.Normal
                        Dim docs = VELLETEC.My.MyProject.Forms.Form3
+                       Dim press = New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0)
                        ' Each document is changed after the list was last open, then opened from it.
                        For Each name In {"eins.docx", "zwei.docx"}
                            Dim doc = Path.Combine(folder, name)
@@ -119,9 +120,9 @@ Public Class VelletecTests
                            OnNextDialog(Sub(d)
                                             listed = docs.ListView1.Items.Cast(Of Windows.Forms.ListViewItem)().Select(Function(i) i.Text).ToArray()
                                             If listed.Contains(doc) Then docs.ListView1.Items(Array.IndexOf(listed, doc)).Selected = True
-                                            Raise(docs.ListView1, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
+                                            Raise(docs.ListView1, "OnMouseDown", press)
                                         End Sub)
-                           Raise(f.Label5, "OnMouseDown", New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 5, 5, 0))
+                           Raise(f.Label5, "OnMouseDown", press)
                            Assert.Contains(doc, listed)
                            Assert.True(f.Enabled)
                            WaitFor(Function() Launched().Contains("explorer.exe " & doc))
