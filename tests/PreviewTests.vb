@@ -21,9 +21,9 @@ Public Class PreviewTests
     <Fact>
     Sub DocxGivesItsParagraphs()
         Dim text = Preview("brief.docx", "word/document.xml",
-            "<?xml version=""1.0"" encoding=""UTF-8""?><w:document><w:body><w:p><w:pPr><w:jc w:val=""left""/></w:pPr><w:r><w:t>Erste Zeile</w:t></w:r></w:p>" &
+            "<?xml version=""1.0"" encoding=""UTF-8""?><w:document><w:body><w:p><w:pPr><w:jc w:val=""left""/></w:pPr><w:r><w:t>Erste Zeile, mit Komma</w:t></w:r></w:p>" &
             "<w:p><w:pPr/><w:r><w:t>Grüße aus Köln</w:t></w:r></w:p></w:body></w:document>")
-        Assert.Equal({"Erste Zeile", "Grüße aus Köln"}, text.Trim().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries))
+        Assert.Equal({"Erste Zeile, mit Komma", "Grüße aus Köln"}, text.Trim().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries))
     End Sub
 
     <Fact>

@@ -74,8 +74,8 @@ Public Class Form1
 
         Else
             Do While Not EOF(1)
-                ' Eingabe, her an, an Variable Text2
-                Input(1, Text2)
+                ' Eine ganze Zeile an Variable Text2
+                Text2 = LineInput(1)
                 ' Datensatz anhängen.
                 Text1 = Text1 & Text2
                 If EOF(1) Then
