@@ -65,6 +65,10 @@ Public Class VelletecTests
                        f.readRSSFeed(url & "feed.xml")
                        Assert.Equal(f.Text, title())
                        Assert.Empty(f.Meldungen.Items)
+                       ' That read is over: it counts as no failure, and the next one runs.
+                       Assert.Equal("0", GetSetting(App, "temporary", "RSS_failed", "0"))
+                       f.readRSSFeed("")
+                       Assert.Equal("Noch kein RSS-Feed abonniert", f.Label1.Text)
                    End Sub)
         End Using
     End Sub
@@ -78,6 +82,12 @@ Public Class VelletecTests
                    Assert.DoesNotContain("(0.0 GB)", f.Label3.Text)
                    Assert.StartsWith("RAM: ", f.Label4.Text)
                    Assert.NotNull(f.Uhr.Image)
+                   ' Each tick's new clock image replaces the old one, which is freed.
+                   Dim old = f.Uhr.Image
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   f.Timer7_Tick(f, EventArgs.Empty)
+                   Assert.NotSame(old, f.Uhr.Image)
+                   Assert.Throws(Of ArgumentException)(Function() old.Width)
                End Sub)
     End Sub
 
@@ -177,6 +187,27 @@ Public Class VelletecTests
                    Assert.Equal({"Beispiel-Nachrichten", "Beispiel-Technik"}, titles)
                    Assert.Equal("http://127.0.0.1/feeds/technik.xml", GetSetting(App, "settings", "RSS_URL"))
                    WaitFor(Function() f.Label1.Text = "Technik: erste Meldung (1/2)")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SettingsKeepTheFeedWhenThePlaceholderStaysPicked()
+        SaveSetting(App, "settings", "RSS_URL", "http://127.0.0.1/feeds/technik.xml")
+        Loaded(Sub(f)
+                   f.WindowState = Windows.Forms.FormWindowState.Normal
+                   Dim settings = VELLETEC.My.MyProject.Forms.Form2
+                   ' Internet access is blocked: selecting an entry, the stored feed on opening too,
+                   ' gives a notice, and there is no list to pick from.
+                   OnNextDialog(Sub(notice)
+                                    OnNextDialog(Sub(d)
+                                                     OnNextDialog(Sub(m) m.Close())
+                                                     settings.ComboBox2.SelectedItem = "Interessante RSS-Feeds..."
+                                                     settings.Button1.PerformClick()
+                                                 End Sub)
+                                    notice.Close()
+                                End Sub)
+                   ClickLink(f.LinkLabel13)
+                   Assert.Equal("http://127.0.0.1/feeds/technik.xml", GetSetting(App, "settings", "RSS_URL"))
                End Sub)
     End Sub
 

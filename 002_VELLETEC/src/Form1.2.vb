@@ -21,6 +21,7 @@ Partial Public Class Form1
             Dim registry As RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
             ' DeleteValue throws when the value is absent; the error handler above swallows that.
             registry.DeleteValue("Operation Center Schnellzugriff")
+            registry.Close()
         End If
         Application.Exit()
     End Sub

@@ -67,6 +67,8 @@ Partial Public Class Form1
         ' The opt-out markers are matched case-insensitively anywhere in robots.txt.
         If InStr(filecontentNew, "#disallow_oc_rss_agent", CompareMethod.Text) > 0 Or InStr(filecontentNew, "#disallow_brisario_rss_agents", CompareMethod.Text) > 0 Then
             MsgBox("Der ausgewählte RSS-Feed kann seitens des Betreibers nicht in Operation Center angezeigt werden.", MsgBoxStyle.Critical, Me.Text)
+            DeleteSetting("Operation Center Platform", "temporary", "RSS_failed")
+            insideReadingFeed = 0
             Exit Sub
         End If
         Kill(WorkDir + "~rssfeed.tmp")
@@ -383,6 +385,9 @@ Weiter:
         Else
             linkEnde = InStr(z, filecontentNew, "</link>", CompareMethod.Text)
         End If
+        ' A link found only past this item's end belongs to the next item: this one has none.
+        If meldungenEnde > 0 And linkStart > meldungenEnde Then linkStart = 0
+        If linkStart = 0 Then linkEnde = 0
 
         link = Strings.Right(Strings.Left(filecontentNew, linkEnde), linkEnde - linkStart)
 

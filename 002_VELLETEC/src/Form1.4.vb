@@ -43,6 +43,7 @@ Partial Public Class Form1
         Else
             Dim autoRUNkey As RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
             autoRUNkey.SetValue("Operation Center Schnellzugriff", Chr(34) + System.Reflection.Assembly.GetEntryAssembly.Location + Chr(34))
+            autoRUNkey.Close()
         End If
 
         If GetSetting("Operation Center Platform", "settings", "VELLETEC_Left", My.Computer.Screen.WorkingArea.Left + My.Computer.Screen.WorkingArea.Width / 2 - Me.Width / 2) + Me.Width > My.Computer.Screen.Bounds.Width Or _
@@ -248,8 +249,8 @@ Partial Public Class Form1
             Panel1.BackColor = Color.FromArgb(gcR / 5, gcG / 5, gcB / 5)
         End If
 
-        PictureBox2.BackColor = Color.FromArgb(Panel1.BackColor.R * 1.4, Panel1.BackColor.G * 1.4, Panel1.BackColor.B * 1.4)
-        PictureBox3.BackColor = Color.FromArgb(Panel1.BackColor.R * 1.4, Panel1.BackColor.G * 1.4, Panel1.BackColor.B * 1.4)
+        PictureBox2.BackColor = Color.FromArgb(Math.Min(255, Panel1.BackColor.R * 1.4), Math.Min(255, Panel1.BackColor.G * 1.4), Math.Min(255, Panel1.BackColor.B * 1.4))
+        PictureBox3.BackColor = Color.FromArgb(Math.Min(255, Panel1.BackColor.R * 1.4), Math.Min(255, Panel1.BackColor.G * 1.4), Math.Min(255, Panel1.BackColor.B * 1.4))
 
 
         If GetSetting("Operation Center Platform", "settings", "fontart", 0) = 1 Then

@@ -171,38 +171,47 @@ doit:
         Dim ys As Double = Radius * (0.95 * Massstab) * Math.Cos(Second(Now) * PI / 30)
 
         If DrawMaxClockOnce = 0 Then
-            Using g As Graphics = Graphics.FromImage(b)
+            Using g As Graphics = Graphics.FromImage(b), p8 As New Pen(ClockColor, 8.0F), p6 As New Pen(ClockColor, 6.0F), p4 As New Pen(ClockColor, 4.0F)
                 g.Clear(Color.Transparent)
-                g.DrawEllipse(New Pen(ClockColor, 8.0F), New Rectangle(20, 20, 400, 400))
-                g.DrawLine(New Pen(ClockColor, 8.0F), MPx, MPy, CInt(MPx + xh), CInt(MPy - yh))
-                g.DrawLine(New Pen(ClockColor, 6.0F), MPx, MPy, CInt(MPx + xm), CInt(MPy - ym))
-                g.DrawLine(New Pen(ClockColor, 4.0F), MPx, MPy, CInt(MPx + xs), CInt(MPy - ys))
+                g.DrawEllipse(p8, New Rectangle(20, 20, 400, 400))
+                g.DrawLine(p8, MPx, MPy, CInt(MPx + xh), CInt(MPy - yh))
+                g.DrawLine(p6, MPx, MPy, CInt(MPx + xm), CInt(MPy - ym))
+                g.DrawLine(p4, MPx, MPy, CInt(MPx + xs), CInt(MPy - ys))
             End Using
 
         End If
 
         If windowMax = 1 Then
 
-            Using g As Graphics = Graphics.FromImage(b2)
+            Using g As Graphics = Graphics.FromImage(b2), p8 As New Pen(ClockColor2, 8.0F), p6 As New Pen(ClockColor2, 6.0F), p4 As New Pen(ClockColor2, 4.0F)
                 g.Clear(Color.Transparent)
-                g.DrawEllipse(New Pen(ClockColor2, 8.0F), New Rectangle(20, 20, 400, 400))
-                g.DrawLine(New Pen(ClockColor2, 8.0F), MPx, MPy, CInt(MPx + xh), CInt(MPy - yh))
-                g.DrawLine(New Pen(ClockColor2, 6.0F), MPx, MPy, CInt(MPx + xm), CInt(MPy - ym))
-                g.DrawLine(New Pen(ClockColor2, 4.0F), MPx, MPy, CInt(MPx + xs), CInt(MPy - ys))
+                g.DrawEllipse(p8, New Rectangle(20, 20, 400, 400))
+                g.DrawLine(p8, MPx, MPy, CInt(MPx + xh), CInt(MPy - yh))
+                g.DrawLine(p6, MPx, MPy, CInt(MPx + xm), CInt(MPy - ym))
+                g.DrawLine(p4, MPx, MPy, CInt(MPx + xs), CInt(MPy - ys))
             End Using
 
         End If
 
         ' When DrawMaxClockOnce is nonzero, the small clock keeps its old image for one tick, and
-        ' the flag is cleared so the next tick draws again.
+        ' the flag is cleared so the next tick draws again. A replaced image is disposed, unless
+        ' the small clock still shows it (the enlarged view starts with the small clock's image).
+        Dim oldImage As Image
         If DrawMaxClockOnce = 0 Then
-            Uhr.Image = b.Clone()
+            oldImage = Uhr.Image
+            Uhr.Image = b
+            If Not oldImage Is Nothing Then oldImage.Dispose()
         Else
             DrawMaxClockOnce = 0
+            b.Dispose()
         End If
 
         If windowMax = 1 Then
-            Form6.Uhr.Image = b2.Clone()
+            oldImage = Form6.Uhr.Image
+            Form6.Uhr.Image = b2
+            If Not oldImage Is Nothing And Not oldImage Is Uhr.Image Then oldImage.Dispose()
+        Else
+            b2.Dispose()
         End If
 
     End Sub 'Uhr

@@ -101,16 +101,17 @@ Public Class Form2
             Form1.WeltzeitRIO.Visible = False
             Form1.WeltzeitSYD.Visible = False
         End If
-        ' Empty text and the placeholder entry are stored exactly as they stand, without a scheme
-        ' prefix.
+        ' Empty text is stored as it stands, without a scheme prefix; the placeholder entry keeps
+        ' the stored feed.
         If ComboBox2.Text = "" Then GoTo 20
-        If ComboBox2.Text = "Interessante RSS-Feeds..." Then GoTo 20
+        If ComboBox2.Text = "Interessante RSS-Feeds..." Then GoTo 30
         If LCase(Microsoft.VisualBasic.Strings.Left(ComboBox2.Text, 7)) = "http://" Or LCase(Microsoft.VisualBasic.Strings.Left(ComboBox2.Text, 8)) = "https://" Then
         Else
             ComboBox2.Text = "http://" & ComboBox2.Text
         End If
 20:
         SaveSetting("Operation Center Platform", "settings", "RSS_URL", ComboBox2.Text)
+30:
         SaveSetting("Operation Center Platform", "settings", "RSS_next", TextBox2.Text)
         SaveSetting("Operation Center Platform", "settings", "RSS_refresh", ComboBox1.Text)
         Dim rsst As Integer

@@ -42,7 +42,8 @@ Public Class Form3
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         On Error Resume Next
         Dim i As Integer
-        For i = 0 To ListView2.Items.Count - 1
+        ' Backwards, so a removal does not skip the entry that moves into its place.
+        For i = ListView2.Items.Count - 1 To 0 Step -1
             ' Every 5 seconds, entries stamped more than 3600 seconds ago are removed, e.g. a
             ' stamp of 1000 goes once the clock passes 4600.
             If CLng(ListView2.Items(i).Text) + 3600 < CLng(Fix((DateTime.Now - New DateTime(1970, 1, 1, 0, 0, 0, 0)).TotalSeconds)) Then
@@ -100,6 +101,7 @@ Public Class Form3
         Me.Cursor = Cursors.WaitCursor
         Dim objIcon As Icon
         Dim objImages As New ImageList()
+        If Not ListView1.LargeImageList Is Nothing Then ListView1.LargeImageList.Dispose()
         ListView1.LargeImageList = objImages
         Dim i As Integer
         Dim doswitch As Integer

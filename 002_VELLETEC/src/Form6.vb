@@ -192,8 +192,8 @@ Public Class Form6
         End If
 
         'Uhr
-        Dim tt As New ToolTip()
-        ' A new ToolTip is created on every Timer1 run.
+        Static tt As New ToolTip()
+        ' One ToolTip serves every Timer1 run.
         tt.SetToolTip(Me.Uhr, "Aktuelle Zeit")
 
         ' These are the same image objects Form1 uses, not copies made here. Quit sets both to
@@ -208,10 +208,11 @@ Public Class Form6
             Form1.Opacity = 1 - (hVal / 100)
             Timer2.Enabled = True
             ' DoEvents keeps input flowing during the wait. A click here can start Quit before the
-            ' fade-in finishes, because quitting was reset above.
+            ' fade-in finishes, because quitting was reset above; the fade-in then stops.
             Do
                 My.Application.DoEvents()
             Loop Until Timer2.Enabled = False
+            If quitting = 1 Then Exit Sub
         Next
 
     End Sub
