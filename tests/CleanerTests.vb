@@ -46,13 +46,18 @@ Public Class CleanerTests
         Put(Path.Combine(home, "Downloads/setup.zip"), 1000000)
         Put(Path.Combine(temp, "alt.tmp"), 500000)
         Put(Path.Combine(temp, "neu.tmp"), 50, 0)
+        ' A 3 GB download (sparse): sizes past 2 GB add up.
+        Using big = File.Create(Path.Combine(home, "Downloads/image.iso"))
+            big.SetLength(3L << 30)
+        End Using
+        File.SetLastWriteTime(Path.Combine(home, "Downloads/image.iso"), Now.AddDays(-5))
         ' The program's own defaults: the home drive's three areas, no extensions.
         SaveSetting(App, "settings", "Bereinigen_List0", "012")
         SaveSetting(App, "settings", "Bereinigen_List", "")
         ShellOnPath()
         RunTool("/sysclean", home, temp, Sub()
                                              OnScreen("^Weiter$", True)
-                                             OnScreen("^1.4 MB in 2 Dateien$")
+                                             OnScreen("^3073.4 MB in 3 Dateien$")
                                              OnScreen("^Bereinigung jetzt durchf", True)
                                              OnScreen("^OK$", True)
                                          End Sub)
@@ -93,6 +98,9 @@ Public Class CleanerTests
     Sub RescueCopiesTheFilteredFilesOfADriveWithTheirFolders()
         Dim source = NewDir(), target = NewDir() & "/"
         Put(Path.Combine(source, "a.jpg"), 1200) : Put(Path.Combine(source, "sub/b.jpg"), 10) : Put(Path.Combine(source, "c.txt"), 10)
+        ' The target already holds a folder under the name of one file: that file cannot be saved.
+        Put(Path.Combine(source, "d.jpg"), 10)
+        Directory.CreateDirectory(target & "d.jpg")
         ' Under Mono a drive is a two-character root: the test's folder becomes the drive "/_".
         Process.Start("ln", "-sfn """ & source & """ /_").WaitForExit()
         Try
@@ -104,10 +112,11 @@ Public Class CleanerTests
                             rescue.TextBox1.Text = "*.jpg"
                             OnNextDialog(Sub(dialog)
                                              rescue.FolderBrowserDialog1.SelectedPath = target
+                                             OnNextDialog(Sub(question) question.DialogResult = Windows.Forms.DialogResult.Yes)
                                              dialog.DialogResult = Windows.Forms.DialogResult.OK
                                          End Sub)
                             ClickLink(rescue.LinkLabel3)
-                            Assert.Equal("Sicherung abgeschlossen.", rescue.Label4.Text)
+                            Assert.Equal("Sicherung abgeschlossen. Nicht alle Dateien konnten gesichert werden.", rescue.Label4.Text)
                             rescue.Close()
                         End Sub)
         Finally
@@ -115,6 +124,35 @@ Public Class CleanerTests
         End Try
         Assert.Equal({"a.jpg", "sub/b.jpg"}, Directory.GetFiles(target, "*", SearchOption.AllDirectories).Select(Function(f) f.Substring(target.Length)).OrderBy(Function(f) f))
         Assert.Equal(1200, New FileInfo(target & "a.jpg").Length)
+    End Sub
+
+    ' A drive plugged in: a small ext4 image mounted below /mnt.
+    Private Shared Function Plug() As String
+        Dim image = Path.Combine(NewDir(), "stick.img"), mount = "/mnt/octest_" & Guid.NewGuid().ToString("N")
+        Process.Start("sh", "-c ""truncate -s 8M " & image & " && mkfs.ext4 -q " & image & " && mkdir " & mount & " && mount -o loop " & image & " " & mount & """").WaitForExit()
+        Return mount
+    End Function
+
+    <Fact>
+    Sub RescueKeepsTheChosenDriveWhenADriveIsAdded()
+        Dim mounts As New List(Of String) From {Plug()}
+        Try
+            OnOwnThread(Sub()
+                            StartTool("/datenrettung")
+                            Dim drives = Tools.Form9.ComboBox1
+                            drives.SelectedIndex = drives.Items.Count - 1
+                            Dim chosen = drives.Text, count = drives.Items.Count
+                            mounts.Add(Plug())
+                            WaitFor(Function() drives.Items.Count > count)
+                            Assert.Equal(chosen, drives.Text)
+                            Tools.Form9.Close()
+                        End Sub)
+        Finally
+            For Each m In mounts
+                Process.Start("umount", m).WaitForExit()
+                Directory.Delete(m)
+            Next
+        End Try
     End Sub
 
 End Class

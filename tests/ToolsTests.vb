@@ -51,6 +51,18 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Sub SnippetFileWithoutItsHeaderIsKept()
+        Directory.CreateDirectory(Work & "User")
+        File.WriteAllLines(Work & "User/Textbausteine.ls", {"Mit freundlichen Grüßen", "Hochachtungsvoll"})
+        OnOwnThread(Sub()
+                        StartTool("/textbausteine")
+                        Assert.Empty(Tools.Form13.ListView1.Items)
+                        Tools.Form13.Close()
+                    End Sub)
+        Assert.Equal({"Mit freundlichen Grüßen", "Hochachtungsvoll"}, File.ReadAllLines(Work & "User/Textbausteine.ls"))
+    End Sub
+
+    <Fact>
     Sub NotesAreSavedOnClose()
         OnOwnThread(Sub()
                         StartTool("/notizzettel")
@@ -67,7 +79,7 @@ Public Class ToolsTests
     Sub DownloadsFetchTheUrlsAndRefuseFtp()
         Dim url As String = Nothing
         Dim target = NewDir() & "/"
-        Using server = Serve(New Dictionary(Of String, String) From {{"/a.txt", "erste"}, {"/b.txt", "zweite"}}, url)
+        Using server = Serve(New Dictionary(Of String, String) From {{"/a.txt", "erste"}, {"/b.txt", "zweite"}, {"/d.txt", "vierte"}}, url)
             OnOwnThread(Sub()
                             StartTool("/download")
                             Dim f = Tools.Form16
@@ -80,11 +92,28 @@ Public Class ToolsTests
                             f.TextBox1.Text = url & "a.txt" & vbCrLf & url & "b.txt"
                             ClickLink(f.LinkLabel3)
                             Assert.Equal({"abgeschlossen", "abgeschlossen"}, {f.ListView1.Items(0).SubItems(1).Text, f.ListView1.Items(1).SubItems(1).Text})
+                            ' A folder typed without its closing separator, an address with a query,
+                            ' a blank line, and a mistyped address under the name of a file already
+                            ' in the folder.
+                            File.WriteAllText(target & "c.txt", "alt")
+                            f.TextBox2.Text = target.TrimEnd("/"c)
+                            f.TextBox1.Text = url & "d.txt?x=1" & vbCrLf & vbCrLf & "127.0.0.1:99999/c.txt"
+                            Dim failed As Func(Of String) = Nothing
+                            OnNextDialog(Sub(question)
+                                             failed = OnNextDialog(Sub(d) d.Close())
+                                             question.DialogResult = Windows.Forms.DialogResult.Yes
+                                         End Sub)
+                            ClickLink(f.LinkLabel3)
+                            Assert.Equal(f.Text, failed())
+                            Assert.Equal({"abgeschlossen", "fehlgeschlagen"}, {f.ListView1.Items(0).SubItems(1).Text, f.ListView1.Items(1).SubItems(1).Text})
                             f.Close()
                         End Sub)
         End Using
         Assert.Equal("erste", File.ReadAllText(target & "a.txt"))
         Assert.Equal("zweite", File.ReadAllText(target & "b.txt"))
+        Assert.Equal("vierte", File.ReadAllText(target & "d.txt"))
+        Assert.Equal({"a.txt", "b.txt", "c.txt", "d.txt"}, Directory.GetFiles(target).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+        Assert.Equal("alt", File.ReadAllText(target & "c.txt"))
     End Sub
 
     <Fact>
@@ -137,9 +166,11 @@ Public Class ToolsTests
 
     <Fact>
     Sub SecondStartInTheSameMinuteQuits()
+        SaveSetting(App, "settings", "notizzettel", "Merken")
         SaveSetting(App, "timestamp", "notizen", Left(TimeString, 5))
         RunProgram("oc14ext.exe", "/notizzettel")
         Assert.Equal(Left(TimeString, 5), GetSetting(App, "timestamp", "notizen"))
+        Assert.Equal("Merken", GetSetting(App, "settings", "notizzettel"))
     End Sub
 
 End Class

@@ -1,16 +1,24 @@
 Public Class Form13
     Dim WorkDir As String
+    ''' <summary>
+    ''' Set when an existing snippet file could not be read, so closing does not overwrite it.
+    ''' </summary>
+    Dim keepFile As Boolean
     Private Sub Form13_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         On Error Resume Next
         ' The whole file is rewritten: a header line, then one snippet per line from the hidden
-        ' second column, with line breaks stored as the literal text "\n".
+        ' second column, with line breaks stored as the literal text "\n". A file this window
+        ' did not read, or a window that quit at load, leaves it as it is.
+        If keepFile Or lastTS0 = 1 Then GoTo 5
+        Err.Clear()
         FileOpen(1, WorkDir & "User\Textbausteine.ls", OpenMode.Output)
         PrintLine(1, "#Operation Center Platform -- Editor")
         For ctr As Integer = 0 To ListView1.Items.Count - 1
             PrintLine(1, ListView1.Items.Item(ctr).SubItems(1).Text)
         Next ctr
         FileClose(1)
-
+        If Err.Number <> 0 Then MsgBox("Die Textbausteine konnten nicht gespeichert werden.", MsgBoxStyle.Critical, Me.Text)
+5:
         Timer1.Enabled = False
         ' The timestamp is removed only when this window owned it, so a new window can open within
         ' the same minute.
@@ -24,8 +32,9 @@ Public Class Form13
 
     Private Sub Form13_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         On Error Resume Next
-        ' Bounds are not saved while minimized, since they are not the restored ones.
-        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+        ' Bounds are not saved while minimized, since they are not the restored ones, nor by a
+        ' window that quit at load.
+        If Me.WindowState = FormWindowState.Minimized Or lastTS0 = 1 Then Exit Sub
         SaveSetting("Operation Center Platform", "settings", "textbausteine_l", Me.Left)
         SaveSetting("Operation Center Platform", "settings", "textbausteine_t", Me.Top)
         SaveSetting("Operation Center Platform", "settings", "textbausteine_w", Me.Width)
@@ -53,9 +62,11 @@ Public Class Form13
         FileOpen(1, WorkDir & "User\Textbausteine.ls", OpenMode.Input)
         Dim C As String
         C = LineInput(1)
-        ' A file whose first line is not this header is read no further and the list stays empty.
+        ' A file whose first line is not this header is read no further and the list stays empty;
+        ' such a file, if it exists, is kept.
         If C = "#Operation Center Platform -- Editor" Then
         Else
+            keepFile = My.Computer.FileSystem.FileExists(WorkDir & "User\Textbausteine.ls")
             GoTo 10
         End If
 
@@ -101,7 +112,7 @@ Public Class Form13
             DeleteSetting("Operation Center Platform", "settings", "textbausteine_l")
             DeleteSetting("Operation Center Platform", "settings", "textbausteine_w")
         End If
-        If Me.Top + Me.Height > My.Computer.Screen.Bounds.Height - Me.Height / 10 Then
+        If Me.Top > My.Computer.Screen.Bounds.Height - Me.Height / 10 Then
             DeleteSetting("Operation Center Platform", "settings", "textbausteine_t")
             DeleteSetting("Operation Center Platform", "settings", "textbausteine_h")
         End If
@@ -141,6 +152,7 @@ Public Class Form13
  
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error Resume Next
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
         If ListView1.SelectedItems.Item(0).Text = "" Then Exit Sub
         Form14.Close()
 

@@ -8,6 +8,8 @@ Public Class Form15
         ' below.
         Timer2.Enabled = False
         Timer3.Enabled = False
+        ' A copy that quit at startup loaded no notes and no bounds, so it saves none.
+        If lastTS0 = 1 Then GoTo 11
         SaveSetting("Operation Center Platform", "settings", "notizzettel", TextBox1.Text)
         SaveSetting("Operation Center Platform", "settings", "notizzettel2", TextBox2.Text)
         SaveSetting("Operation Center Platform", "settings", "notizzettel3", TextBox3.Text)
@@ -50,7 +52,7 @@ Public Class Form15
         If (Me.Left + Me.Width) < Me.Width / 10 Then DeleteSetting("Operation Center Platform", "settings", "notewindow_left") : DeleteSetting("Operation Center Platform", "settings", "notewindow_width")
         If (Me.Top + Me.Height) < Me.Height / 10 Then DeleteSetting("Operation Center Platform", "settings", "notewindow_top") : DeleteSetting("Operation Center Platform", "settings", "notewindow_height")
         If Me.Left > Screen.PrimaryScreen.Bounds.Width - Me.Width / 10 Then DeleteSetting("Operation Center Platform", "settings", "notewindow_left") : DeleteSetting("Operation Center Platform", "settings", "notewindow_width")
-        If (Me.Top + Me.Height) > Screen.PrimaryScreen.Bounds.Height - Me.Height / 10 Then DeleteSetting("Operation Center Platform", "settings", "notewindow_top") : DeleteSetting("Operation Center Platform", "settings", "notewindow_height")
+        If Me.Top > Screen.PrimaryScreen.Bounds.Height - Me.Height / 10 Then DeleteSetting("Operation Center Platform", "settings", "notewindow_top") : DeleteSetting("Operation Center Platform", "settings", "notewindow_height")
         ' Read again after any deletions. Missing values centre the window on the primary screen.
         Me.Left = GetSetting("Operation Center Platform", "settings", "notewindow_left", Screen.PrimaryScreen.Bounds.Width / 2 - Me.Width / 2)
         Me.Top = GetSetting("Operation Center Platform", "settings", "notewindow_top", Screen.PrimaryScreen.Bounds.Height / 2 - Me.Height / 2)

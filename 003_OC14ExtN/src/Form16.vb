@@ -192,22 +192,28 @@ Public Class Form16
         Timer2.Enabled = False
         Timer2.Enabled = True
         Dim Fehlgeschlagen = 0
+        ' Blank lines have no row in the list, so each URL's row is counted apart from its line.
+        Dim Zeile As Integer = -1
         For I = 1 To 10
             If URL(I) = "" Then
                 Continue For
             End If
+            Zeile = Zeile + 1
             Dim Dateiname, Temp1 As String
             Dateiname = ""
-            For J = Len(URL(I)) To 1 Step -1
-                Temp1 = Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(URL(I), J), 1)
+            ' The file name is the last part of the address without its query, or of the folder
+            ' the address ends in.
+            Dim Adresse As String = Split(URL(I), "?")(0).TrimEnd("/"c)
+            For J = Len(Adresse) To 1 Step -1
+                Temp1 = Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(Adresse, J), 1)
                 If Temp1 = "/" Then
-                    Dateiname = Microsoft.VisualBasic.Right(URL(I), Len(URL(I)) - J)
+                    Dateiname = Microsoft.VisualBasic.Right(Adresse, Len(Adresse) - J)
                     Exit For
                 End If
             Next
 5:          Dim Abbuch As Integer
             Abbuch = 0
-            ListView1.Items(I - 1).SubItems(1).Text = "Download läuft"
+            ListView1.Items(Zeile).SubItems(1).Text = "Download läuft"
             Dim Free As Long = 0
             For Each dr In System.IO.DriveInfo.GetDrives()
                 ' Matches the drive by its first two characters, such as "C:". A drive with no
@@ -234,17 +240,20 @@ Public Class Form16
                 CachingAddition = "?nocaching_parameter=" + (Now.Second * 16 + Now.Millisecond * 32 + Now.Minute * 64 + Now.Hour * 128 + Now.Day * 256 + Now.Year * 512 + Now.Month * 1024).ToString()
             End If
             ' Mono's progress dialog for DownloadFile fails to build, so it is shown only on .NET. The
-            ' connection timeout is in milliseconds: 10 s.
-            My.Computer.Network.DownloadFile(URL(I) + CachingAddition, TextBox2.Text + Dateiname, "", "", Type.GetType("Mono.Runtime") Is Nothing, 10000, True, Abbuch = 1)
+            ' connection timeout is in milliseconds: 10 s. Cancelling in the dialog raises
+            ' OperationCanceledException.
+            Err.Clear()
+            My.Computer.Network.DownloadFile(URL(I) + CachingAddition, Temp + Dateiname, "", "", Type.GetType("Mono.Runtime") Is Nothing, 10000, True, FileIO.UICancelOption.ThrowException)
+            If TypeOf Err.GetException() Is OperationCanceledException Then Abbuch = 1
             If Abbuch = 1 Then
-                ListView1.Items(I - 1).SubItems(1).Text = "abgebrochen"
+                ListView1.Items(Zeile).SubItems(1).Text = "abgebrochen"
                 GoTo 20
             Else
-                ' Success is judged only by whether the file exists after the call.
-                If System.IO.File.Exists(TextBox2.Text + Dateiname) Then
-                    ListView1.Items(I - 1).SubItems(1).Text = "abgeschlossen"
+                ' Success is a download without error whose file exists after the call.
+                If Err.Number = 0 And System.IO.File.Exists(Temp + Dateiname) Then
+                    ListView1.Items(Zeile).SubItems(1).Text = "abgeschlossen"
                 Else
-                    ListView1.Items(I - 1).SubItems(1).Text = "fehlgeschlagen"
+                    ListView1.Items(Zeile).SubItems(1).Text = "fehlgeschlagen"
                     Fehlgeschlagen = 1
                 End If
             End If

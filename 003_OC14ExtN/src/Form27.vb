@@ -5,7 +5,8 @@ Public Class Form27
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         On Error Resume Next
 
-        If WebBrowser1.Url.ToString = URLtoCall Then
+        ' The page itself, not a frame of it, has loaded, wherever it was redirected.
+        If e.Url.ToString = WebBrowser1.Url.ToString Then
             Dim str As Integer = 0
             ' The marker is matched case-insensitively.
             str = InStr(WebBrowser1.DocumentText, "#OC_Platform", vbTextCompare)

@@ -226,6 +226,7 @@ Public Class Form4
         Timer1.Enabled = False
         If CheckedListBox1.CheckedItems.Count = 0 Then
             MsgBox("Sie müssen mindestens eine Option zum Bereinigen auswählen.", MsgBoxStyle.Information, Me.Text)
+            Timer1.Enabled = True
             Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
@@ -279,7 +280,7 @@ Public Class Form4
         ' The folder searches run first, then one search over the whole drive root for the chosen
         ' extensions.
         If lookBrowserCaches = 1 Or lookDownloads = 1 Or lookTempFolder = 1 Then Analysieren()
-        If lookGeneral = 1 Then
+        If lookGeneral = 1 And abbruch = 0 Then
             ' Durchsuche Laufwerk
             Form3.CancelSearch.Text = "0"
             ' CancelSearch is reset to "0" before the search starts. Otherwise a cancel left from
@@ -306,6 +307,7 @@ Public Class Form4
             Me.CancelButton = Button5
             Me.AcceptButton = LinkLabel1
             Panel1.Visible = True
+            Timer1.Enabled = True
             Me.Cursor = Cursors.Arrow
             Exit Sub
         Else
@@ -491,7 +493,7 @@ Public Class Form4
         If LCase(Command) = "/sysclean0" Then ' wird in dieser Version praktisch nicht verwendet
             ' Erhebung statistischer Daten
 
-            Dim lenSum, lenFile As Integer
+            Dim lenSum, lenFile As Long
             lenSum = 0
             lenFile = 0
             ' The silent mode records the total size of checked entries in OC_Acc\Can_Clean, sets
@@ -606,8 +608,8 @@ Public Class Form4
         Panel3.Visible = False
         Panel5.Visible = True
         Me.Refresh()
-        Dim bytesCleaningStart As Integer = 0
-        Dim bytesCleaningEnd As Integer = 0
+        Dim bytesCleaningStart As Long = 0
+        Dim bytesCleaningEnd As Long = 0
         Dim lenEach As Object = 0
 
         ' The cleaner reads its work list from workdir\~cleaning.tmp, one full path per checked
@@ -633,8 +635,12 @@ Public Class Form4
         Dim steps As Integer = 0
         Do
             ' The "cleaning" flag was deleted just before the cleaner started, so this loop ends
-            ' only when that process writes "1" back. Until then this handler does not return.
+            ' when that process writes "1" back, or when the window is closed. It polls every
+            ' 100 ms and keeps the window responsive meanwhile.
             If GetSetting("Operation Center Platform", "OC_Acc", "cleaning", "") = "1" Then Exit Do
+            My.Application.DoEvents()
+            If abbruch = 1 Then Exit Do
+            Threading.Thread.Sleep(100)
         Loop
         ' Aufräumen, Ergebnis ermitteln und ausgeben
 
@@ -666,6 +672,7 @@ Public Class Form4
         CheckedListBox2.Items.Clear()
         Panel3.Visible = False
         Panel1.Visible = True
+        Timer1.Enabled = True
         Me.CancelButton = Button5
         Me.AcceptButton = LinkLabel1
         Me.MaximizeBox = False
@@ -703,7 +710,7 @@ Public Class Form4
 
     Sub updateStatus()
         On Error Resume Next
-        Dim lenSum, lenFile As Integer
+        Dim lenSum, lenFile As Long
         Dim ansProg As String
         lenSum = 0
         lenFile = 0

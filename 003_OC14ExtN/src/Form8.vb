@@ -77,6 +77,7 @@ Public Class Form8
         End If
 
         PictureBox1.Image = Image.FromFile(uritp)
+        If PictureBox1.Image Is Nothing Then MsgBox("Es trat ein Fehler auf.", vbCritical, "Drucken") : End
 
         DeleteSetting("Operation Center Platform", "OC_Acc", "printimg")
         DeleteSetting("Operation Center Platform", "OC_Acc", "md5_param")

@@ -117,7 +117,10 @@ Public Class Form9
             Exit Sub
         End If
 
+        ' The chosen drive stays chosen while it is still there.
+        str1 = ComboBox1.Text
         EinlesenLaufwerke()
+        ComboBox1.Text = str1
 
     End Sub
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
@@ -228,6 +231,7 @@ Public Class Form9
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         On Error Resume Next
+        Dim Fehler As Integer = 0
 
         If ListView1.SelectedItems.Count = 0 Then
             MsgBox("Sie müssen mindestens eine Datei auswählen.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Datenrettungs-Assistent")
@@ -294,8 +298,12 @@ Public Class Form9
                 ' to files over 500,000,000 bytes. Those entries are skipped without opening any
                 ' stream.
                 If Microsoft.VisualBasic.Right(Auftrag, 25) = "[Sicherung nicht möglich]" Then GoTo Abbruchpruefung
+                ' A file that cannot be opened, or whose copy cannot be created, is not saved.
+                Err.Clear()
                 Dim PruefFaehigeDatenQuelle As New System.IO.FileStream(Auftrag, IO.FileMode.Open, System.IO.FileAccess.Read)
+                If Err.Number <> 0 Then Fehler = 1 : GoTo Abbruchpruefung
                 Dim PruefFaehigeDatenZiel As New System.IO.FileStream(IDP & ListView1.SelectedItems.Item(int5).Text, IO.FileMode.Create)
+                If Err.Number <> 0 Then Fehler = 1 : PruefFaehigeDatenQuelle.Close() : GoTo Abbruchpruefung
 
 
                 Dim GesamteDatengroesse As Long
@@ -397,6 +405,7 @@ Abbruchpruefung:
         End If
 
         Label4.Text = "Sicherung abgeschlossen."
+        If Fehler = 1 Then Label4.Text = "Sicherung abgeschlossen. Nicht alle Dateien konnten gesichert werden."
         LinkLabel2.Text = "Weiter"
 
         If Form1.Timer3.Enabled = False Then
@@ -487,6 +496,7 @@ Abbruchpruefung:
         Dim int3 As Integer
         Dim str2 As String
         Dim OrdnerAttribut
+        Dim Fehler As Integer = 0
         If CheckBox1.Checked Then
             For int2 = 1 To Len(TextBox1.Text)
                 ' The spec handed to Form3 is terminated with ";", so the filter itself must not
@@ -599,7 +609,7 @@ VerzeichnisAnlegen:
                             If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(str21, int51), 1) = "\" Then
                                 MkDir(Cursu & Microsoft.VisualBasic.Left(str21, int51))
                                 OrdnerAttribut = 0
-                                OrdnerAttribut = GetAttr(Microsoft.VisualBasic.Left(ComboBox1.Text, 3) & Microsoft.VisualBasic.Left(str21, int51))
+                                OrdnerAttribut = GetAttr(Microsoft.VisualBasic.Left(ComboBox1.Text, 2) & "\" & Microsoft.VisualBasic.Left(str21, int51))
                             End If
                             ' 16 is the directory attribute flag, which SetAttr does not accept.
                             ' Subtracting it copies only the source folder's other flags.
@@ -608,8 +618,12 @@ VerzeichnisAnlegen:
                         lastMkDir = str21
                     End If
 
+                    ' A file that cannot be opened, or whose copy cannot be created, is not saved.
+                    Err.Clear()
                     Dim PruefFaehigeDatenQuelle As New System.IO.FileStream(str2, IO.FileMode.Open, System.IO.FileAccess.Read)
+                    If Err.Number <> 0 Then Fehler = 1 : GoTo NaechsteDatei
                     Dim PruefFaehigeDatenZiel As New System.IO.FileStream(Cursu & Microsoft.VisualBasic.Right(str2, Len(str2) - 3), IO.FileMode.Create)
+                    If Err.Number <> 0 Then Fehler = 1 : PruefFaehigeDatenQuelle.Close() : GoTo NaechsteDatei
 
 
                     Dim GesamteDatengroesse As Long
@@ -654,11 +668,14 @@ Schlussroutine:
                 End If
 NaechsteDatei:
             Loop
+        Else
+            Exit Sub
         End If
 
 
         FileClose(9)
         Label4.Text = "Sicherung abgeschlossen."
+        If Fehler = 1 Then Label4.Text = "Sicherung abgeschlossen. Nicht alle Dateien konnten gesichert werden."
         LinkLabel2.Text = "Weiter"
         Me.Cursor = Cursors.Arrow
 

@@ -36,8 +36,8 @@ Public Class PrintHandler
         On Error Resume Next
         ' Reset so each print job begins at the first character.
         LastPos = 0
-        DocumentToPrint.DefaultPageSettings = Form8.PageSetupDialog1.PageSettings
-        DocumentToPrint.Print()
+        Me.PrintDocument.DefaultPageSettings = Form8.PageSetupDialog1.PageSettings
+        Me.PrintDocument.Print()
     End Sub
 
     ReadOnly Property PrintDocument() As PrintDocument
@@ -59,7 +59,7 @@ Public Class PrintHandler
         C.StartPos = LastPos
         C.EndPos = Me.TextLength
         C.hDCa = e.Graphics.GetHdc
-        C.hDCb = e.Graphics.GetHdc
+        C.hDCb = C.hDCa
 
         ' Bounds are in hundredths of an inch but the message expects twips, so multiply by 14.4.
         ' For example, 100 (one inch) becomes 1440.
@@ -85,7 +85,7 @@ Public Class PrintHandler
         ' and the result is the index of the first character that did not fit.
         Dim Result As IntPtr = SendMessage(Me.Handle, &H439, wAparam, wAptr)
         Marshal.FreeCoTaskMem(wAptr)
-        e.Graphics.ReleaseHdc(e.Graphics.GetHdc)
+        e.Graphics.ReleaseHdc(C.hDCa)
         ' The next page resumes at this index. Pages continue while it is before the end of the
         ' text.
         LastPos = Result.ToInt32
