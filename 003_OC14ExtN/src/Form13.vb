@@ -1,7 +1,7 @@
 Public Class Form13
     Dim WorkDir As String
     ''' <summary>
-    ''' Set when an existing snippet file could not be read, so closing does not overwrite it.
+    ''' Set when a snippet file with content could not be read, so closing does not overwrite it.
     ''' </summary>
     Dim keepFile As Boolean
     Private Sub Form13_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -63,10 +63,10 @@ Public Class Form13
         Dim C As String
         C = LineInput(1)
         ' A file whose first line is not this header is read no further and the list stays empty;
-        ' such a file, if it exists, is kept.
+        ' such a file, unless missing or empty, is kept.
         If C = "#Operation Center Platform -- Editor" Then
         Else
-            keepFile = My.Computer.FileSystem.FileExists(WorkDir & "User\Textbausteine.ls")
+            keepFile = FileLen(WorkDir & "User\Textbausteine.ls") > 0
             GoTo 10
         End If
 
