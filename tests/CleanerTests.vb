@@ -13,9 +13,12 @@ Public Class CleanerTests
         SaveSetting(App, "settings", "Bereinigen_Op2", "1")
     End Sub
 
-    Private Shared Sub Put(file1 As String, bytes As Integer, Optional daysOld As Integer = 5)
+    Private Shared Sub Put(file1 As String, bytes As Long, Optional daysOld As Integer = 5)
         Directory.CreateDirectory(Path.GetDirectoryName(file1))
-        File.WriteAllBytes(file1, New Byte(bytes - 1) {})
+        ' Zero bytes of the given length (sparse, so a file of gigabytes takes no room).
+        Using f = File.Create(file1)
+            f.SetLength(bytes)
+        End Using
         File.SetLastWriteTime(file1, Now.AddDays(-daysOld))
     End Sub
 
@@ -46,11 +49,8 @@ Public Class CleanerTests
         Put(Path.Combine(home, "Downloads/setup.zip"), 1000000)
         Put(Path.Combine(temp, "alt.tmp"), 500000)
         Put(Path.Combine(temp, "neu.tmp"), 50, 0)
-        ' A 3 GB download (sparse): sizes past 2 GB add up.
-        Using big = File.Create(Path.Combine(home, "Downloads/image.iso"))
-            big.SetLength(3L << 30)
-        End Using
-        File.SetLastWriteTime(Path.Combine(home, "Downloads/image.iso"), Now.AddDays(-5))
+        ' A 3 GB download: sizes past 2 GB add up.
+        Put(Path.Combine(home, "Downloads/image.iso"), 3L << 30)
         ' The program's own defaults: the home drive's three areas, no extensions.
         SaveSetting(App, "settings", "Bereinigen_List0", "012")
         SaveSetting(App, "settings", "Bereinigen_List", "")
