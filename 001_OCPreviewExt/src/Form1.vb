@@ -3,8 +3,8 @@ Imports System.IO.Compression
 Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim Text1 As String
-        Dim Text2 As String
+        Dim XmlText As String
+        Dim XmlLine As String
         Dim Folder As String
         Dim Strich As Integer
         Dim LoadFromTemp As String
@@ -67,20 +67,20 @@ Public Class Form1
         End If
 
 
-        ' Lesen der Datei (Text1 -> Text2)
-        Text2 = ""
+        ' Lesen der Datei (XmlLine -> XmlText)
+        XmlLine = ""
         FileOpen(1, Folder & LoadFromTemp, OpenMode.Input)
         If EOF(1) Then    ' Prüfen auf Ende der Datei.
 
         Else
             Do While Not EOF(1)
-                ' Eine ganze Zeile an Variable Text2
-                Text2 = LineInput(1)
+                ' Eine ganze Zeile an Variable XmlLine
+                XmlLine = LineInput(1)
                 ' Datensatz anhängen.
-                Text1 = Text1 & Text2
+                XmlText = XmlText & XmlLine
                 If EOF(1) Then
                 Else
-                    Text1 = Text1 & vbCrLf
+                    XmlText = XmlText & vbCrLf
                 End If
 
             Loop
@@ -88,13 +88,13 @@ Public Class Form1
 5:
         FileClose(1)
 
-        Text1 = Strings.Left(Text1, 32000)
+        XmlText = Strings.Left(XmlText, 32000)
         ' Paragraph openings become "[break]" in front of the tag, so the marker survives tag
         ' stripping and is turned into a line break further down.
-        Text1 = Text1.Replace("<w:pPr", "[break]<")
-        Text1 = Text1.Replace("<text:p", "[break]<")
+        XmlText = XmlText.Replace("<w:pPr", "[break]<")
+        XmlText = XmlText.Replace("<text:p", "[break]<")
         ' The space keeps the text of adjacent spans from running together.
-        Text1 = Text1.Replace("<text:span", " <text:span")
+        XmlText = XmlText.Replace("<text:span", " <text:span")
 
         RemoveTags = 0
 
@@ -103,15 +103,15 @@ Public Class Form1
         Strich = 0
 
         OrgTxt = ""
-        For LenVon = 1 To Len(Text1)
-            If Strings.Right(Strings.Left(Text1, LenVon), 1) = "<" Then
+        For LenVon = 1 To Len(XmlText)
+            If Strings.Right(Strings.Left(XmlText, LenVon), 1) = "<" Then
                 RemoveTags = 1
             Else
-                If Strings.Right(Strings.Left(Text1, LenVon), 1) = ">" Then
+                If Strings.Right(Strings.Left(XmlText, LenVon), 1) = ">" Then
                     RemoveTags = 0
                 Else
                     If RemoveTags = 0 Then
-                        OrgTxt = OrgTxt & Strings.Right(Strings.Left(Text1, LenVon), 1)
+                        OrgTxt = OrgTxt & Strings.Right(Strings.Left(XmlText, LenVon), 1)
                     End If
                 End If
             End If
@@ -130,7 +130,7 @@ Public Class Form1
             End If
             ' The preview is capped at 2048 * 3 = 6144 characters.
             If Len(OrgTxt) >= (2048 * 3) Then
-                If Len(Text1) > (2048 * 3) Then
+                If Len(XmlText) > (2048 * 3) Then
                     OrgTxt = OrgTxt & "..." & vbNewLine & "[Vorschau endet hier]"
                     Strich = 1
                 End If
