@@ -7,7 +7,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Disable Warning BC42105 ' Funktionsende ohne Wertrückgabe
-#Disable Warning BC42105 ' Funktionsende ohne Wertrückgabe
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Programm Start
 
@@ -17,17 +16,17 @@ Partial Public Class Form1
 
         checkRun()
 
-        Dim MakeCopy As Integer
-        MakeCopy = 1
+        Dim secondsWaited As Integer
+        secondsWaited = 1
 
-        While MakeCopy <= 7
-            Dim ms As Integer
-            ms = Now.Second
+        While secondsWaited <= 7
+            Dim startSecond As Integer
+            startSecond = Now.Second
 
-            While ms = Now.Second
+            While startSecond = Now.Second
                 My.Application.DoEvents()
             End While
-            MakeCopy = MakeCopy + 1
+            secondsWaited = secondsWaited + 1
         End While
 
         Form3.initForm()
@@ -145,7 +144,7 @@ Partial Public Class Form1
 
         End If
 
-        Dim ms2 As Integer = GetSetting("Operation Center Platform", "settings", "RSS_next", 5)
+        Dim nextSeconds As Integer = GetSetting("Operation Center Platform", "settings", "RSS_next", 5)
 
         gcR = GetSetting("Operation Center Platform", "settings", "gui_colorR", 248)
         gcG = GetSetting("Operation Center Platform", "settings", "gui_colorG", 248)
@@ -301,7 +300,7 @@ Partial Public Class Form1
 
         PictureBox3.Top = Panel1.Height - 1
 
-        Timer2.Interval = ms2 * 1000
+        Timer2.Interval = nextSeconds * 1000
         Timer1.Enabled = True : Timer4.Enabled = True
 
 
@@ -339,11 +338,8 @@ Partial Public Class Form1
 
         Timer8_Tick(Me, e)
 
-        Dim output As Integer = 0
-
         If GetSetting("Operation Center Platform", "settings", "VELLETEC1st_run", 1) = 1 Then
 
-            output = 1
             SaveSetting("Operation Center Platform", "settings", "VELLETEC1st_run", 0)
 
             Exit Sub
