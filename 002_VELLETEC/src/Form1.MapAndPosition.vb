@@ -3,8 +3,6 @@ Partial Public Class Form1
 
     Private WorkDir As Object
 
-    Private Property e As System.EventArgs
-
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         ' Under On Error Resume Next, a failing statement is skipped and the handler carries on
@@ -138,7 +136,7 @@ Partial Public Class Form1
             Form6.WeltzeitPEK.Visible = True
             Form6.WeltzeitRIO.Visible = True
             Form6.WeltzeitSYD.Visible = True
-            Timer6_Tick(Me, e)
+            Timer6_Tick(Me, EventArgs.Empty)
         Else
             Form6.WeltzeitANC.Visible = False
             Form6.WeltzeitKAP.Visible = False
@@ -206,7 +204,7 @@ Partial Public Class Form1
 
         DrawMaxClockOnce = 1
 
-        Timer7_Tick(Me, e)
+        Timer7_Tick(Me, EventArgs.Empty)
 
         Form6.Label1.Cursor = Label1.Cursor
 
