@@ -40,58 +40,40 @@ Partial Public Class Form1
 
 doit:
 
-        Dim utcTime As DateTime = New DateTime()
+        Dim utcTime As DateTime = Now.ToUniversalTime()
 
-        utcTime = Now.ToUniversalTime()
-
-        Dim tzi1 As TimeZoneInfo
-        Dim tzi2 As TimeZoneInfo
-        Dim tzi3 As TimeZoneInfo
-        Dim tzi4 As TimeZoneInfo
-        Dim tzi5 As TimeZoneInfo
-        Dim tzi6 As TimeZoneInfo
-        Dim tzi7 As TimeZoneInfo
-        Dim tzi8 As TimeZoneInfo
-        Dim tzi9 As TimeZoneInfo
-        Dim tzi10 As TimeZoneInfo
-        Dim tzi11 As TimeZoneInfo
-        Dim tzi12 As TimeZoneInfo
-        Dim tzi13 As TimeZoneInfo
-        Dim tzi14 As TimeZoneInfo
-        Dim tzi15 As TimeZoneInfo
-        Dim tzi16 As TimeZoneInfo
-        Dim tzi17 As TimeZoneInfo
+        Dim tziRIO As TimeZoneInfo
+        Dim tziNYC As TimeZoneInfo
+        Dim tziLAN As TimeZoneInfo
+        Dim tziANC As TimeZoneInfo
+        Dim tziLND As TimeZoneInfo
+        Dim tziKAP As TimeZoneInfo
+        Dim tziMOS As TimeZoneInfo
+        Dim tziSYD As TimeZoneInfo
+        Dim tziPEK As TimeZoneInfo
 
         ' Windows time zone IDs, not city names; TZConvert finds them under Mono too.
         ' ConvertTimeFromUtc applies each zone's own daylight saving rules, so the offsets need no
         ' manual seasonal changes.
-        tzi1 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Tokyo Standard Time")
-        tzi2 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("E. South America Standard Time")
-        tzi3 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("SA Pacific Standard Time")
-        tzi4 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Eastern Standard Time")
-        tzi5 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Central Standard Time")
-        tzi6 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Mountain Standard Time")
-        tzi7 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Pacific Standard Time")
-        tzi8 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Alaskan Standard Time")
-        tzi9 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("W. Europe Standard Time")
-        tzi10 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("GMT Standard Time")
-        tzi12 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("W. Europe Standard Time")
-        tzi13 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Russian Standard Time")
-        tzi11 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("South Africa Standard Time")
-        tzi14 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("AUS Eastern Standard Time")
-        tzi15 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("W. Australia Standard Time")
-        tzi16 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("China Standard Time")
-        tzi17 = TimeZoneConverter.TZConvert.GetTimeZoneInfo("New Zealand Standard Time")
+        tziRIO = TimeZoneConverter.TZConvert.GetTimeZoneInfo("E. South America Standard Time")
+        tziNYC = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Eastern Standard Time")
+        tziLAN = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Pacific Standard Time")
+        tziANC = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Alaskan Standard Time")
+        tziLND = TimeZoneConverter.TZConvert.GetTimeZoneInfo("GMT Standard Time")
+        tziMOS = TimeZoneConverter.TZConvert.GetTimeZoneInfo("Russian Standard Time")
+        tziKAP = TimeZoneConverter.TZConvert.GetTimeZoneInfo("South Africa Standard Time")
+        tziSYD = TimeZoneConverter.TZConvert.GetTimeZoneInfo("AUS Eastern Standard Time")
+        tziPEK = TimeZoneConverter.TZConvert.GetTimeZoneInfo("China Standard Time")
 
-        WeltzeitANC.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi8).ToShortTimeString
-        WeltzeitKAP.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi11).ToShortTimeString
-        WeltzeitLAN.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi7).ToShortTimeString
-        WeltzeitLND.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi10).ToShortTimeString
-        WeltzeitMOS.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi13).ToShortTimeString
-        WeltzeitNYC.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi4).ToShortTimeString
-        WeltzeitPEK.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi16).ToShortTimeString
-        WeltzeitRIO.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi2).ToShortTimeString
-        WeltzeitSYD.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tzi14).ToShortTimeString
+        WeltzeitANC.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziANC).ToShortTimeString
+        WeltzeitKAP.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziKAP).ToShortTimeString
+        WeltzeitLAN.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziLAN).ToShortTimeString
+        WeltzeitLND.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziLND).ToShortTimeString
+        WeltzeitMOS.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziMOS).ToShortTimeString
+        WeltzeitNYC.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziNYC).ToShortTimeString
+        WeltzeitPEK.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziPEK).ToShortTimeString
+        WeltzeitRIO.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziRIO).ToShortTimeString
+        WeltzeitSYD.Text = TimeZoneInfo.ConvertTimeFromUtc(utcTime, tziSYD).ToShortTimeString
 
         ' When windowMax is 1, the same strings are mirrored into Form6 so both windows show
         ' identical times.
@@ -386,12 +368,11 @@ doit:
         End If
 
         If GetSetting("Operation Center Platform", "OC_Acc", "Check_Clean", 0) = 1 Then 'warten bis OC_Acc oder ocext.exe fertig
-            Dim s As Long = 0
-            s = GetSetting("Operation Center Platform", "OC_Acc", "Can_Clean", 0)
+            Dim canClean As Long = GetSetting("Operation Center Platform", "OC_Acc", "Can_Clean", 0)
 
             ' 52428800 bytes is 50 * 1048576 (50 MB). Below that, polling ends without a notice
             ' and without calling orderNotice.
-            If s < 52428800 Then 'weniger als 50 MB
+            If canClean < 52428800 Then 'weniger als 50 MB
                 If GetSetting("Operation Center Platform", "boot", "$$$", "84238959864329051743581987328592315") = "84238959864329051743581987328592315" Then
                     Timer13.Enabled = True
                 End If
@@ -408,7 +389,7 @@ doit:
                 Timer13.Enabled = True
             End If
             ' Bytes to MB: 104857600 shows as "100.0".
-            Form4.Label13.Text = "Sie können " & Format(s / 1048576, "0.0") & " MB Speicherplatz auf dem Systemlaufwerk freigeben."
+            Form4.Label13.Text = "Sie können " & Format(canClean / 1048576, "0.0") & " MB Speicherplatz auf dem Systemlaufwerk freigeben."
 
             Form4.Timer2.Enabled = True
             Form4.Opacity = 0
