@@ -51,15 +51,15 @@ Partial Public Class Form1
         Kill(WorkDir + "~rssfeedr.tmp")
         My.Computer.Network.DownloadFile(newurl & "robots.txt", WorkDir + "~rssfeedr.tmp", "", "", False, 30000, True)
         Dim filecontentNew As String
-        Dim oldcnt As String
+        Dim feedLine As String
         filecontentNew = ""
-        oldcnt = ""
+        feedLine = ""
         If System.IO.File.Exists(WorkDir + "~rssfeedr.tmp") Then
             FileOpen(1, WorkDir + "~rssfeedr.tmp", OpenMode.Input)
             ' LineInput drops line breaks, so lines are joined with no separator.
             While Not EOF(1)
-                oldcnt = LineInput(1)
-                filecontentNew = filecontentNew & oldcnt
+                feedLine = LineInput(1)
+                filecontentNew = filecontentNew & feedLine
             End While
             FileClose(1)
             Kill(WorkDir + "~rssfeedr.tmp")
@@ -76,8 +76,6 @@ Partial Public Class Form1
         Meldungen.Items.Clear()
         Dim linkStart As Integer
         Dim linkEnde As Integer
-        Dim descriptionStart As Integer
-        Dim descriptionEnde As Integer
         Dim copyright As String
         Dim titel As String
 
@@ -92,7 +90,7 @@ Partial Public Class Form1
         Dim player As SoundPlayer
         oriz = 1
         filecontentNew = ""
-        oldcnt = ""
+        feedLine = ""
         Dim dateilaenge As Integer = 0
         ' If no file was downloaded, FileLen raises, dateilaenge keeps 0 and the content stays
         ' empty, so the item search below finds nothing.
@@ -101,191 +99,189 @@ Partial Public Class Form1
         Else
             FileOpen(1, WorkDir + "~rssfeed.tmp", OpenMode.Input)
             While Not EOF(1)
-                oldcnt = LineInput(1)
-                filecontentNew &= oldcnt
+                feedLine = LineInput(1)
+                filecontentNew &= feedLine
             End While
             FileClose(1)
         End If
 Ersatz:
-        Dim text1() As String
-        Dim text2() As String
+        Dim searchFor() As String
+        Dim replaceWith() As String
         Dim cnttext As Integer
-        ' Entries 1 to 78 are used and index 0 is not. The loop bound at 278 must match the last
+        ' Entries 1 to 78 are used and index 0 is not. The loop bound at 78 must match the last
         ' entry.
-        ReDim text1(100)
-        ReDim text2(100)
+        ReDim searchFor(100)
+        ReDim replaceWith(100)
         ' Replacements run one after another in index order, so order matters. "&amp;auml;" (14)
         ' must come before "&amp;" (22); otherwise 22 would leave "&auml;", and entry 1 has
         ' already run.
-        text1(1) = "&auml;"
-        text2(1) = "ä"
-        text1(2) = "&ouml;"
-        text2(2) = "ö"
-        text1(3) = "&uuml;"
-        text2(3) = "ü"
-        text1(4) = "&Auml;"
-        text2(4) = "Ä"
-        text1(5) = "&Ouml;"
-        text2(5) = "Ö"
-        text1(6) = "&Uuml;"
-        text2(6) = "Ü"
-        text1(7) = "&szlig;"
-        text2(7) = "ß"
-        text1(8) = "&nbsp;"
-        text2(8) = " "
-        text1(9) = "&quot;"
-        text2(9) = """"
-        text1(10) = "<![CDATA["
-        text2(10) = ""
-        text1(11) = "]]>"
-        text2(11) = ""
-        text1(12) = "![CDATA["
-        text2(12) = ""
-        text1(13) = "]]"
-        text2(13) = ""
-        text1(14) = "&amp;auml;"
-        text2(14) = "ä"
-        text1(15) = "&amp;ouml;"
-        text2(15) = "ö"
-        text1(16) = "&amp;uuml;"
-        text2(16) = "ü"
-        text1(17) = "&amp;Auml;"
-        text2(17) = "Ä"
-        text1(18) = "&amp;Ouml;"
-        text2(18) = "Ö"
-        text1(19) = "&amp;Uuml;"
-        text2(19) = "Ü"
-        text1(20) = "&amp;szlig;"
-        text2(20) = "ß"
-        text1(21) = "&amp;quot;"
-        text2(21) = """"
-        text1(22) = "&amp;"
-        text2(22) = "&"
-        text1(23) = "&sect;"
-        text2(23) = "§"
-        text1(24) = "&reg;"
-        text2(24) = "®"
-        text1(25) = "&copy;"
-        text2(25) = "©"
-        text1(26) = "&deg;"
-        text2(26) = "°"
-        text1(27) = "&#228;"
-        text2(27) = "ä"
-        text1(28) = "&#246;"
-        text2(28) = "ö"
-        text1(29) = "&#252;"
-        text2(29) = "ü"
-        text1(30) = "&lt;"
-        text2(30) = "<"
-        text1(31) = "&gt;"
-        text2(31) = ">"
+        searchFor(1) = "&auml;"
+        replaceWith(1) = "ä"
+        searchFor(2) = "&ouml;"
+        replaceWith(2) = "ö"
+        searchFor(3) = "&uuml;"
+        replaceWith(3) = "ü"
+        searchFor(4) = "&Auml;"
+        replaceWith(4) = "Ä"
+        searchFor(5) = "&Ouml;"
+        replaceWith(5) = "Ö"
+        searchFor(6) = "&Uuml;"
+        replaceWith(6) = "Ü"
+        searchFor(7) = "&szlig;"
+        replaceWith(7) = "ß"
+        searchFor(8) = "&nbsp;"
+        replaceWith(8) = " "
+        searchFor(9) = "&quot;"
+        replaceWith(9) = """"
+        searchFor(10) = "<![CDATA["
+        replaceWith(10) = ""
+        searchFor(11) = "]]>"
+        replaceWith(11) = ""
+        searchFor(12) = "![CDATA["
+        replaceWith(12) = ""
+        searchFor(13) = "]]"
+        replaceWith(13) = ""
+        searchFor(14) = "&amp;auml;"
+        replaceWith(14) = "ä"
+        searchFor(15) = "&amp;ouml;"
+        replaceWith(15) = "ö"
+        searchFor(16) = "&amp;uuml;"
+        replaceWith(16) = "ü"
+        searchFor(17) = "&amp;Auml;"
+        replaceWith(17) = "Ä"
+        searchFor(18) = "&amp;Ouml;"
+        replaceWith(18) = "Ö"
+        searchFor(19) = "&amp;Uuml;"
+        replaceWith(19) = "Ü"
+        searchFor(20) = "&amp;szlig;"
+        replaceWith(20) = "ß"
+        searchFor(21) = "&amp;quot;"
+        replaceWith(21) = """"
+        searchFor(22) = "&amp;"
+        replaceWith(22) = "&"
+        searchFor(23) = "&sect;"
+        replaceWith(23) = "§"
+        searchFor(24) = "&reg;"
+        replaceWith(24) = "®"
+        searchFor(25) = "&copy;"
+        replaceWith(25) = "©"
+        searchFor(26) = "&deg;"
+        replaceWith(26) = "°"
+        searchFor(27) = "&#228;"
+        replaceWith(27) = "ä"
+        searchFor(28) = "&#246;"
+        replaceWith(28) = "ö"
+        searchFor(29) = "&#252;"
+        replaceWith(29) = "ü"
+        searchFor(30) = "&lt;"
+        replaceWith(30) = "<"
+        searchFor(31) = "&gt;"
+        replaceWith(31) = ">"
 
         ' "&lt;" and "&gt;" (30, 31) run first, so an escaped "&lt;br&gt;" also becomes a line
         ' break here.
-        text1(32) = "<br>"
-        text2(32) = vbNewLine
-        text1(33) = "&#196;"
-        text2(33) = "Ä"
-        text1(34) = "&#214;"
-        text2(34) = "Ö"
-        text1(35) = "&#220;"
-        text2(35) = "Ü"
-        text1(36) = "&#223;"
-        text2(36) = "ß"
-        text1(37) = "&#34;"
-        text2(37) = """"
-        text1(38) = "&#160;"
-        text2(38) = " "
-        text1(39) = "&#38;"
-        text2(39) = "&"
-        text1(40) = "&#167;"
-        text2(40) = "§"
-        text1(41) = "&#174;"
-        text2(41) = "®"
-        text1(42) = "&#169;"
-        text2(42) = "©"
-        text1(43) = "&#176;"
-        text2(43) = "°"
-        text1(44) = "&lt;"
-        text2(44) = "<"
-        text1(45) = "&gt;"
-        text2(45) = ">"
-        text1(46) = Chr(10)
-        text2(46) = ""
-        text1(47) = "&#132;"
-        text2(47) = """"
-        text1(48) = "&#147;"
-        text2(48) = """"
-        text1(49) = "&#8222;"
-        text2(49) = """"
-        text1(50) = "&#8221;"
-        text2(50) = """"
-        text1(51) = "Ã¤"
-        text2(51) = "ä"
-        text1(52) = "Ã¶"
-        text2(52) = "ö"
-        text1(53) = "Ã¼"
-        text2(53) = "ü"
-        text1(54) = "Ãx" & Chr(1)
-        text2(54) = "ß"
-        text1(55) = "Ã" & Chr(30) & " "
-        text2(55) = "Ä"
-        text1(56) = "Ã" & Chr(19) & " "
-        text2(56) = "Ö"
-        text1(57) = "Ã" & Chr(83) & Chr(1)
-        text2(57) = "Ü"
-        text1(58) = Chr(126) & Chr(1)
-        text2(58) = """"
-        text1(59) = "â¬"
-        text2(59) = """"
-        text1(60) = " S" & Chr(1) & " "
-        text2(60) = " "
-        text1(61) = " S" & Chr(1) & ":"
-        text2(61) = ":"
-        text1(62) = " S" & Chr(1) & ";"
-        text2(62) = ";"
-        text1(63) = " S" & Chr(1) & "-"
-        text2(63) = "-"
-        text1(64) = " S" & Chr(1) & "!"
-        text2(64) = "!"
-        text1(65) = " S" & Chr(1) & "?"
-        text2(65) = "?"
-        text1(66) = "<br/>"
-        text2(66) = vbNewLine
-        text1(67) = "<br />"
-        text2(67) = vbNewLine
-        text1(68) = "â€ž"
-        text2(68) = """"
-        text1(69) = "â€œ"
-        text2(69) = """"
-        text1(70) = "ÃŸ"
-        text2(70) = "ß"
-        text1(71) = "Ã¨"
-        text2(71) = "è"
-        text1(72) = "â€" & Chr(147)
-        text2(72) = "–"
-        text1(73) = "Ãœ"
-        text2(73) = "Ü"
-        text1(74) = "Ã" & Chr(132)
-        text2(74) = "Ä"
-        text1(75) = "Ã–"
-        text2(75) = "Ö"
-        text1(76) = "â€™"
-        text2(76) = "´"
-        text1(77) = "Ã©"
-        text2(77) = "é"
-        text1(78) = "â€š"
-        text2(78) = "‚"
+        searchFor(32) = "<br>"
+        replaceWith(32) = vbNewLine
+        searchFor(33) = "&#196;"
+        replaceWith(33) = "Ä"
+        searchFor(34) = "&#214;"
+        replaceWith(34) = "Ö"
+        searchFor(35) = "&#220;"
+        replaceWith(35) = "Ü"
+        searchFor(36) = "&#223;"
+        replaceWith(36) = "ß"
+        searchFor(37) = "&#34;"
+        replaceWith(37) = """"
+        searchFor(38) = "&#160;"
+        replaceWith(38) = " "
+        searchFor(39) = "&#38;"
+        replaceWith(39) = "&"
+        searchFor(40) = "&#167;"
+        replaceWith(40) = "§"
+        searchFor(41) = "&#174;"
+        replaceWith(41) = "®"
+        searchFor(42) = "&#169;"
+        replaceWith(42) = "©"
+        searchFor(43) = "&#176;"
+        replaceWith(43) = "°"
+        searchFor(44) = "&lt;"
+        replaceWith(44) = "<"
+        searchFor(45) = "&gt;"
+        replaceWith(45) = ">"
+        searchFor(46) = Chr(10)
+        replaceWith(46) = ""
+        searchFor(47) = "&#132;"
+        replaceWith(47) = """"
+        searchFor(48) = "&#147;"
+        replaceWith(48) = """"
+        searchFor(49) = "&#8222;"
+        replaceWith(49) = """"
+        searchFor(50) = "&#8221;"
+        replaceWith(50) = """"
+        searchFor(51) = "Ã¤"
+        replaceWith(51) = "ä"
+        searchFor(52) = "Ã¶"
+        replaceWith(52) = "ö"
+        searchFor(53) = "Ã¼"
+        replaceWith(53) = "ü"
+        searchFor(54) = "Ãx" & Chr(1)
+        replaceWith(54) = "ß"
+        searchFor(55) = "Ã" & Chr(30) & " "
+        replaceWith(55) = "Ä"
+        searchFor(56) = "Ã" & Chr(19) & " "
+        replaceWith(56) = "Ö"
+        searchFor(57) = "Ã" & Chr(83) & Chr(1)
+        replaceWith(57) = "Ü"
+        searchFor(58) = Chr(126) & Chr(1)
+        replaceWith(58) = """"
+        searchFor(59) = "â¬"
+        replaceWith(59) = """"
+        searchFor(60) = " S" & Chr(1) & " "
+        replaceWith(60) = " "
+        searchFor(61) = " S" & Chr(1) & ":"
+        replaceWith(61) = ":"
+        searchFor(62) = " S" & Chr(1) & ";"
+        replaceWith(62) = ";"
+        searchFor(63) = " S" & Chr(1) & "-"
+        replaceWith(63) = "-"
+        searchFor(64) = " S" & Chr(1) & "!"
+        replaceWith(64) = "!"
+        searchFor(65) = " S" & Chr(1) & "?"
+        replaceWith(65) = "?"
+        searchFor(66) = "<br/>"
+        replaceWith(66) = vbNewLine
+        searchFor(67) = "<br />"
+        replaceWith(67) = vbNewLine
+        searchFor(68) = "â€ž"
+        replaceWith(68) = """"
+        searchFor(69) = "â€œ"
+        replaceWith(69) = """"
+        searchFor(70) = "ÃŸ"
+        replaceWith(70) = "ß"
+        searchFor(71) = "Ã¨"
+        replaceWith(71) = "è"
+        searchFor(72) = "â€" & Chr(147)
+        replaceWith(72) = "–"
+        searchFor(73) = "Ãœ"
+        replaceWith(73) = "Ü"
+        searchFor(74) = "Ã" & Chr(132)
+        replaceWith(74) = "Ä"
+        searchFor(75) = "Ã–"
+        replaceWith(75) = "Ö"
+        searchFor(76) = "â€™"
+        replaceWith(76) = "´"
+        searchFor(77) = "Ã©"
+        replaceWith(77) = "é"
+        searchFor(78) = "â€š"
+        replaceWith(78) = "‚"
 
         For cnttext = 1 To 78
-            filecontentNew = Replace(filecontentNew, text1(cnttext), text2(cnttext))
+            filecontentNew = Replace(filecontentNew, searchFor(cnttext), replaceWith(cnttext))
         Next cnttext
         z = 1
         meldungenEnde = 1
         testenStart = 1
         testenEnd = 1
-        descriptionStart = 1
-        descriptionEnde = 1
         linkStart = 1
         linkEnde = 1
         hrefnr = 1
@@ -300,16 +296,16 @@ Ersatz:
         copyright = copyright.Replace("<![cData[", "")
         copyright = copyright.Replace("<![cDATA[", "")
         copyright = copyright.Replace("]]>", "")
-        Dim cnt1 As String
-        Dim flag1
-        cnt1 = ""
-        flag1 = 0
+        Dim untagged As String
+        Dim inText
+        untagged = ""
+        inText = 0
         For von = 1 To Len(copyright)
-            If Strings.Right(Strings.Left(copyright, von), 1) = "<" Then flag1 = 0
-            If flag1 = 1 Then cnt1 &= Strings.Right(Strings.Left(copyright, von), 1)
-            If Strings.Right(Strings.Left(copyright, von), 1) = ">" Then flag1 = 1
+            If Strings.Right(Strings.Left(copyright, von), 1) = "<" Then inText = 0
+            If inText = 1 Then untagged &= Strings.Right(Strings.Left(copyright, von), 1)
+            If Strings.Right(Strings.Left(copyright, von), 1) = ">" Then inText = 1
         Next von
-        copyright = cnt1
+        copyright = untagged
         If Len(copyright) > 0 Then
             Label7.Text = "RSS-Feed © " & copyright
         Else
@@ -413,22 +409,22 @@ Ref2:
             ' everything before the first ">".
             link = ">" & link
         End If
-        cnt1 = ""
-        flag1 = 0
+        untagged = ""
+        inText = 0
         For von = 1 To Len(titel)
-            If Strings.Right(Strings.Left(titel, von), 1) = "<" Then flag1 = 0
-            If flag1 = 1 Then cnt1 &= Strings.Right(Strings.Left(titel, von), 1)
-            If Strings.Right(Strings.Left(titel, von), 1) = ">" Then flag1 = 1
+            If Strings.Right(Strings.Left(titel, von), 1) = "<" Then inText = 0
+            If inText = 1 Then untagged &= Strings.Right(Strings.Left(titel, von), 1)
+            If Strings.Right(Strings.Left(titel, von), 1) = ">" Then inText = 1
         Next von
-        titel = cnt1
-        cnt1 = ""
-        flag1 = 0
+        titel = untagged
+        untagged = ""
+        inText = 0
         For von = 1 To Len(link)
-            If Strings.Right(Strings.Left(link, von), 1) = "<" Then flag1 = 0
-            If flag1 = 1 Then cnt1 &= Strings.Right(Strings.Left(link, von), 1)
-            If Strings.Right(Strings.Left(link, von), 1) = ">" Then flag1 = 1
+            If Strings.Right(Strings.Left(link, von), 1) = "<" Then inText = 0
+            If inText = 1 Then untagged &= Strings.Right(Strings.Left(link, von), 1)
+            If Strings.Right(Strings.Left(link, von), 1) = ">" Then inText = 1
         Next von
-        link = cnt1
+        link = untagged
         ' Each entry is stored as title, then "#####", then link. The link may be empty.
         Meldungen.Items.Add(titel & "#####" & link)
         ' Moves past the current "<item>" or "<entry>" so the next search finds the following one.
