@@ -91,7 +91,7 @@ Partial Public Class Form1
             refreshLastMin = Now.Minute.ToString
             refreshCnt += 1
 
-            ' With RSS_RefRESH unset, each of these four checks matches its own default. The first
+            ' With RSS_refresh unset, each of these four checks matches its own default. The first
             ' one fires at refreshCnt 10 and resets the count, so the later ones never trigger and
             ' the feed reloads every 10 minutes. A stored value other than 10, 15, 20 or 30
             ' matches none of them, and no reload happens.
@@ -377,7 +377,7 @@ Partial Public Class Form1
         Me.Cursor = System.Windows.Forms.Cursors.Arrow
     End Sub
 
-    Private Sub LinkLabel14_LinkClicked_1(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+    Private Sub LinkLabel14_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
         On Error Resume Next
         If e.Button = MouseButtons.Left Then 'Left is pressed 
         Else
