@@ -12,7 +12,7 @@ Public Class Form2
         ' and 1 are all rejected here before anything is saved.
         If TextBox2.Text = "2" Or TextBox2.Text = "3" Or TextBox2.Text = "4" Or TextBox2.Text = "5" Or TextBox2.Text = "6" Or TextBox2.Text = "7" Or TextBox2.Text = "8" Or TextBox2.Text = "9" Then
         Else
-            MsgBox("Bitte geben Sie im Feld ""Nächste Nachricht zeigen nach"" einen Wert zwischen 2 und 9 ein.", 64 + 0, Me.Text)
+            MsgBox("Bitte geben Sie im Feld ""Nächste Nachricht zeigen nach"" einen Wert zwischen 2 und 9 ein.", MsgBoxStyle.Information, Me.Text)
             TextBox2.Focus()
             Exit Sub
         End If
@@ -27,15 +27,15 @@ Public Class Form2
             SaveSetting("Operation Center Platform", "settings", "Systemparameter", 0)
         End If
         If CheckBox4.Checked = True Then
-            Dim x As Integer
-            x = 0
-            ' x becomes 1 only when clean-up goes from off to on. The default of 1 means a missing
-            ' value counts as already on.
+            Dim switchedOn As Integer
+            switchedOn = 0
+            ' switchedOn becomes 1 only when clean-up goes from off to on. The default of 1 means a
+            ' missing value counts as already on.
             If GetSetting("Operation Center Platform", "settings", "Bereinigung", 1) = 0 Then
-                x = 1
+                switchedOn = 1
             End If
             SaveSetting("Operation Center Platform", "settings", "Bereinigung", 1)
-            If x = 1 Then
+            If switchedOn = 1 Then
                 ' Timer9 stays off while the repeat count is reset and Can_Clean_Msg is removed,
                 ' and is switched on again only after both.
                 Form1.Timer9.Enabled = False
@@ -114,11 +114,11 @@ Public Class Form2
 30:
         SaveSetting("Operation Center Platform", "settings", "RSS_next", TextBox2.Text)
         SaveSetting("Operation Center Platform", "settings", "RSS_refresh", ComboBox1.Text)
-        Dim rsst As Integer
+        Dim nextSeconds As Integer
         ' This reads back the value validated above, so the interval is 2000 to 9000 ms. For
         ' example, "5" gives 5000.
-        rsst = GetSetting("Operation Center Platform", "settings", "RSS_next", 5)
-        Form1.Timer2.Interval = rsst * 1000
+        nextSeconds = GetSetting("Operation Center Platform", "settings", "RSS_next", 5)
+        Form1.Timer2.Interval = nextSeconds * 1000
         ' Timer3 is enabled only when the URL differs from the one read in initForm.
         If oldURL = ComboBox2.Text Then Else Form1.Timer3.Enabled = True
         Call Form1.Timer6_Tick(Me, e)
@@ -195,7 +195,7 @@ Public Class Form2
         On Error Resume Next
         ' Nothing is downloaded while access is blocked, and the placeholder stays selected.
         If GetSetting("Operation Center Platform", "settings", "inet_blocked", 0) = 1 Then
-            MsgBox("Der programminterne Internet-Zugriff ist zurzeit deaktiviert. Unter ""Extras - Optionen - Verbindungseinstellungen"" können Sie ihn wieder aktivieren.", 64 + 0, Me.Text)
+            MsgBox("Der programminterne Internet-Zugriff ist zurzeit deaktiviert. Unter ""Extras - Optionen - Verbindungseinstellungen"" können Sie ihn wieder aktivieren.", MsgBoxStyle.Information, Me.Text)
             Exit Sub
         End If
         If ComboBox2.Text = "Interessante RSS-Feeds..." Then
@@ -246,7 +246,7 @@ Public Class Form2
                 ' Form5 is not shown.
                 FileClose(1)
                 Kill(wd & "OC64_data_file")
-                MsgBox("Die Liste interessanter RSS-Feeds konnte nicht geladen werden. Stellen Sie sicher, dass eine Verbindung mit dem Internet besteht und überprüfen Sie die Verbindungseinstellungen.", 16 + 0, Me.Text)
+                MsgBox("Die Liste interessanter RSS-Feeds konnte nicht geladen werden. Stellen Sie sicher, dass eine Verbindung mit dem Internet besteht und überprüfen Sie die Verbindungseinstellungen.", MsgBoxStyle.Critical, Me.Text)
                 Exit Sub
             End If
 10:
