@@ -12,10 +12,10 @@ Public Class Form3
         Icon = Form1.Icon
         ' The user folder (the parent of Documents on Windows, the home folder under Mono), with
         ' the system's separator, which the watcher under Mono needs.
-        Dim DokumentePfad As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & IO.Path.DirectorySeparatorChar
-        For t As Integer = Len(DokumentePfad) To 1 Step -1
-            If (Strings.Right(Strings.Left(DokumentePfad, t), 1) = IO.Path.DirectorySeparatorChar) Then
-                DokumentePfad = Strings.Left(DokumentePfad, t)
+        Dim BenutzerPfad As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & IO.Path.DirectorySeparatorChar
+        For t As Integer = Len(BenutzerPfad) To 1 Step -1
+            If (Strings.Right(Strings.Left(BenutzerPfad, t), 1) = IO.Path.DirectorySeparatorChar) Then
+                BenutzerPfad = Strings.Left(BenutzerPfad, t)
                 GoTo 10
             End If
         Next
@@ -25,7 +25,7 @@ Public Class Form3
         ' The watcher hands its events to this form (SynchronizingObject); under Mono that needs
         ' the form's window, which a form never shown does not have yet.
         CreateHandle()
-        FileSystemWatcher1.Path = DokumentePfad
+        FileSystemWatcher1.Path = BenutzerPfad
         FileSystemWatcher1.EnableRaisingEvents = True
         Timer1.Enabled = True
     End Sub
@@ -91,7 +91,7 @@ Public Class Form3
         If c > 900 Then Exit Sub
         ' Stamps are whole seconds since 1970 counted from local time. ListView2 sorts text
         ' descending, so stamps with equal digit counts list newest first.
-        Dim liv1 As ListViewItem = ListView2.Items.Add(New ListViewItem(New String() {Fix((DateTime.Now - New DateTime(1970, 1, 1, 0, 0, 0, 0)).TotalSeconds), e.FullPath}))
+        ListView2.Items.Add(New ListViewItem(New String() {Fix((DateTime.Now - New DateTime(1970, 1, 1, 0, 0, 0, 0)).TotalSeconds), e.FullPath}))
 
 
     End Sub

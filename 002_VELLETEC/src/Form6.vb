@@ -42,7 +42,7 @@ Public Class Form6
 
         quitting = 0
 
-        Dim hVal As Integer, Val As Double
+        Dim hVal As Integer, nameOffset As Double
 
 
         Me.Panel4.Visible = True
@@ -80,8 +80,6 @@ Public Class Form6
         Me.WeltzeitRIO.ForeColor = Form1.WeltzeitRIO.ForeColor
         Me.WeltzeitSYD.ForeColor = Form1.WeltzeitSYD.ForeColor
 
-        Val = Fix(Me.Panel4.Width / 2.12807881773399)
-
         ' Maps the centre of Form1's label onto this panel, then subtracts half of this label's
         ' width. For example, a centre at 40.5 on a 1116-wide panel becomes 40.5 × 1276 / 1116 ≈
         ' 46.3 on a 1276-wide panel, so Left is 46.3 − 27.5 ≈ 19.
@@ -118,35 +116,35 @@ Public Class Form6
         If GetSetting("Operation Center Platform", "Settings", "Cities", 1) = 1 Then
             ' The offset scales with the hidden "0" sample label, so it follows the time font's
             ' size. With the designer width of 20, 20 / 6.25 = 3.2, and Fix makes it 3.
-            Val = Fix(Me.weltzeitCopy.Width / 6.25)
+            nameOffset = Fix(Me.weltzeitCopy.Width / 6.25)
 
             ' Each city name is placed at its time label's current top before that time label is
             ' pushed down by the name's height below. Name above time depends on this order.
-            Me.LabelANC.Left = Me.WeltzeitANC.Left + Val
+            Me.LabelANC.Left = Me.WeltzeitANC.Left + nameOffset
             Me.LabelANC.Top = Me.WeltzeitANC.Top
 
-            Me.LabelKAP.Left = Me.WeltzeitKAP.Left + Val
+            Me.LabelKAP.Left = Me.WeltzeitKAP.Left + nameOffset
             Me.LabelKAP.Top = Me.WeltzeitKAP.Top
 
-            Me.LabelLAN.Left = Me.WeltzeitLAN.Left + Val
+            Me.LabelLAN.Left = Me.WeltzeitLAN.Left + nameOffset
             Me.LabelLAN.Top = Me.WeltzeitLAN.Top
 
-            Me.LabelLND.Left = Me.WeltzeitLND.Left + Val
+            Me.LabelLND.Left = Me.WeltzeitLND.Left + nameOffset
             Me.LabelLND.Top = Me.WeltzeitLND.Top
 
-            Me.LabelMOS.Left = Me.WeltzeitMOS.Left + Val
+            Me.LabelMOS.Left = Me.WeltzeitMOS.Left + nameOffset
             Me.LabelMOS.Top = Me.WeltzeitMOS.Top
 
-            Me.LabelNYC.Left = Me.WeltzeitNYC.Left + Val
+            Me.LabelNYC.Left = Me.WeltzeitNYC.Left + nameOffset
             Me.LabelNYC.Top = Me.WeltzeitNYC.Top
 
-            Me.LabelPEK.Left = Me.WeltzeitPEK.Left + Val
+            Me.LabelPEK.Left = Me.WeltzeitPEK.Left + nameOffset
             Me.LabelPEK.Top = Me.WeltzeitPEK.Top
 
-            Me.LabelRIO.Left = Me.WeltzeitRIO.Left + Val
+            Me.LabelRIO.Left = Me.WeltzeitRIO.Left + nameOffset
             Me.LabelRIO.Top = Me.WeltzeitRIO.Top
 
-            Me.LabelSYD.Left = Me.WeltzeitSYD.Left + Val
+            Me.LabelSYD.Left = Me.WeltzeitSYD.Left + nameOffset
             Me.LabelSYD.Top = Me.WeltzeitSYD.Top
 
             ' This shift runs only when names are shown. With names hidden, the time labels stay
