@@ -1,9 +1,9 @@
 Partial Class Form10
     Inherits System.Windows.Forms.Form
 
-    'ПРИМЕЧАНИЕ: следующая процедура является обязательной для конструктора форм Windows Forms
-    'Можно изменить ее, используя конструктор форм Windows Form.  
-    'Не изменяйте ее в редакторе исходного кода.
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
         '
