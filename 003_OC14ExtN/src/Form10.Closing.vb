@@ -9,8 +9,8 @@ Partial Public Class Form10
         On Error Resume Next
         Timer2.Enabled = False
         ' Only the value 1 keeps the stored timestamp; any other value, including an unset
-        ' lastTS0, deletes it.
-        If lastTS0 = 1 Then
+        ' otherInstance, deletes it.
+        If otherInstance = 1 Then
         Else
             DeleteSetting("Operation Center Platform", "timestamp", "ascii")
         End If

@@ -12,9 +12,9 @@ Partial Public Class Form10
         If GetSetting("Operation Center Platform", "timestamp", "ascii") = Microsoft.VisualBasic.Left(TimeString, 5) Then
             ' The stored setting is compared with the first five characters of TimeString, which
             ' are hours and minutes. For example, "14:07:32" gives "14:07", so any load within
-            ' that same minute matches and the application closes. lastTS0 is set before
+            ' that same minute matches and the application closes. otherInstance is set before
             ' Application.Exit so the flag is already 1 while the forms close.
-            lastTS0 = 1
+            otherInstance = 1
             ' Application.Exit closes the windows but returns to this handler. Exit Sub is what
             ' stops the tiles, position and timer below from being set up.
             Application.Exit()

@@ -53,7 +53,7 @@ Partial Public Class Form10
     ''' The same applies here: the field is an Object that starts as Nothing, and operations on it
     ''' are resolved at run time.
     ''' </summary>
-    Private lastTS0
+    Private otherInstance
     ''' <summary>
     ''' This field stays Nothing until it is first assigned. Calling an instance member such as
     ''' Length before then throws a NullReferenceException.

@@ -9,7 +9,7 @@ Public Class Form13
         ' The whole file is rewritten: a header line, then one snippet per line from the hidden
         ' second column, with line breaks stored as the literal text "\n". A file this window
         ' did not read, or a window that quit at load, leaves it as it is.
-        If keepFile Or lastTS0 = 1 Then GoTo 5
+        If keepFile Or otherInstance = 1 Then GoTo 5
         Err.Clear()
         FileOpen(1, WorkDir & "User\Textbausteine.ls", OpenMode.Output)
         PrintLine(1, "#Operation Center Platform -- Editor")
@@ -22,7 +22,7 @@ Public Class Form13
         Timer1.Enabled = False
         ' The timestamp is removed only when this window owned it, so a new window can open within
         ' the same minute.
-        If lastTS0 = 1 Then
+        If otherInstance = 1 Then
         Else
             DeleteSetting("Operation Center Platform", "timestamp", "textbausteine")
         End If
@@ -34,7 +34,7 @@ Public Class Form13
         On Error Resume Next
         ' Bounds are not saved while minimized, since they are not the restored ones, nor by a
         ' window that quit at load.
-        If Me.WindowState = FormWindowState.Minimized Or lastTS0 = 1 Then Exit Sub
+        If Me.WindowState = FormWindowState.Minimized Or otherInstance = 1 Then Exit Sub
         SaveSetting("Operation Center Platform", "settings", "textbausteine_l", Me.Left)
         SaveSetting("Operation Center Platform", "settings", "textbausteine_t", Me.Top)
         SaveSetting("Operation Center Platform", "settings", "textbausteine_w", Me.Width)
@@ -44,9 +44,9 @@ Public Class Form13
     Private Sub Form13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' A timestamp equal to the current minute means a running snippet window is still
-        ' refreshing it through Timer1, so this one quits at once; lastTS0 = 1 then keeps
+        ' refreshing it through Timer1, so this one quits at once; otherInstance = 1 then keeps
         ' FormClosed from deleting that timestamp.
-        If GetSetting("Operation Center Platform", "timestamp", "textbausteine", "") = Microsoft.VisualBasic.Left(TimeString, 5) Then lastTS0 = 1 : Application.Exit() : Exit Sub
+        If GetSetting("Operation Center Platform", "timestamp", "textbausteine", "") = Microsoft.VisualBasic.Left(TimeString, 5) Then otherInstance = 1 : Application.Exit() : Exit Sub
         Me.Icon = Form1.Icon
         If GetSetting("Operation Center Platform", "settings", "fontart", 0) = 1 Then
             ListView1.Font = New System.Drawing.Font(GetSetting("Operation Center Platform", "settings", "usefont1", ""), 10)
@@ -199,7 +199,7 @@ Public Class Form13
         Me.Cursor = Cursors.Arrow
     End Sub
 
-    Dim lastFontArt, lastTS0 As Object
+    Dim lastFontArt, otherInstance As Object
     Dim lastTS As String
 
 

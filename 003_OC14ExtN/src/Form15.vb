@@ -1,6 +1,6 @@
 Public Class Form15
 
-    Private lastTS0 As Object
+    Private otherInstance As Object
 
     Private Sub Form15_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
@@ -9,7 +9,7 @@ Public Class Form15
         Timer2.Enabled = False
         Timer3.Enabled = False
         ' A copy that quit at startup loaded no notes and no bounds, so it saves none.
-        If lastTS0 = 1 Then GoTo 11
+        If otherInstance = 1 Then GoTo 11
         SaveSetting("Operation Center Platform", "settings", "notizzettel", TextBox1.Text)
         SaveSetting("Operation Center Platform", "settings", "notizzettel2", TextBox2.Text)
         SaveSetting("Operation Center Platform", "settings", "notizzettel3", TextBox3.Text)
@@ -23,7 +23,7 @@ Public Class Form15
         SaveSetting("Operation Center Platform", "settings", "notewindow_height", Me.Height)
 10:
         ' A copy that quit at startup must not delete the timestamp the running copy owns.
-        If lastTS0 = 1 Then GoTo 11
+        If otherInstance = 1 Then GoTo 11
         DeleteSetting("Operation Center Platform", "timestamp", "notizen")
 11:
         ' Closing the notes window ends the whole application.
@@ -34,9 +34,9 @@ Public Class Form15
     Private Sub Form15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' Timer2 rewrites this HH:MM stamp every minute while a copy is open. A match means
-        ' another copy is live, so this one quits, and lastTS0 = 1 tells the closing handler to
-        ' leave that stamp alone.
-        If GetSetting("Operation Center Platform", "timestamp", "notizen", "") = Microsoft.VisualBasic.Left(TimeString, 5) Then lastTS0 = 1 : Application.Exit() : Exit Sub
+        ' another copy is live, so this one quits, and otherInstance = 1 tells the closing handler
+        ' to leave that stamp alone.
+        If GetSetting("Operation Center Platform", "timestamp", "notizen", "") = Microsoft.VisualBasic.Left(TimeString, 5) Then otherInstance = 1 : Application.Exit() : Exit Sub
         Me.Icon = Form1.Icon
         TextBox1.Text = GetSetting("Operation Center Platform", "settings", "notizzettel", "")
         TextBox2.Text = GetSetting("Operation Center Platform", "settings", "notizzettel2", "")

@@ -1,6 +1,6 @@
 Public Class Form16
     Dim lastFontArt
-    Dim lastTS0
+    Dim otherInstance
     Dim lastTS As String
     Dim startUp = 1
 
@@ -10,7 +10,7 @@ Public Class Form16
         Timer3.Enabled = False
         ' Only the instance that writes the timestamp removes it; a quitting second instance keeps
         ' the first one's entry.
-        If lastTS0 = 1 Then
+        If otherInstance = 1 Then
         Else
             DeleteSetting("Operation Center Platform", "timestamp", "download")
         End If
@@ -24,7 +24,7 @@ Public Class Form16
         If GetSetting("Operation Center Platform", "timestamp", "download", "") = Microsoft.VisualBasic.Left(TimeString, 5) Then
             ' Marks that the timestamp belongs to the other instance, so FormClosing must leave it
             ' in place.
-            lastTS0 = 1
+            otherInstance = 1
             Application.Exit()
         Else
             Me.Icon = Form1.Icon

@@ -25,7 +25,7 @@ Public Class Form27
         Timer1.Enabled = False
 
         ' A launch that quit early keeps the running instance's saved minute.
-        If lastTS0 = 1 Then ' beschleunigt beenden
+        If otherInstance = 1 Then ' beschleunigt beenden
         Else
             DeleteSetting("Operation Center Platform", "timestamp", "feedback")
         End If
@@ -39,7 +39,7 @@ Public Class Form27
         ' TimeString is "HH:mm:ss", so the first five characters are the minute, e.g. "14:07". A
         ' match means an open instance saved this minute.
         If GetSetting("Operation Center Platform", "timestamp", "feedback", "") = Strings.Left(TimeString, 5) Then
-            lastTS0 = 1
+            otherInstance = 1
 
             Application.Exit()
 
@@ -66,7 +66,7 @@ Public Class Form27
         Application.Exit()
     End Sub
 
-    Dim lastTS As String, lastTS0
+    Dim lastTS As String, otherInstance
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         On Error Resume Next
 

@@ -3,7 +3,7 @@ Public Class Form4
     Dim DriveWatcher As String
     Dim lastFontArt
     Dim standardWidth, standardHeight
-    Dim lastTS0
+    Dim otherInstance
     Dim lastTS As String
     Private Property e As System.EventArgs
 
@@ -61,9 +61,9 @@ Public Class Form4
         Timer2.Enabled = False
         Timer3.Enabled = False
         ' The stamp is removed only if this dialog owns it, so the next start is not refused
-        ' within the same minute. lastTS0 = 1 marks a dialog that quit at load without ever
+        ' within the same minute. otherInstance = 1 marks a dialog that quit at load without ever
         ' writing the stamp.
-        If lastTS0 = 1 Then
+        If otherInstance = 1 Then
         Else
             DeleteSetting("Operation Center Platform", "timestamp", "bereinigen")
         End If
@@ -115,7 +115,7 @@ Public Class Form4
         On Error Resume Next
         ' Start des Dialogs
         If GetSetting("Operation Center Platform", "timestamp", "bereinigen", "") = Strings.Left(TimeString, 5) Then
-            lastTS0 = 1
+            otherInstance = 1
             Application.Exit()
             Exit Sub
         End If

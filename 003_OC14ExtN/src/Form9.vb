@@ -7,7 +7,7 @@ Public Class Form9
     Dim DirLocation As String
     Dim lastMkDir As String
     Dim lastFontArt
-    Dim lastTS0
+    Dim otherInstance
     Dim lastTS As String
 
     Private Sub Form9_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -17,9 +17,9 @@ Public Class Form9
         Timer3.Enabled = False
         CancelSaving = 1
 
-        ' lastTS0 is 1 only when Load quit because of the timestamp guard. In that case the stamp
-        ' belongs to the running instance and must not be deleted.
-        If lastTS0 = 1 Then
+        ' otherInstance is 1 only when Load quit because of the timestamp guard. In that case the
+        ' stamp belongs to the running instance and must not be deleted.
+        If otherInstance = 1 Then
 
         Else
 
@@ -41,7 +41,7 @@ Public Class Form9
         ' equals the current minute, another instance is taken to be running, and this one quits
         ' before becoming visible.
         If GetSetting("Operation Center Platform", "timestamp", "dguard", "") = Microsoft.VisualBasic.Left(TimeString, 5) Then
-            lastTS0 = 1
+            otherInstance = 1
             Application.Exit()
             Exit Sub
         End If
