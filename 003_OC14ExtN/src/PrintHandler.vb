@@ -17,9 +17,9 @@ Public Class PrintHandler
     ''' Field order must match the Win32 FORMATRANGE layout (two device contexts, render rectangle,
     ''' page rectangle, character range) because it is marshalled byte for byte.
     ''' </summary>
-    Private Structure Collection
-        Dim hDCa As IntPtr
-        Dim hDCb As IntPtr
+    Private Structure FormatRange
+        Dim hdc As IntPtr
+        Dim hdcTarget As IntPtr
         Dim PrintingDimensions_Left As Integer
         Dim PrintingDimensions_Top As Integer
         Dim PrintingDimensions_Right As Integer
@@ -55,37 +55,33 @@ Public Class PrintHandler
     Handles DocumentToPrint.PrintPage
         On Error Resume Next
 
-        Dim C As Collection
-        C.StartPos = LastPos
-        C.EndPos = Me.TextLength
-        C.hDCa = e.Graphics.GetHdc
-        C.hDCb = C.hDCa
+        Dim Range As FormatRange
+        Range.StartPos = LastPos
+        Range.EndPos = Me.TextLength
+        Range.hdc = e.Graphics.GetHdc
+        Range.hdcTarget = Range.hdc
 
         ' Bounds are in hundredths of an inch but the message expects twips, so multiply by 14.4.
         ' For example, 100 (one inch) becomes 1440.
-        C.PageDimensions_Top = e.PageBounds.Top * 14.4
-        C.PageDimensions_Bottom = e.PageBounds.Bottom * 14.4
-        C.PageDimensions_Left = e.PageBounds.Left * 14.4
-        C.PageDimensions_Right = e.PageBounds.Right * 14.4
+        Range.PageDimensions_Top = e.PageBounds.Top * 14.4
+        Range.PageDimensions_Bottom = e.PageBounds.Bottom * 14.4
+        Range.PageDimensions_Left = e.PageBounds.Left * 14.4
+        Range.PageDimensions_Right = e.PageBounds.Right * 14.4
 
-        C.PrintingDimensions_Top = e.MarginBounds.Top * 14.4
-        C.PrintingDimensions_Bottom = e.MarginBounds.Bottom * 14.4
-        C.PrintingDimensions_Left = e.MarginBounds.Left * 14.4
-        C.PrintingDimensions_Right = e.MarginBounds.Right * 14.4
+        Range.PrintingDimensions_Top = e.MarginBounds.Top * 14.4
+        Range.PrintingDimensions_Bottom = e.MarginBounds.Bottom * 14.4
+        Range.PrintingDimensions_Left = e.MarginBounds.Left * 14.4
+        Range.PrintingDimensions_Right = e.MarginBounds.Right * 14.4
 
-        Dim wAparam As IntPtr = IntPtr.Zero
-        Dim wAptr As IntPtr = wAparam
-
-        wAptr = Marshal.AllocCoTaskMem(Marshal.SizeOf(C))
-        Marshal.StructureToPtr(C, wAptr, False)
-        wAparam = wAparam.Zero
-        wAparam = New IntPtr(1)
+        Dim lParam As IntPtr = Marshal.AllocCoTaskMem(Marshal.SizeOf(Range))
+        Marshal.StructureToPtr(Range, lParam, False)
+        Dim wParam As New IntPtr(1)
 
         ' &H439 is EM_FORMATRANGE. A wParam of 1 renders to the device rather than only measuring,
         ' and the result is the index of the first character that did not fit.
-        Dim Result As IntPtr = SendMessage(Me.Handle, &H439, wAparam, wAptr)
-        Marshal.FreeCoTaskMem(wAptr)
-        e.Graphics.ReleaseHdc(C.hDCa)
+        Dim Result As IntPtr = SendMessage(Me.Handle, &H439, wParam, lParam)
+        Marshal.FreeCoTaskMem(lParam)
+        e.Graphics.ReleaseHdc(Range.hdc)
         ' The next page resumes at this index. Pages continue while it is before the end of the
         ' text.
         LastPos = Result.ToInt32
