@@ -46,10 +46,10 @@ Public Class Form6
         Dim workdir As String = GetSetting("Operation Center Platform", "boot", "workdir", "")
         If workdir = "" Then End
 
-        Dim lenx As Object = FileLen(workdir + "md5_verify_" + jobname + ".tmp")
+        Dim jobFileLength As Object = FileLen(workdir + "md5_verify_" + jobname + ".tmp")
         ' An empty job file has no pairs to check, so it is reported as a failed verification and
         ' the program ends.
-        If lenx = 0 Then
+        If jobFileLength = 0 Then
             DeleteSetting("Operation Center Platform", "OC_Acc", "md5_param2")
             Me.Hide()
             MsgBox("Fehler bei der Verifikation der kopierten Dateien.", MsgBoxStyle.SystemModal + MsgBoxStyle.Critical, "Kopieren")

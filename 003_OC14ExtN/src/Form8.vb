@@ -67,16 +67,16 @@ Public Class Form8
 
         On Error Resume Next
 
-        Dim uritp As String = GetSetting("Operation Center Platform", "OC_Acc", "printimg", "")
+        Dim imagePath As String = GetSetting("Operation Center Platform", "OC_Acc", "printimg", "")
 
-        If IO.File.Exists(uritp) = False Then
+        If IO.File.Exists(imagePath) = False Then
             MsgBox("Es trat ein Fehler auf.", vbCritical, "Drucken")
             End
             Application.Exit()
             Exit Sub
         End If
 
-        PictureBox1.Image = Image.FromFile(uritp)
+        PictureBox1.Image = Image.FromFile(imagePath)
         If PictureBox1.Image Is Nothing Then MsgBox("Es trat ein Fehler auf.", vbCritical, "Drucken") : End
 
         DeleteSetting("Operation Center Platform", "OC_Acc", "printimg")
@@ -129,27 +129,27 @@ Public Class Form8
 
         ' Fit the image to 85% of the page width. Bounds are in hundredths of an inch, so for 850
         ' x 1100 the width is 850 - Fix(127.5) = 723.
-        Dim pagemarginleft As Integer = PageSetupDialog1.PageSettings.Bounds.Width - Fix(PageSetupDialog1.PageSettings.Bounds.Width * 0.15)
+        Dim imageWidth As Integer = PageSetupDialog1.PageSettings.Bounds.Width - Fix(PageSetupDialog1.PageSettings.Bounds.Width * 0.15)
         ' Keep the aspect ratio: a 2:1 image 723 wide gets height 362.
-        Dim height As Integer = pagemarginleft / (CDbl(PictureBox1.Image.Width) / CDbl(PictureBox1.Image.Height))
+        Dim imageHeight As Integer = imageWidth / (CDbl(PictureBox1.Image.Width) / CDbl(PictureBox1.Image.Height))
         ' Centre horizontally. The left offset is 425 - Fix(361.5) = 64.
-        Dim width As Integer = (PageSetupDialog1.PageSettings.Bounds.Width / 2) - Fix(pagemarginleft / 2)
-        Dim marginleft As Integer
+        Dim imageLeft As Integer = (PageSetupDialog1.PageSettings.Bounds.Width / 2) - Fix(imageWidth / 2)
+        Dim imageTop As Integer
 
         ' Keep top and bottom margins at least as large as the side offset. If the image is taller
         ' than that, fit it to 85% of the page height instead.
-        If height > (PageSetupDialog1.PageSettings.Bounds.Height - width * 2) Then
+        If imageHeight > (PageSetupDialog1.PageSettings.Bounds.Height - imageLeft * 2) Then
 
-            height = PageSetupDialog1.PageSettings.Bounds.Height - Fix(PageSetupDialog1.PageSettings.Bounds.Height * 0.15)
-            pagemarginleft = height / (CDbl(PictureBox1.Image.Height) / CDbl(PictureBox1.Image.Width))
-            width = (PageSetupDialog1.PageSettings.Bounds.Width) / 2 - Fix(pagemarginleft / 2)
+            imageHeight = PageSetupDialog1.PageSettings.Bounds.Height - Fix(PageSetupDialog1.PageSettings.Bounds.Height * 0.15)
+            imageWidth = imageHeight / (CDbl(PictureBox1.Image.Height) / CDbl(PictureBox1.Image.Width))
+            imageLeft = (PageSetupDialog1.PageSettings.Bounds.Width) / 2 - Fix(imageWidth / 2)
 
         End If
 
         ' Centre vertically. For the example, 550 - Fix(181) = 369.
-        marginleft = PageSetupDialog1.PageSettings.Bounds.Height / 2 - Fix(height / 2)
+        imageTop = PageSetupDialog1.PageSettings.Bounds.Height / 2 - Fix(imageHeight / 2)
 
-        e.Graphics.DrawImage(PictureBox1.Image, width, marginleft, pagemarginleft, height)
+        e.Graphics.DrawImage(PictureBox1.Image, imageLeft, imageTop, imageWidth, imageHeight)
 
 
     End Sub
