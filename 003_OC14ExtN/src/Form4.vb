@@ -5,7 +5,6 @@ Public Class Form4
     Dim standardWidth, standardHeight
     Dim otherInstance
     Dim lastTS As String
-    Private Property e As System.EventArgs
 
     Public Sub EinlesenLaufwerke()
         ' Einlesen der vorhandenen Laufwerke
@@ -386,7 +385,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Microsoft\Windows\INetCache\IE\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -397,7 +396,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -408,7 +407,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Mozilla\Firefox\Profiles\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -419,7 +418,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Google\Chrome\User Data\Default\Cache\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -430,7 +429,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Google\Chrome\User Data\Default\GPUCache\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -441,7 +440,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Opera Software\Opera Stable\Cache\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -452,7 +451,7 @@ Public Class Form4
             temp2 = userDir & "AppData\Local\Opera Software\Opera Stable\Media Cache\"
             Form3.SecurityField.Text = temp2
             Form3.dirPath.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -467,7 +466,7 @@ Public Class Form4
             temp2 = userDir & "Downloads\"
             Form3.dirPath.Text = temp2
             Form3.SecurityField.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
@@ -483,7 +482,7 @@ Public Class Form4
             If Strings.Right(temp2, 1) = "\" Then Else temp2 += "\"
             Form3.dirPath.Text = temp2
             Form3.SecurityField.Text = temp2
-            Form3.cmdSearch_Click(Me, e)
+            Form3.cmdSearch_Click(Me, EventArgs.Empty)
             Do
                 Application.DoEvents()
                 If Form3.GoOn.Text = "1" Then Exit Do
