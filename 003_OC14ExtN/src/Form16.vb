@@ -28,25 +28,25 @@ Public Class Form16
             Application.Exit()
         Else
             Me.Icon = Form1.Icon
-            Dim Path, Pfad As String
+            Dim DocumentsPath, DownloadPath As String
             ' Documents in the user folder: under Mono the user folder is the home folder itself.
-            Path = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Documents"
-            If Microsoft.VisualBasic.Right(Path, 1) = "\" Then
+            DocumentsPath = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\Documents"
+            If Microsoft.VisualBasic.Right(DocumentsPath, 1) = "\" Then
             Else
-                Path = Path + "\"
+                DocumentsPath = DocumentsPath + "\"
             End If
-            Pfad = ""
+            DownloadPath = ""
             ' Finds the parent of the documents folder by scanning back past the trailing
             ' backslash, e.g. "C:\Users\x\Documents\" gives "C:\Users\x\", then "Downloads\" is
             ' appended.
-            For I = Len(Path) - 1 To 1 Step -1
-                If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(Path, I), 1) = "\" Then
-                    Pfad = Microsoft.VisualBasic.Left(Path, I)
+            For I = Len(DocumentsPath) - 1 To 1 Step -1
+                If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(DocumentsPath, I), 1) = "\" Then
+                    DownloadPath = Microsoft.VisualBasic.Left(DocumentsPath, I)
                     Exit For
                 End If
             Next
-            Pfad = Pfad + "Downloads\"
-            TextBox2.Text = GetSetting("Operation Center Platform", "OC_Acc", "Download_Path", Pfad)
+            DownloadPath = DownloadPath + "Downloads\"
+            TextBox2.Text = GetSetting("Operation Center Platform", "OC_Acc", "Download_Path", DownloadPath)
             If GetSetting("Operation Center Platform", "OC_Acc", "Download_NoCaching", 0) = 1 Then
                 CheckBox1.Checked = True
             End If
@@ -144,8 +144,8 @@ Public Class Form16
         ' folder is not empty.
         Sample = Dir(Temp + "*.*", FileAttribute.Hidden + FileAttribute.Normal + FileAttribute.ReadOnly + FileAttribute.System)
         If Len(Sample) > 0 Then
-            Dim Answer2 As MsgBoxResult = MsgBox("Der ausgewählte Ziel-Ordner enthält bereits Dateien. Etwaige vorhandene Dateien mit gleichem Namen werden überschrieben. Möchten Sie fortfahren?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text)
-            If Answer2 = MsgBoxResult.No Then
+            Dim Answer As MsgBoxResult = MsgBox("Der ausgewählte Ziel-Ordner enthält bereits Dateien. Etwaige vorhandene Dateien mit gleichem Namen werden überschrieben. Möchten Sie fortfahren?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text)
+            If Answer = MsgBoxResult.No Then
                 Exit Sub
             End If
         End If
@@ -211,8 +211,8 @@ Public Class Form16
                     Exit For
                 End If
             Next
-5:          Dim Abbuch As Integer
-            Abbuch = 0
+5:          Dim Abbruch As Integer
+            Abbruch = 0
             ListView1.Items(Zeile).SubItems(1).Text = "Download läuft"
             Dim Free As Long = 0
             For Each dr In System.IO.DriveInfo.GetDrives()
@@ -244,8 +244,8 @@ Public Class Form16
             ' OperationCanceledException.
             Err.Clear()
             My.Computer.Network.DownloadFile(URL(I) + CachingAddition, Temp + Dateiname, "", "", Type.GetType("Mono.Runtime") Is Nothing, 10000, True, FileIO.UICancelOption.ThrowException)
-            If TypeOf Err.GetException() Is OperationCanceledException Then Abbuch = 1
-            If Abbuch = 1 Then
+            If TypeOf Err.GetException() Is OperationCanceledException Then Abbruch = 1
+            If Abbruch = 1 Then
                 ListView1.Items(Zeile).SubItems(1).Text = "abgebrochen"
                 GoTo 20
             Else
