@@ -72,14 +72,13 @@ Public Class Form13
 
         Do While EOF(1) = False
             C = LineInput(1)
-            Dim C1, C2 As String
+            Dim C1 As String
             ' The visible column shows "\n" as two spaces; the hidden column keeps the raw text
             ' used for editing, copying and saving.
             C1 = C.Replace("\n", "  ")
-            C2 = C
             Dim listitem As ListViewItem
             listitem = ListView1.Items.Add(C1)
-            listitem.SubItems.Add(C2)
+            listitem.SubItems.Add(C)
         Loop
 10:
         FileClose(1)

@@ -7,10 +7,9 @@ Public Class Form27
 
         ' The page itself, not a frame of it, has loaded, wherever it was redirected.
         If e.Url.ToString = WebBrowser1.Url.ToString Then
-            Dim str As Integer = 0
             ' The marker is matched case-insensitively.
-            str = InStr(WebBrowser1.DocumentText, "#OC_Platform", vbTextCompare)
-            If str > 0 Then ' Verbindung erfolgreich
+            Dim markerPos As Integer = InStr(WebBrowser1.DocumentText, "#OC_Platform", vbTextCompare)
+            If markerPos > 0 Then ' Verbindung erfolgreich
                 WebBrowser1.Visible = True
             Else
                 MsgBox("Herstellen einer Verbindung mit dem Internet fehlgeschlagen.", vbInformation, Me.Text)

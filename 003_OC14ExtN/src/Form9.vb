@@ -136,12 +136,12 @@ Public Class Form9
         End If
 
         Dim drives() As IO.DriveInfo = IO.DriveInfo.GetDrives
-        Dim int1 As IO.DriveInfo
-        For Each int1 In drives
+        Dim drive As IO.DriveInfo
+        For Each drive In drives
             ' Only the first two characters, the drive letter and colon, are compared. Any volume
             ' label after them is ignored. Optical drives proceed without the warning.
-            If LCase(Microsoft.VisualBasic.Left(int1.ToString, 2)) = LCase(Microsoft.VisualBasic.Left(ComboBox1.Text, 2)) Then
-                If int1.DriveType = IO.DriveType.CDRom Then
+            If LCase(Microsoft.VisualBasic.Left(drive.ToString, 2)) = LCase(Microsoft.VisualBasic.Left(ComboBox1.Text, 2)) Then
+                If drive.DriveType = IO.DriveType.CDRom Then
                 Else
                     Dim antwort As MsgBoxResult = MsgBox("ACHTUNG: Sie haben ein nicht-optisches Laufwerk ausgewählt. Im Zuge des Datenrettungsversuch kann eine weitere Beschädigung des Datenträgers und der Daten nicht ausgeschlossen werden. Möchten Sie trotzdem fortfahren?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, Me.Text)
                     If antwort = vbNo Then
