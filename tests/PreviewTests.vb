@@ -1,4 +1,4 @@
-' P1: OCPreviewExt.exe /xmldoc_preview, started as the main program starts it.
+' OCPreviewExt.exe /xmldoc_preview, started as the main program starts it.
 Public Class PreviewTests
 
     Private Function Preview(docName As String, entry As String, xml As String) As String
