@@ -1,4 +1,4 @@
-' VELLETEC (V2, V4–V6, V10): the quick-access window, loaded behind its licence check.
+' VELLETEC: the quick-access window, loaded behind its licence check.
 Public Class VelletecTests
 
     Protected ReadOnly Home As String = NewDir() & "/"
