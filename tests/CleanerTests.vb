@@ -1,4 +1,4 @@
-' oc14ext (O2, O3, O8): the drive cleaner, its silent measurement and the data rescue, all
+' oc14ext: the drive cleaner, its silent measurement and the data rescue, all
 ' searching through Form3.
 Public Class CleanerTests
 

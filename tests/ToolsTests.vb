@@ -1,4 +1,4 @@
-' oc14ext (O1, O4–O7, O10): each tool opened through the start form with its switch.
+' oc14ext: each tool opened through the start form with its switch.
 Public Class ToolsTests
 
     Private ReadOnly Work As String = NewDir() & "/"
