@@ -131,7 +131,7 @@ Public Class Form8
         ' x 1100 the width is 850 - Fix(127.5) = 723.
         Dim imageWidth As Integer = PageSetupDialog1.PageSettings.Bounds.Width - Fix(PageSetupDialog1.PageSettings.Bounds.Width * 0.15)
         ' Keep the aspect ratio: a 2:1 image 723 wide gets height 362.
-        Dim imageHeight As Integer = imageWidth / (CDbl(PictureBox1.Image.Width) / CDbl(PictureBox1.Image.Height))
+        Dim imageHeight As Integer = imageWidth / (PictureBox1.Image.Width / PictureBox1.Image.Height)
         ' Centre horizontally. The left offset is 425 - Fix(361.5) = 64.
         Dim imageLeft As Integer = (PageSetupDialog1.PageSettings.Bounds.Width / 2) - Fix(imageWidth / 2)
         Dim imageTop As Integer
@@ -141,7 +141,7 @@ Public Class Form8
         If imageHeight > (PageSetupDialog1.PageSettings.Bounds.Height - imageLeft * 2) Then
 
             imageHeight = PageSetupDialog1.PageSettings.Bounds.Height - Fix(PageSetupDialog1.PageSettings.Bounds.Height * 0.15)
-            imageWidth = imageHeight / (CDbl(PictureBox1.Image.Height) / CDbl(PictureBox1.Image.Width))
+            imageWidth = imageHeight / (PictureBox1.Image.Height / PictureBox1.Image.Width)
             imageLeft = (PageSetupDialog1.PageSettings.Bounds.Width) / 2 - Fix(imageWidth / 2)
 
         End If
