@@ -254,14 +254,14 @@ Public Class Form9
             Panel2.Visible = False
             Panel3.Visible = True
 
-            Dim IDP As String
-            IDP = FolderBrowserDialog1.SelectedPath
-            If Microsoft.VisualBasic.Right(IDP, 1) = "\" Then Else IDP = IDP & "\"
+            Dim ZielOrdner As String
+            ZielOrdner = FolderBrowserDialog1.SelectedPath
+            If Microsoft.VisualBasic.Right(ZielOrdner, 1) = "\" Then Else ZielOrdner = ZielOrdner & "\"
 
             Dim int3 As Integer
             Dim str2 As String
             int3 = 0
-            str2 = Dir(IDP & "*.*", FileAttribute.Directory + FileAttribute.ReadOnly + FileAttribute.System + FileAttribute.Hidden)
+            str2 = Dir(ZielOrdner & "*.*", FileAttribute.Directory + FileAttribute.ReadOnly + FileAttribute.System + FileAttribute.Hidden)
             While str2 <> ""
                 ' Only the first entry other than "." and ".." matters, so int3 is either 0 or 1.
                 If str2 = "." Or str2 = ".." Then
@@ -302,7 +302,7 @@ Public Class Form9
                 Err.Clear()
                 Dim PruefFaehigeDatenQuelle As New System.IO.FileStream(Auftrag, IO.FileMode.Open, System.IO.FileAccess.Read)
                 If Err.Number <> 0 Then Fehler = 1 : GoTo Abbruchpruefung
-                Dim PruefFaehigeDatenZiel As New System.IO.FileStream(IDP & ListView1.SelectedItems.Item(int5).Text, IO.FileMode.Create)
+                Dim PruefFaehigeDatenZiel As New System.IO.FileStream(ZielOrdner & ListView1.SelectedItems.Item(int5).Text, IO.FileMode.Create)
                 If Err.Number <> 0 Then Fehler = 1 : PruefFaehigeDatenQuelle.Close() : GoTo Abbruchpruefung
 
 
@@ -321,7 +321,7 @@ Public Class Form9
                         CheckArt = 0
 Analysier:
                         ' KB values are truncated. For example, byte 1501 shows as 1 KB.
-                        Label4.Text = "Sichere " & Auftrag & " nach " & IDP & " –" & Str(Fix(DatenAnalyseweg / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
+                        Label4.Text = "Sichere " & Auftrag & " nach " & ZielOrdner & " –" & Str(Fix(DatenAnalyseweg / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
                         ' DoEvents lets a click on LinkLabel2, or a close of the form, set
                         ' CancelSaving during the copy.
                         My.Application.DoEvents()
@@ -357,7 +357,7 @@ Schreiben:
                 Else
                     Dim Steppi As Long
                     For Steppi = 1 To GesamteDatengroesse Step 500
-                        Label4.Text = "Sichere " & Auftrag & " nach " & IDP & " –" & Str(Fix(Steppi / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
+                        Label4.Text = "Sichere " & Auftrag & " nach " & ZielOrdner & " –" & Str(Fix(Steppi / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
                         My.Application.DoEvents()
 
                         If CancelSaving = 1 Then
@@ -397,7 +397,7 @@ Abbruchpruefung:
                     Panel2.Visible = True
                     Exit Sub
                 End If
-                Label4.Text = "Sichere " & DirLocation & ListView1.SelectedItems.Item(int5).Text & " nach " & IDP & " –" & Str(Fix(GesamteDatengroesse / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
+                Label4.Text = "Sichere " & DirLocation & ListView1.SelectedItems.Item(int5).Text & " nach " & ZielOrdner & " –" & Str(Fix(GesamteDatengroesse / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
                 Label4.Refresh()
             Next
         Else
@@ -510,15 +510,15 @@ Abbruchpruefung:
 
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Dim Cursu As String
-            Cursu = FolderBrowserDialog1.SelectedPath
-            If Microsoft.VisualBasic.Right(Cursu, 1) = "\" Then Else Cursu = Cursu & "\"
+            Dim ZielOrdner As String
+            ZielOrdner = FolderBrowserDialog1.SelectedPath
+            If Microsoft.VisualBasic.Right(ZielOrdner, 1) = "\" Then Else ZielOrdner = ZielOrdner & "\"
 
             Dim int31 As Integer
 
             Dim str31 As String
             int31 = 0
-            str31 = Dir(Cursu & "*.*", FileAttribute.Directory + FileAttribute.ReadOnly + FileAttribute.System + FileAttribute.Hidden)
+            str31 = Dir(ZielOrdner & "*.*", FileAttribute.Directory + FileAttribute.ReadOnly + FileAttribute.System + FileAttribute.Hidden)
             While str31 <> ""
                 If str31 = "." Or str31 = ".." Then
 
@@ -607,13 +607,13 @@ VerzeichnisAnlegen:
                     Else
                         For int51 = 1 To Len(str21)
                             If Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(str21, int51), 1) = "\" Then
-                                MkDir(Cursu & Microsoft.VisualBasic.Left(str21, int51))
+                                MkDir(ZielOrdner & Microsoft.VisualBasic.Left(str21, int51))
                                 OrdnerAttribut = 0
                                 OrdnerAttribut = GetAttr(Microsoft.VisualBasic.Left(ComboBox1.Text, 2) & "\" & Microsoft.VisualBasic.Left(str21, int51))
                             End If
                             ' 16 is the directory attribute flag, which SetAttr does not accept.
                             ' Subtracting it copies only the source folder's other flags.
-                            SetAttr(Cursu & Microsoft.VisualBasic.Left(str21, int51), OrdnerAttribut - 16)
+                            SetAttr(ZielOrdner & Microsoft.VisualBasic.Left(str21, int51), OrdnerAttribut - 16)
                         Next int51
                         lastMkDir = str21
                     End If
@@ -622,7 +622,7 @@ VerzeichnisAnlegen:
                     Err.Clear()
                     Dim PruefFaehigeDatenQuelle As New System.IO.FileStream(str2, IO.FileMode.Open, System.IO.FileAccess.Read)
                     If Err.Number <> 0 Then Fehler = 1 : GoTo NaechsteDatei
-                    Dim PruefFaehigeDatenZiel As New System.IO.FileStream(Cursu & Microsoft.VisualBasic.Right(str2, Len(str2) - 3), IO.FileMode.Create)
+                    Dim PruefFaehigeDatenZiel As New System.IO.FileStream(ZielOrdner & Microsoft.VisualBasic.Right(str2, Len(str2) - 3), IO.FileMode.Create)
                     If Err.Number <> 0 Then Fehler = 1 : PruefFaehigeDatenQuelle.Close() : GoTo NaechsteDatei
 
 
@@ -631,7 +631,7 @@ VerzeichnisAnlegen:
 
                     Dim Steppi As Long
                     For Steppi = 1 To GesamteDatengroesse Step 500
-                        Label4.Text = "Sichere " & str2 & " nach " & Cursu & " –" & Str(Fix(Steppi / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
+                        Label4.Text = "Sichere " & str2 & " nach " & ZielOrdner & " –" & Str(Fix(Steppi / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
                         My.Application.DoEvents()
 
                         If CancelSaving = 1 Then
@@ -662,7 +662,7 @@ Schlussroutine:
                         Panel2.Visible = True
                         Exit Sub
                     End If
-                    Label4.Text = "Sichere " & str2 & " nach " & Cursu & " –" & Str(Fix(GesamteDatengroesse / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
+                    Label4.Text = "Sichere " & str2 & " nach " & ZielOrdner & " –" & Str(Fix(GesamteDatengroesse / 1024)) & " KB/" & Str(Fix(GesamteDatengroesse / 1024)) & " KB abgeschlossen..."
                     Label4.Refresh()
 
                 End If
