@@ -611,9 +611,9 @@ VerzeichnisAnlegen:
                                 OrdnerAttribut = 0
                                 OrdnerAttribut = GetAttr(Microsoft.VisualBasic.Left(ComboBox1.Text, 2) & "\" & Microsoft.VisualBasic.Left(str21, int51))
                             End If
-                            ' 16 is the directory attribute flag, which SetAttr does not accept.
-                            ' Subtracting it copies only the source folder's other flags.
-                            SetAttr(ZielOrdner & Microsoft.VisualBasic.Left(str21, int51), OrdnerAttribut - 16)
+                            ' SetAttr does not accept the directory flag. Subtracting it copies
+                            ' only the source folder's other flags.
+                            SetAttr(ZielOrdner & Microsoft.VisualBasic.Left(str21, int51), OrdnerAttribut - FileAttribute.Directory)
                         Next int51
                         lastMkDir = str21
                     End If
