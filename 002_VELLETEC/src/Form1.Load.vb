@@ -16,17 +16,17 @@ Partial Public Class Form1
 
         checkRun()
 
-        Dim secondsWaited As Integer
-        secondsWaited = 1
+        Dim secondCount As Integer
+        secondCount = 1
 
-        While secondsWaited <= 7
+        While secondCount <= 7
             Dim startSecond As Integer
             startSecond = Now.Second
 
             While startSecond = Now.Second
                 My.Application.DoEvents()
             End While
-            secondsWaited = secondsWaited + 1
+            secondCount = secondCount + 1
         End While
 
         Form3.initForm()
